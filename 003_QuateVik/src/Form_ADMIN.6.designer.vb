@@ -1,0 +1,55 @@
+Partial Class Form_ADMIN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox_T9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_T8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_T7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_T6 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_T5 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_T4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_T3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_T2 As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents ComboBox_T1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox_CO9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CO8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CO7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CO6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CO5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CO4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CO3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CO2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CO1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_US1 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox12 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+End Class
