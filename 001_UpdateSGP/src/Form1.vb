@@ -151,7 +151,7 @@ Public Class Form1
         LabelPOR.Text = ProgressBar1.Value.ToString & "%"
         LabelPOR.Refresh()
 
-        Dim file As String = My.Resources.fileDS
+        Dim file() As Byte = My.Resources.fileDS
         Dim DS_DIGIT() As Byte = My.Resources.DS_DIGIT
         Dim DS_DIGII22() As Byte = My.Resources.DS_DIGII22
         Dim DSDIGIB22() As Byte = My.Resources.DSDIGIB22
@@ -242,7 +242,7 @@ Public Class Form1
         Examinar4 = Nothing
 
         Dim Version299() As Byte = My.Resources.version299
-        Dim SELDARA_Profesional299() As Byte = My.Resources.SELDARA_Profesional299
+        Dim SELDARA_Profesional299() As Byte = My.Resources.QuateVik299
 
         System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "version299.exe", Version299)
         System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "SELDARA Profesional 299.exe", SELDARA_Profesional299)
@@ -325,7 +325,7 @@ Public Class Form1
         LabelPOR.Refresh()
 
         Dim FSSAP() As Byte = My.Resources.bb1000
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "\IMG\1000.bmp", FSSAP)
+        System.IO.File.WriteAllBytes("c:\velnotor\gym\" & "IMG\1000.bmp", FSSAP)
 
         ' existe_DB was set once in Form1_Load and is not checked again here. If no database
         ' existed then, all four are written. If any one existed, all four are overwritten only

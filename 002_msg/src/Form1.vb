@@ -55,7 +55,7 @@ Public Class Form1
             surtidora.WriteLine("Versión Completa")
             surtidora.Dispose()
             surtidora.Close()
-            System.Windows.Forms.Application.ExitThread() 'este cierra todos los subprocesos
+            End 'este cierra todos los subprocesos
             Threading.Thread.Sleep(1000) 'ESPERAMOS 1 segundo para descanso
             '--------------------------------------------------------------------------------------
         End If '<-terminamos write file
@@ -85,7 +85,7 @@ Public Class Form1
             ' Any other argument, including none, hides the form and ends the message loop.
             Me.Visible = False
             Me.Update()
-            System.Windows.Forms.Application.ExitThread()
+            End
         End If
 
     End Sub

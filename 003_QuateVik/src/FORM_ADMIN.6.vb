@@ -10,6 +10,10 @@ Imports iTextSharp.text.pdf
 Partial Public Class Form_ADMIN
     Inherits Form
 
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        boooooton5()
+    End Sub
+
     Private Sub boooooton5()
         Me.Cursor = Cursors.WaitCursor
 

@@ -2,7 +2,7 @@ Public Class FORM_MILETOR
 
     Private Sub MILETOR_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
 
-        Dim cede As String = "C:\MILETOR-SYSTEMS\GYM\SGP.cod"
+        Dim cede As String = "C:\VELNOTOR\GYM\SGP.cod"
         If System.IO.File.Exists(cede) Then
             Dim gendat As String = My.Computer.FileSystem.ReadAllText(cede)
             ' Mid is 1-based, so the first 23 characters are skipped and up to 100 from position

@@ -230,12 +230,12 @@ Partial Public Class Form_ADMIN
         LabelPORC.Text = ProgressBar1.Value.ToString + "%"
         LabelPORC.Refresh()
         espacio_necesario = 0
-        espacio_necesario = archivo_mb("C:\MILETOR-SYSTEMS\GYM\DATA\DBA.mdb").ToString
+        espacio_necesario = archivo_mb("C:\VELNOTOR\GYM\DATA\DBA.mdb").ToString
 
-        espacio_necesario = espacio_necesario + archivo_mb("C:\MILETOR-SYSTEMS\GYM\DATA\DBVI.mdb").ToString
-        espacio_necesario = espacio_necesario + archivo_mb("C:\MILETOR-SYSTEMS\GYM\DATA\DBVE.mdb").ToString
-        espacio_necesario = espacio_necesario + archivo_mb("C:\MILETOR-SYSTEMS\GYM\DATA\DATA1.mdb").ToString
-        espacio_necesario = espacio_necesario + archivo_mb("C:\MILETOR-SYSTEMS\GYM\SGP.cod").ToString
+        espacio_necesario = espacio_necesario + archivo_mb("C:\VELNOTOR\GYM\DATA\DBVI.mdb").ToString
+        espacio_necesario = espacio_necesario + archivo_mb("C:\VELNOTOR\GYM\DATA\DBVE.mdb").ToString
+        espacio_necesario = espacio_necesario + archivo_mb("C:\VELNOTOR\GYM\DATA\DATA1.mdb").ToString
+        espacio_necesario = espacio_necesario + archivo_mb("C:\VELNOTOR\GYM\SGP.cod").ToString
         ' The needed space is the total size of the five files plus 1, in the units archivo_mb
         ' returns. For example, files totalling 12 show 13.
         LabelMB_necesarios.Text = espacio_necesario + 1
@@ -380,7 +380,7 @@ Partial Public Class Form_ADMIN
         ' If this assignment throws, only a message is shown, and loading still goes on to
         ' actualiza77.
         Try
-            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\DBA.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
+            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DBA.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error LOAD.", MsgBoxStyle.Critical)
         End Try

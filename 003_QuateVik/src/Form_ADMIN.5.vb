@@ -78,7 +78,7 @@ Partial Public Class Form_ADMIN
         Try
             ' ConnectionString can only be assigned while the connection is closed. If it is open,
             ' the assignment throws, the catch reports it, and the close below still runs.
-            conexionCONSULTA.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
+            conexionCONSULTA.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", vbCritical, "MILETOR-SYSTEMS // ERROR CRITICO")
         End Try
@@ -159,7 +159,7 @@ Partial Public Class Form_ADMIN
     Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
 
         Try
-            conexionCONSULTA.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
+            conexionCONSULTA.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", vbCritical, "MILETOR-SYSTEMS // ERROR CRITICO")
         End Try
@@ -281,7 +281,7 @@ Partial Public Class Form_ADMIN
         Me.Cursor = Cursors.WaitCursor
 
         Try
-            conexionCONSULTA.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
+            conexionCONSULTA.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", vbCritical, "MILETOR-SYSTEMS // ERROR CRITICO")
         End Try

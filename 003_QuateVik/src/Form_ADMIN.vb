@@ -37,6 +37,17 @@ Partial Public Class Form_ADMIN
 
 
     Dim ya_entro As Boolean = False
+    Dim error1 As Boolean
+    Dim primer_fecha, ultima_fecha As Date
+    Dim hDevNotify As IntPtr
+
+    Public Declare Function SetDefaultPrinter Lib "winspool.drv" Alias "SetDefaultPrinterA" (ByVal pszPrinter As String) As Boolean
+    Private Declare Function RegisterDeviceNotification Lib "user32" Alias "RegisterDeviceNotificationA" (ByVal hRecipient As IntPtr, ByRef NotificationFilter As DEV_BROADCAST_DEVICEINTERFACE, ByVal Flags As UInteger) As IntPtr
+    Private Declare Function UnregisterDeviceNotification Lib "user32" (ByVal Handle As IntPtr) As Boolean
+    Const WM_DEVICECHANGE As Integer = &H219
+    Const DBT_DEVICEARRIVAL As Integer = &H8000
+    Const DBT_DEVTYP_DEVICEINTERFACE As UInteger = 5
+    Const DEVICE_NOTIFY_WINDOW_HANDLE As UInteger = 0
 
     Public Sub New()
         InitializeComponent()

@@ -360,7 +360,7 @@ Partial Public Class Form_ADMIN
             ' Takes only the last character of the item's text. Val gives 0 for a non-digit, which
             ' yields "-1", and a two-digit device number keeps only its last digit. For example,
             ' text ending in "2" adds the entry "1".
-            ag0 = Val(Right(Combo_MONITOR.Items(i2 - 1).ToString, 1)) - 1
+            ag0 = Val(Strings.Right(Combo_MONITOR.Items(i2 - 1).ToString, 1)) - 1
             Combo_SELECCIONADO.Items.Add(ag0)
         Next
         Combo_SELECCIONADO.Items.Add("Automático")

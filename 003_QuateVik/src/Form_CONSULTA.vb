@@ -187,7 +187,7 @@ Partial Public Class Form_CONSULTA
             TextBox2.Text = ""
             Dim id0 As String = ""
             Try
-                conexionR.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
+                conexionR.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
             Catch ex As Exception
                 MsgBox("Error.", MsgBoxStyle.Critical, "VELNOTOR // ERROR CRITICO")
             End Try
@@ -276,7 +276,7 @@ Partial Public Class Form_CONSULTA
             Try   'base de datos data1
                 ' One connection serves the status lookup of every expired row and is closed after
                 ' the loop.
-                conexionR.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
+                conexionR.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
                 conexionR.Open()
             Catch ex As Exception
                 MsgBox("Error.", MsgBoxStyle.Critical, "VELNOTOR // ERROR CRITICO")
@@ -548,7 +548,7 @@ Partial Public Class Form_CONSULTA
 
             Dim id0 As String = ""
             Try   'meter todos los datos en la cuadricula DataGridView3
-                conexionR.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
+                conexionR.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
             Catch ex As Exception
                 MsgBox("Error.", MsgBoxStyle.Critical, "VELNOTOR // ERROR CRITICO")
             End Try
@@ -922,7 +922,7 @@ Partial Public Class Form_CONSULTA
 
         'ESPACIO NUEVO PARA LA CONEXION DATA1 PARA BUSCAR EL DATO DE VENCIMIENTO DEL CLIENTE
         Try
-            conexionCONSULTA2R.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
+            conexionCONSULTA2R.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
         Catch ex As Exception
             MsgBox("Error.", MsgBoxStyle.Critical, "VELNOTOR // ERROR CRITICO")
         End Try

@@ -17,7 +17,7 @@ Partial Public Class Form_DIRECTA
         ''*********************************
         Try
             ' This first connection is used only to read the highest ticket number.
-            conexionMM.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\DBVE.mdb;Jet OLEDB:Database Password='DBVE_PASSWORD'"
+            conexionMM.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DBVE.mdb;Jet OLEDB:Database Password='DBVE_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", vbCritical, "ERROR EN CONEXION")
         End Try
@@ -39,7 +39,7 @@ Partial Public Class Form_DIRECTA
         filtrado01()
         ''*********************************
         Try
-            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\DBVE.mdb;Jet OLEDB:Database Password='DBVE_PASSWORD'"
+            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DBVE.mdb;Jet OLEDB:Database Password='DBVE_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", vbCritical, "ERROR EN CONEXION")
         End Try
@@ -101,7 +101,7 @@ Partial Public Class Form_DIRECTA
             If xx > 0 Then
                 ''''''''''GUARDAMOS EL TICKET
                 '''CLIENTE
-                Dim fic As String = Path.Combine("C:\MILETOR-SYSTEMS\GYM\TIC\", num_ticketDB & "C.tic")
+                Dim fic As String = "C:\VELNOTOR\GYM\TIC\" & num_ticketDB & "C.tic"
                 Dim outputfile As New StreamWriter(fic)
                 For i As Integer = 0 To ListBox4.Items.Count - 1
                     If ListBox4.Items(i) <> "" Then
@@ -134,7 +134,7 @@ Partial Public Class Form_DIRECTA
                 centrar("Copia GYM", "C"c, 30)
                 ListBox4.Items(listado1 - 1) = cadena_final
                 '''GYM
-                Dim fic2 As String = Path.Combine("C:\MILETOR-SYSTEMS\GYM\TIC\", num_ticketDB & "G.tic")
+                Dim fic2 As String = "C:\VELNOTOR\GYM\TIC\" & num_ticketDB & "G.tic"
                 Dim outputfile2 As New StreamWriter(fic2)
                 For i As Integer = 0 To ListBox4.Items.Count - 1
                     If ListBox4.Items(i) <> "" Then
@@ -211,7 +211,7 @@ Partial Public Class Form_DIRECTA
     ''' is missing, the list is left empty.
     ''' </summary>
     Private Sub CIFRAR_TICKET_C(ByVal NUM_TICKET As String)
-        Dim fic As String = Path.Combine("C:\MILETOR-SYSTEMS\GYM\TIC\", NUM_TICKET & "C.tic")
+        Dim fic As String = "C:\VELNOTOR\GYM\TIC\" & NUM_TICKET & "C.tic"
         ListBox_TICKET.Items.Clear()
         If File.Exists(fic) = True Then
             Dim objReader As New System.IO.StreamReader(fic)
@@ -334,7 +334,7 @@ Partial Public Class Form_DIRECTA
 
     Private Sub TextBox_BUSCAR_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_BUSCAR.TextChanged
         Try
-            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\DBA.mdb;Jet OLEDB:Database Password='DBA_PASSWORD'"
+            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DBA.mdb;Jet OLEDB:Database Password='DBA_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", vbCritical, "MILETOR-SYSTEMS // ERROR CRITICO")
         End Try
@@ -425,7 +425,7 @@ Partial Public Class Form_DIRECTA
         ' DBA.mdb.
         conexion.Close()
         Try
-            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\DBA.mdb;Jet OLEDB:Database Password='DBA_PASSWORD'"
+            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DBA.mdb;Jet OLEDB:Database Password='DBA_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", vbCritical, "ERROR EN CONEXION DBA.mdb")
         End Try

@@ -9,11 +9,11 @@ Imports System.Text.RegularExpressions
 Partial Public Class Form_REGISTRO
     Inherits System.Windows.Forms.Form
 
-    Dim Xconexion As OleDb.OleDbConnection
+    Dim Xconexion As New OleDb.OleDbConnection
     Dim nombre_usuario1 As String
     Dim fecha_vencimiento1 As String
     Dim codigo_ok As String
-    Dim conexionCONSULTA2R As OleDb.OleDbConnection
+    Dim conexionCONSULTA2R As New OleDb.OleDbConnection
 
     Private Sub mostrar_calendario(ByVal num_socio As String)
         MonthCalendarNEW.ActiveMonth.Month = Now.Month
@@ -116,7 +116,7 @@ Partial Public Class Form_REGISTRO
             Try
                 ' The same connection now points at a third file. OleDbConnection accepts a new
                 ' connection string only while closed, so the Close above must stay before this.
-                conexionCONSULTA2R.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
+                conexionCONSULTA2R.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='<DATA1_PASSWORD>'"
             Catch ex As Exception
                 MsgBox("Error.", MsgBoxStyle.Critical, "VELNOTOR // ERROR CRITICO")
             End Try

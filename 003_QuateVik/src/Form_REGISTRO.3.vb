@@ -362,7 +362,7 @@ Partial Public Class Form_REGISTRO
 
                         PictureBox3.Image = PictureBox6.Image
 
-                        bmapX.Save("c:\velnotor\gym\IMG\" & Label18.Text & ".BMP", System.Drawing.Imaging.ImageFormat.Bmp)
+                        bmapX.Save("c:\velnotor\gym\IMG\" & Label18.Text & ".bmp", System.Drawing.Imaging.ImageFormat.Bmp)
                     End If
 
                 End If

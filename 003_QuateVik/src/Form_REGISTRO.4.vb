@@ -86,7 +86,7 @@ Partial Public Class Form_REGISTRO
 
     End Sub
 
-    Private Sub Form_REGISTRO_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form_REGISTRO_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         Me.Refresh()
         ' The session name is read from the main form's label only at this point, so later changes
         ' to that label do not update this title.
@@ -103,7 +103,7 @@ Partial Public Class Form_REGISTRO
 
     End Sub
 
-    Private Sub Form_REGISTRO_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form_REGISTRO_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Enter
 
 
     End Sub

@@ -42,11 +42,20 @@ Partial Public Class Form_REGISTRO
     Friend WithEvents DataGridViewVISITAS As System.Windows.Forms.DataGridView
     Friend WithEvents LabelTIPO As System.Windows.Forms.Label
 
-    Dim conexion As OleDbConnection
+    Dim conexion As New OleDbConnection
     Public hora$
     Public hora11$
     Dim correo1X As String
     Dim num_usuario1 As String
+    Dim buscar77 As String
+    Dim adaptador As OleDbDataAdapter
+    Dim tabla As DataTable
+    Dim fecha_vence, fecha_vence_OK As Date
+    Dim fecha_vencimiento_ok, fecha_vencimiento_ok_VENCIDO As String
+    Dim bmapX As Bitmap
+    Dim rounds1(23) As String
+    Dim renglon_actual, roundactual, segundos1, minutoA, segundoA As Integer
+    Dim pausar As Boolean
 
     ''' <summary>
     ''' sndPlaySoundA takes an ANSI path. The flags are Win32 SND_ values: 3 is SND_ASYNC plus
@@ -63,24 +72,24 @@ Partial Public Class Form_REGISTRO
 
         ' With And rather than AndAlso, Dir runs for all four files on every call, whatever sonido
         ' is.
-        If sonido = 1 And Dir("c:\miletor-systems\gym\B1.dll") <> "" Then
-            Dim ssd As String = "c:\miletor-systems\gym\B1.dll"
+        If sonido = 1 And Dir("C:\VELNOTOR\GYM\b1.dll") <> "" Then
+            Dim ssd As String = "C:\VELNOTOR\GYM\b1.dll"
             ' Flag 3 returns at once, so the check-in screen keeps responding while the sound
             ' plays.
             sndplaysound(ssd, 3)
         End If
 
-        If sonido = 2 And Dir("c:\miletor-systems\gym\F1.dll") <> "" Then
-            Dim ssd As String = "c:\miletor-systems\gym\F1.dll"
+        If sonido = 2 And Dir("C:\VELNOTOR\GYM\f1.dll") <> "" Then
+            Dim ssd As String = "C:\VELNOTOR\GYM\f1.dll"
             sndplaysound(ssd, 3)
         End If
 
-        If sonido = 3 And Dir("c:\miletor-systems\gym\S1.dll") <> "" Then
-            Dim ssd As String = "c:\miletor-systems\gym\S1.dll"
+        If sonido = 3 And Dir("C:\VELNOTOR\GYM\s1.dll") <> "" Then
+            Dim ssd As String = "C:\VELNOTOR\GYM\s1.dll"
             sndplaysound(ssd, 3)
         End If
-        If sonido = 4 And Dir("c:\miletor-systems\gym\T1.dll") <> "" Then
-            Dim ssd As String = "c:\miletor-systems\gym\T1.dll"
+        If sonido = 4 And Dir("C:\VELNOTOR\GYM\T1.dll") <> "" Then
+            Dim ssd As String = "C:\VELNOTOR\GYM\T1.dll"
             sndplaysound(ssd, 3)
         End If
     End Sub
@@ -89,15 +98,15 @@ Partial Public Class Form_REGISTRO
         ' The comparison is exact and case-sensitive. Any other setting value keeps this alert
         ' silent.
         If My.Settings.AUDIO_VENCIDO = "ACTIVADO" Then
-            If Dir("c:\miletor-systems\gym\e1.dll") <> "" Then
-                Dim ssd As String = "c:\miletor-systems\gym\e1.dll"
+            If Dir("C:\VELNOTOR\GYM\e1.dll") <> "" Then
+                Dim ssd As String = "C:\VELNOTOR\GYM\e1.dll"
                 ' Flag 2 has no SND_ASYNC, so this call blocks the UI thread until the sound ends.
                 sndplaysound(ssd, 2)
             End If
         End If
     End Sub
 
-    Private Sub Form_REGISTRO_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form_REGISTRO_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         Refresh()
 
         Cursor = Cursors.Default
@@ -105,7 +114,7 @@ Partial Public Class Form_REGISTRO
 
         ' This runs on every activation. While the file exists, the form closes each time it gains
         ' focus.
-        If File.Exists("C:\MILETOR-SYSTEMS\GYM\DATA\id.sen") Then
+        If File.Exists("C:\VELNOTOR\GYM\DATA\id.sen") Then
             Close()
         End If
 
@@ -142,7 +151,7 @@ Partial Public Class Form_REGISTRO
     End Sub
 
 #Disable Warning IDE0051 ' Quitar miembros privados no utilizados
-    Private Sub Form_REGISTRO_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub Form_REGISTRO_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
 #Enable Warning IDE0051 ' Quitar miembros privados no utilizados
 
         Timer1.Enabled = False
@@ -187,7 +196,7 @@ Partial Public Class Form_REGISTRO
         Hide()
     End Sub
 #Disable Warning IDE0051 ' Quitar miembros privados no utilizados
-    Private Sub Form_REGISTRO_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Form_REGISTRO_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 #Enable Warning IDE0051 ' Quitar miembros privados no utilizados
         Refresh()
         MonthCalendarNEW.Visible = False
@@ -239,7 +248,7 @@ Partial Public Class Form_REGISTRO
         Try
 
             ' This only sets the connection string. No connection is opened here.
-            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='DB_PASSWORD'"
+            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='DB_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", MsgBoxStyle.Critical, "MILETOR-SYSTEMS // ERROR CRITICO")
         End Try
@@ -319,19 +328,19 @@ Partial Public Class Form_REGISTRO
 
         ' The old image is deleted first. The check below then passes only if
         ' crear_imagen_POR_VENCER wrote a new one, so a stale image is never mailed.
-        If Dir("C:\MILETOR-SYSTEMS\gym\tic\POR_VENCER.png") <> "" Then
-            Kill("C:\MILETOR-SYSTEMS\gym\tic\POR_VENCER.png")
+        If Dir("C:\VELNOTOR\gym\tic\POR_VENCER.png") <> "" Then
+            Kill("C:\VELNOTOR\gym\tic\POR_VENCER.png")
         End If
         crear_imagen_POR_VENCER()
         ' This counts attempts, whether or not an image was made or a mail sent.
         CONTEOx1 = CONTEOx1 + 1
 
 
-        If Dir("C:\MILETOR-SYSTEMS\gym\tic\POR_VENCER.png") <> "" Then
+        If Dir("C:\VELNOTOR\gym\tic\POR_VENCER.png") <> "" Then
 
 
             If My.Settings.activado_VISITAS_porvencer = True And Len(correo1X) > 7 Then
-                enviar_correo("Recordatorio de Pago: " & num_usuario1, "", correo1X, "", "", "", "", "", "", "C:\MILETOR-SYSTEMS\gym\tic\POR_VENCER.png")
+                enviar_correo("Recordatorio de Pago: " & num_usuario1, "", correo1X, "", "", "", "", "", "", "C:\VELNOTOR\gym\tic\POR_VENCER.png")
             End If
 
 
@@ -341,19 +350,19 @@ Partial Public Class Form_REGISTRO
 
         ' As with the reminder above, deleting first keeps a previous VENCIDO.png from being sent
         ' again.
-        If Dir("C:\MILETOR-SYSTEMS\gym\tic\VENCIDO.png") <> "" Then
-            Kill("C:\MILETOR-SYSTEMS\gym\tic\VENCIDO.png")
+        If Dir("C:\VELNOTOR\gym\tic\VENCIDO.png") <> "" Then
+            Kill("C:\VELNOTOR\gym\tic\VENCIDO.png")
         End If
         crear_imagen_VENCIDO()
         CONTEOx1 = CONTEOx1 + 1
 
 
-        If Dir("C:\MILETOR-SYSTEMS\gym\tic\VENCIDO.png") <> "" Then
+        If Dir("C:\VELNOTOR\gym\tic\VENCIDO.png") <> "" Then
 
 
             If My.Settings.activado_VISITAS_vencidos = True And Len(correo1X) > 7 Then
 
-                enviar_correo_VENCIDO("Pago VENCIDO: " & num_usuario1, "", correo1X, "", "", "", "", "", "", "C:\MILETOR-SYSTEMS\gym\tic\VENCIDO.png")
+                enviar_correo_VENCIDO("Pago VENCIDO: " & num_usuario1, "", correo1X, "", "", "", "", "", "", "C:\VELNOTOR\gym\tic\VENCIDO.png")
             End If
 
 

@@ -79,7 +79,7 @@ Module Module1
         nuevo_num_ticket1 = solo_num_ticket
         Try
             Try
-                streamToPrint = New StreamReader("C:\MILETOR-SYSTEMS\GYM\TIC\" & ticket1 & ".tic")
+                streamToPrint = New StreamReader("C:\VELNOTOR\GYM\TIC\" & ticket1 & ".tic")
 
                 printFont = New Font("consolas", 8)
                 Dim pd As New PrintDocument

@@ -213,7 +213,7 @@ Public Class VENTAS_x_SOCIO
 
         Try
             conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" & _
-   "Data Source=" & "C:\VELNOTOR\GYM\DATA\data1.mdb" & ";" & _
+   "Data Source=" & "C:\VELNOTOR\GYM\DATA\DATA1.mdb" & ";" & _
    "Jet OLEDB:Database " & "Password='" & "<DATA1_PASSWORD>" & "'"
         Catch ex As Exception
             MsgBox("Error.", vbCritical)

@@ -26,7 +26,7 @@ Public Class co19
         ' The previous binding is dropped so a second run rebinds a fresh table.
         Me.DataGridView1.DataSource = ""
         Try
-            conexionCC.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='DB_PASSWORD'"
+            conexionCC.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='DB_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error.", MsgBoxStyle.Critical, "MILETOR-SYSTEMS // ERROR CRITICO")
         End Try
@@ -167,7 +167,7 @@ Public Class co19
         Dim socio As Integer = 0
 
         Try
-            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\MILETOR-SYSTEMS\GYM\DATA\data1.mdb;Jet OLEDB:Database Password='DB_PASSWORD'"
+            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='DB_PASSWORD'"
 
         Catch ex As Exception
             MsgBox("Error.", MsgBoxStyle.Critical)

@@ -19,7 +19,7 @@ Public Class vencidos_foto
         Try
             conexionCONSULTA.ConnectionString =
                 "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" &
-                "C:\VELNOTOR\GYM\DATA\data1.mdb;" &
+                "C:\VELNOTOR\GYM\DATA\DATA1.mdb;" &
                 "Jet OLEDB:Database Password='DB_PASSWORD'"
 
         Catch ex As Exception

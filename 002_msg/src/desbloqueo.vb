@@ -1,0 +1,3 @@
+Public Class desbloqueo
+
+End Class
