@@ -31,7 +31,6 @@ Namespace Global.WScript
 
         ' Writes the shortcut as a desktop entry file at FullName.
         Public Sub Save()
-            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(FullName))
             IO.File.WriteAllText(FullName, "[Desktop Entry]" & vbLf & "Type=Application" & vbLf &
                 "Name=" & IO.Path.GetFileNameWithoutExtension(FullName.Replace("\", "/")) & vbLf &
                 "Exec=""" & TargetPath & """" & vbLf)

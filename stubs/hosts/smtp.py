@@ -8,6 +8,8 @@ from aiosmtpd.smtp import SMTP, AuthResult
 folder, cert, key = sys.argv[1:4]
 tls = ssl.create_default_context(ssl.Purpose.CLIENT_AUTH)
 tls.load_cert_chain(cert, key)
+tls.minimum_version = ssl.TLSVersion.TLSv1  # Mono's SmtpClient speaks TLS 1.0 only
+tls.set_ciphers('DEFAULT:@SECLEVEL=0')
 
 
 class Store:

@@ -1,0 +1,112 @@
+Imports System.IO
+Imports System.Threading
+Imports System.Collections.Concurrent
+
+''' <summary>
+''' What every test shares: a working folder holding the programs' C:\ files (the four databases made
+''' from Data/gym.sql), one UI thread on which the forms live, and answers to the message boxes.
+''' </summary>
+Public Module Gym
+    Public ReadOnly Root As String = FindRoot()
+    Private ReadOnly queue As New BlockingCollection(Of Action)
+    Private ui As Thread
+    ''' <summary>Texts of the message boxes shown, in order; each was answered with Answer.</summary>
+    Public ReadOnly Boxes As New List(Of String)
+    Public Answer As DialogResult = DialogResult.OK
+    ''' <summary>Run on the UI thread every 100 ms, also inside modal dialogs: a test's stand-in user.</summary>
+    Public OnTick As Action
+
+    Private Function FindRoot() As String
+        Dim d = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        While Not File.Exists(Path.Combine(d.FullName, "Directory.Build.props"))
+            d = d.Parent
+        End While
+        Return d.FullName
+    End Function
+
+    ''' <summary>A new empty working folder with the four databases as the installer writes them.</summary>
+    Public Function NewWorkFolder() As String
+        Dim dir = Path.Combine(Path.GetTempPath(), "gymtest-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        For Each db In {"DATA1", "DBA", "DBVE", "DBVI"}
+            File.Copy(Path.Combine(Root, "001_UpdateSGP/src/My/Resources/" & db & ".mdb"), Path.Combine(dir, "C:\VELNOTOR\GYM\DATA\" & db & ".mdb"))
+        Next
+        Environment.CurrentDirectory = dir
+        Boxes.Clear()
+        Answer = DialogResult.OK
+        OnTick = Nothing
+        Return dir
+    End Function
+
+    ''' <summary>Runs the action on the one UI thread, answering any message box it shows.</summary>
+    Public Sub OnUi(action As Action)
+        If ui Is Nothing Then
+            ui = New Thread(AddressOf Pump) With {.IsBackground = True}
+            ui.SetApartmentState(ApartmentState.STA)
+            ui.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim()
+        queue.Add(Sub()
+                      Try
+                          action()
+                      Catch ex As Exception
+                          failure = ex
+                      Finally
+                          done.Set()
+                      End Try
+                  End Sub)
+        If Not done.Wait(120000) Then Throw New TimeoutException("UI action did not end")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private Sub Pump()
+        Dim answerer As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler answerer.Tick, AddressOf AnswerBoxes
+        answerer.Start()
+        While True
+            Dim a As Action = Nothing
+            If queue.TryTake(a, 20) Then a() Else Application.DoEvents()
+        End While
+    End Sub
+
+    ''' <summary>The first open form of type T, or Nothing.</summary>
+    Public Function Open(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
+    End Function
+
+    Private Sub AnswerBoxes(sender As Object, e As EventArgs)
+        Dim act = OnTick
+        If act IsNot Nothing Then
+            Try
+                act()
+            Catch ex As Exception
+                Boxes.Add("OnTick: " & ex.Message)
+            End Try
+        End If
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim msg = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Boxes.Add(If(msg Is Nothing, f.Text, CStr(msg.GetValue(f))))
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the UI thread run its timers and messages for a while.</summary>
+    Public Sub Wait(ms As Integer)
+        Dim t = Environment.TickCount
+        While Environment.TickCount - t < ms
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>Runs one of the programs as its own process in the working folder.</summary>
+    Public Function RunProgram(exe As String, args As String, Optional timeoutMs As Integer = 60000) As Process
+        Dim p = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args) With {
+            .UseShellExecute = False, .WorkingDirectory = Environment.CurrentDirectory})
+        p.WaitForExit(timeoutMs)
+        Return p
+    End Function
+End Module
