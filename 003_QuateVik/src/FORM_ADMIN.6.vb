@@ -126,7 +126,7 @@ Partial Public Class Form_ADMIN
                 Else
                     ' While the modal box is open the first text can show, and the second replaces
                     ' it afterwards.
-                    DataGridView2.DataSource = ""
+                    DataGridView2.DataSource = Nothing
                     Label103.Text = "(SE MOSTRARÁN LAS VENTAS DE HOY)."
                     MsgBox("El mes o año seleccionado es incorrecto.", MsgBoxStyle.Information, "VELNOTOR")
                     Label103.Text = "(MOSTRANDO LAS VENTAS DE HOY)."
@@ -987,7 +987,7 @@ Partial Public Class Form_ADMIN
             ' looked up.
             If filas < 0 Then
 
-                DataGridView2.DataSource = ""
+                DataGridView2.DataSource = Nothing
                 Label89.Text = ""
             Else
 

@@ -148,7 +148,7 @@ Partial Public Class Form_ADMIN
         If DataGridView3.RowCount > 1 Then
             Button7.Enabled = True
         Else
-            DataGridView3.DataSource = ""
+            DataGridView3.DataSource = Nothing
             MsgBox("No se encontró clientes antigüos vencidos. (90 dias)", vbInformation + vbOKOnly, "MILETOR-SYSTEMS")
         End If
 
@@ -228,11 +228,11 @@ Partial Public Class Form_ADMIN
                     ' list until Button6 reloads it.
                     Button7.Enabled = False
                     Label106.Text = "0"
-                    DataGridView3.DataSource = ""
+                    DataGridView3.DataSource = Nothing
 
                 Else
                     MsgBox("No hay nada por borrar.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
-                    DataGridView3.DataSource = ""
+                    DataGridView3.DataSource = Nothing
                     Button7.Enabled = False
                 End If
 
@@ -367,7 +367,7 @@ Partial Public Class Form_ADMIN
             Label9.Text = DataGridView1.RowCount
             ' RowCount - 1 < 0 means the query returned no rows.
             If DataGridView1.RowCount - 1 < 0 Then
-                DataGridView1.DataSource = ""
+                DataGridView1.DataSource = Nothing
                 Label83.Text = ""
             Else
                 ' Indexes 0 to 4 return the CLIENTES layout. ELIMINADOS has different columns, so

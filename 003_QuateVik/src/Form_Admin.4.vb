@@ -246,31 +246,31 @@ Partial Public Class Form_ADMIN
 
         '---------------------------------------------------------------------------------------------------
 
-        Num_PROMO_01.Text = Form_PRINCIPAL.DataGridView2.Item("bases_de_datos", 20).Value.ToString
+        Num_PROMO_01.Text = Form_PRINCIPAL.DataGridView2.Item("BASES_DE_DATOS", 20).Value.ToString
         ' Rows 20 to 26 are read by column name for the promotions. These are the same rows that
         ' the numeric-index reads above use for entries 21 to 27.
-        Num_PROMO_02.Text = Form_PRINCIPAL.DataGridView2.Item("bases_de_datos", 21).Value.ToString
-        Num_PROMO_03.Text = Form_PRINCIPAL.DataGridView2.Item("bases_de_datos", 22).Value.ToString
-        Num_PROMO_04.Text = Form_PRINCIPAL.DataGridView2.Item("bases_de_datos", 23).Value.ToString
-        Num_PROMO_05.Text = Form_PRINCIPAL.DataGridView2.Item("bases_de_datos", 24).Value.ToString
-        Num_PROMO_06.Text = Form_PRINCIPAL.DataGridView2.Item("bases_de_datos", 25).Value.ToString
-        Num_PROMO_07.Text = Form_PRINCIPAL.DataGridView2.Item("bases_de_datos", 26).Value.ToString
+        Num_PROMO_02.Text = Form_PRINCIPAL.DataGridView2.Item("BASES_DE_DATOS", 21).Value.ToString
+        Num_PROMO_03.Text = Form_PRINCIPAL.DataGridView2.Item("BASES_DE_DATOS", 22).Value.ToString
+        Num_PROMO_04.Text = Form_PRINCIPAL.DataGridView2.Item("BASES_DE_DATOS", 23).Value.ToString
+        Num_PROMO_05.Text = Form_PRINCIPAL.DataGridView2.Item("BASES_DE_DATOS", 24).Value.ToString
+        Num_PROMO_06.Text = Form_PRINCIPAL.DataGridView2.Item("BASES_DE_DATOS", 25).Value.ToString
+        Num_PROMO_07.Text = Form_PRINCIPAL.DataGridView2.Item("BASES_DE_DATOS", 26).Value.ToString
 
-        Text_PRECIO_01.Text = Form_PRINCIPAL.DataGridView2.Item("tipo_de_cliente", 20).Value.ToString
-        Text_PRECIO_02.Text = Form_PRINCIPAL.DataGridView2.Item("tipo_de_cliente", 21).Value.ToString
-        Text_PRECIO_03.Text = Form_PRINCIPAL.DataGridView2.Item("tipo_de_cliente", 22).Value.ToString
-        Text_PRECIO_04.Text = Form_PRINCIPAL.DataGridView2.Item("tipo_de_cliente", 23).Value.ToString
-        Text_PRECIO_05.Text = Form_PRINCIPAL.DataGridView2.Item("tipo_de_cliente", 24).Value.ToString
-        Text_PRECIO_06.Text = Form_PRINCIPAL.DataGridView2.Item("tipo_de_cliente", 25).Value.ToString
-        Text_PRECIO_07.Text = Form_PRINCIPAL.DataGridView2.Item("tipo_de_cliente", 26).Value.ToString
+        Text_PRECIO_01.Text = Form_PRINCIPAL.DataGridView2.Item("TIPO_DE_CLIENTE", 20).Value.ToString
+        Text_PRECIO_02.Text = Form_PRINCIPAL.DataGridView2.Item("TIPO_DE_CLIENTE", 21).Value.ToString
+        Text_PRECIO_03.Text = Form_PRINCIPAL.DataGridView2.Item("TIPO_DE_CLIENTE", 22).Value.ToString
+        Text_PRECIO_04.Text = Form_PRINCIPAL.DataGridView2.Item("TIPO_DE_CLIENTE", 23).Value.ToString
+        Text_PRECIO_05.Text = Form_PRINCIPAL.DataGridView2.Item("TIPO_DE_CLIENTE", 24).Value.ToString
+        Text_PRECIO_06.Text = Form_PRINCIPAL.DataGridView2.Item("TIPO_DE_CLIENTE", 25).Value.ToString
+        Text_PRECIO_07.Text = Form_PRINCIPAL.DataGridView2.Item("TIPO_DE_CLIENTE", 26).Value.ToString
 
-        Text_DESC_01.Text = Form_PRINCIPAL.DataGridView2.Item("precio", 20).Value.ToString
-        Text_DESC_02.Text = Form_PRINCIPAL.DataGridView2.Item("precio", 21).Value.ToString
-        Text_DESC_03.Text = Form_PRINCIPAL.DataGridView2.Item("precio", 22).Value.ToString
-        Text_DESC_04.Text = Form_PRINCIPAL.DataGridView2.Item("precio", 23).Value.ToString
-        Text_DESC_05.Text = Form_PRINCIPAL.DataGridView2.Item("precio", 24).Value.ToString
-        Text_DESC_06.Text = Form_PRINCIPAL.DataGridView2.Item("precio", 25).Value.ToString
-        Text_DESC_07.Text = Form_PRINCIPAL.DataGridView2.Item("precio", 26).Value.ToString
+        Text_DESC_01.Text = Form_PRINCIPAL.DataGridView2.Item("PRECIO", 20).Value.ToString
+        Text_DESC_02.Text = Form_PRINCIPAL.DataGridView2.Item("PRECIO", 21).Value.ToString
+        Text_DESC_03.Text = Form_PRINCIPAL.DataGridView2.Item("PRECIO", 22).Value.ToString
+        Text_DESC_04.Text = Form_PRINCIPAL.DataGridView2.Item("PRECIO", 23).Value.ToString
+        Text_DESC_05.Text = Form_PRINCIPAL.DataGridView2.Item("PRECIO", 24).Value.ToString
+        Text_DESC_06.Text = Form_PRINCIPAL.DataGridView2.Item("PRECIO", 25).Value.ToString
+        Text_DESC_07.Text = Form_PRINCIPAL.DataGridView2.Item("PRECIO", 26).Value.ToString
 
         ' Values come from the saved user settings, not from DATOS. They are persisted by the Save
         ' call below.
@@ -372,14 +372,14 @@ Partial Public Class Form_ADMIN
 
         ' Columns are looked up by name. A name missing from DATOS returns Nothing, and setting
         ' Visible on it throws.
-        DataGridView_PZ.Columns("bases_de_datos").Visible = False
-        DataGridView_PZ.Columns("tipo_de_cliente").Visible = False
-        DataGridView_PZ.Columns("bases_de_datos").Visible = False
-        DataGridView_PZ.Columns("t1").Visible = False
-        DataGridView_PZ.Columns("columna5").Visible = False
-        DataGridView_PZ.Columns("campo1").Visible = False
-        DataGridView_PZ.Columns("nu_ok").Visible = False
-        DataGridView_PZ.Columns("precio").Visible = False
+        DataGridView_PZ.Columns("BASES_DE_DATOS").Visible = False
+        DataGridView_PZ.Columns("TIPO_DE_CLIENTE").Visible = False
+        DataGridView_PZ.Columns("BASES_DE_DATOS").Visible = False
+        DataGridView_PZ.Columns("T1").Visible = False
+        DataGridView_PZ.Columns("COLUMNA5").Visible = False
+        DataGridView_PZ.Columns("CAMPO1").Visible = False
+        DataGridView_PZ.Columns("NU_OK").Visible = False
+        DataGridView_PZ.Columns("PRECIO").Visible = False
 
         DataGridView_PZ.Columns("ID").DisplayIndex = 0
         DataGridView_PZ.Columns("COD_CORTO").DisplayIndex = 1
@@ -388,8 +388,8 @@ Partial Public Class Form_ADMIN
         DataGridView_PZ.Columns("DESCRIPCION").DisplayIndex = 4
 
         ' A DisplayIndex must be less than the column count, so this needs at least 13 columns.
-        DataGridView_PZ.Columns("precio_ART").DisplayIndex = 9
-        DataGridView_PZ.Columns("existencia").DisplayIndex = 12
+        DataGridView_PZ.Columns("PRECIO_ART").DisplayIndex = 9
+        DataGridView_PZ.Columns("EXISTENCIA").DisplayIndex = 12
 
         DataGridView_PZ.Columns("ID").Width = 40
         DataGridView_PZ.Columns("COD_CORTO").Width = 80
@@ -397,12 +397,12 @@ Partial Public Class Form_ADMIN
         DataGridView_PZ.Columns("NOM_CORTO").Width = 100
         DataGridView_PZ.Columns("DESCRIPCION").Width = 230
 
-        DataGridView_PZ.Columns("precio_ART").Width = 60
-        DataGridView_PZ.Columns("existencia").Width = 60
+        DataGridView_PZ.Columns("PRECIO_ART").Width = 60
+        DataGridView_PZ.Columns("EXISTENCIA").Width = 60
 
         DataGridView_PZ.Columns("ID").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridView_PZ.Columns("precio_ART").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridView_PZ.Columns("existencia").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridView_PZ.Columns("PRECIO_ART").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridView_PZ.Columns("EXISTENCIA").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView_PZ.Update()
 
         ' This is set after the list is rebuilt. The stored value can be one of the numbers added

@@ -284,7 +284,7 @@ Partial Public Class Form_CONSULTA
 
             For x = 0 To DataGridView2.Rows.Count - 1
                 Dim id0 As String = ""
-                DataGridView3.DataSource = ""
+                DataGridView3.DataSource = Nothing
                 Try 'meter todos los datos en la cuadricula DataGridView3
                     id0 = "select id, vig_cliente, Cor_cliente from CLIENTES where id = ?"
                     adaptador = New OleDbDataAdapter(id0, conexionR)

@@ -13,36 +13,36 @@ Partial Public Class Form_DIRECTA
         PictureBox3.Image = Form_PRINCIPAL.PictureBox5.Image
         DataGridView_PRECIOS.DataSource = Form_PRINCIPAL.DataGridView2.DataSource
 
-        DataGridView_PRECIOS.Columns("bases_de_datos").Visible = False
-        DataGridView_PRECIOS.Columns("tipo_de_cliente").Visible = False
-        DataGridView_PRECIOS.Columns("bases_de_datos").Visible = False
-        DataGridView_PRECIOS.Columns("t1").Visible = False
-        DataGridView_PRECIOS.Columns("columna5").Visible = False
-        DataGridView_PRECIOS.Columns("campo1").Visible = False
-        DataGridView_PRECIOS.Columns("nu_ok").Visible = False
-        DataGridView_PRECIOS.Columns("precio").Visible = False
-        DataGridView_PRECIOS.Columns("id").Visible = False
-        DataGridView_PRECIOS.Columns("nom_corto").Visible = False
-        DataGridView_PRECIOS.Columns("existencia").Visible = False
+        DataGridView_PRECIOS.Columns("BASES_DE_DATOS").Visible = False
+        DataGridView_PRECIOS.Columns("TIPO_DE_CLIENTE").Visible = False
+        DataGridView_PRECIOS.Columns("BASES_DE_DATOS").Visible = False
+        DataGridView_PRECIOS.Columns("T1").Visible = False
+        DataGridView_PRECIOS.Columns("COLUMNA5").Visible = False
+        DataGridView_PRECIOS.Columns("CAMPO1").Visible = False
+        DataGridView_PRECIOS.Columns("NU_OK").Visible = False
+        DataGridView_PRECIOS.Columns("PRECIO").Visible = False
+        DataGridView_PRECIOS.Columns("ID").Visible = False
+        DataGridView_PRECIOS.Columns("NOM_CORTO").Visible = False
+        DataGridView_PRECIOS.Columns("EXISTENCIA").Visible = False
 
         DataGridView_PRECIOS.Columns("ID").DisplayIndex = 0
         DataGridView_PRECIOS.Columns("COD_CORTO").DisplayIndex = 1
         DataGridView_PRECIOS.Columns("COD_BARRAS").DisplayIndex = 2
         DataGridView_PRECIOS.Columns("NOM_CORTO").DisplayIndex = 3
         DataGridView_PRECIOS.Columns("DESCRIPCION").DisplayIndex = 4
-        DataGridView_PRECIOS.Columns("precio_ART").DisplayIndex = 9
-        DataGridView_PRECIOS.Columns("existencia").DisplayIndex = 12
+        DataGridView_PRECIOS.Columns("PRECIO_ART").DisplayIndex = 9
+        DataGridView_PRECIOS.Columns("EXISTENCIA").DisplayIndex = 12
 
         DataGridView_PRECIOS.Columns("ID").Width = 40
         DataGridView_PRECIOS.Columns("COD_CORTO").Width = 40
         DataGridView_PRECIOS.Columns("COD_BARRAS").Width = 120
         DataGridView_PRECIOS.Columns("NOM_CORTO").Width = 80
         DataGridView_PRECIOS.Columns("DESCRIPCION").Width = 230
-        DataGridView_PRECIOS.Columns("precio_ART").Width = 50
-        DataGridView_PRECIOS.Columns("existencia").Width = 60
+        DataGridView_PRECIOS.Columns("PRECIO_ART").Width = 50
+        DataGridView_PRECIOS.Columns("EXISTENCIA").Width = 60
         DataGridView_PRECIOS.Columns("ID").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridView_PRECIOS.Columns("precio_ART").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        DataGridView_PRECIOS.Columns("existencia").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridView_PRECIOS.Columns("PRECIO_ART").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DataGridView_PRECIOS.Columns("EXISTENCIA").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView_PRECIOS.Update()
         ListBox_PZ.Items.Clear()
         ListBox_TOTAL.Items.Clear()

@@ -317,9 +317,6 @@ Partial Class Form_DIRECTA
             importes(i).Name = "tt" & (i + 1).ToString("00")
             importes(i).Size = New System.Drawing.Size(50, 15)
             importes(i).TextAlign = System.Drawing.ContentAlignment.TopRight
-            Me.Controls.Add(articulos(i))
-            Me.Controls.Add(piezas(i))
-            Me.Controls.Add(importes(i))
         Next
         '
         'Label2
@@ -550,7 +547,6 @@ Partial Class Form_DIRECTA
         Me.NumericUpDown3.Name = "NumericUpDown3"
         Me.NumericUpDown3.Size = New System.Drawing.Size(70, 20)
         Me.NumericUpDown3.TabIndex = 9
-        Me.NumericUpDown3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.NumericUpDown3.Visible = False
         '
         'Label16
@@ -673,10 +669,10 @@ Partial Class Form_DIRECTA
         '
         'Button32 a Button43 (sin uso en el código)
         '
-        For Each boton As System.Windows.Forms.Button In New System.Windows.Forms.Button() {Me.Button32, Me.Button33, Me.Button34, Me.Button35, Me.Button36, Me.Button37, Me.Button38, Me.Button39, Me.Button40, Me.Button41, Me.Button42, Me.Button43}
+        Dim sinUso() As System.Windows.Forms.Button = {Me.Button32, Me.Button33, Me.Button34, Me.Button35, Me.Button36, Me.Button37, Me.Button38, Me.Button39, Me.Button40, Me.Button41, Me.Button42, Me.Button43}
+        For Each boton As System.Windows.Forms.Button In sinUso
             boton.Location = New System.Drawing.Point(624, 94)
             boton.Visible = False
-            Me.Controls.Add(boton)
         Next
         '
         'Form_DIRECTA
@@ -708,6 +704,10 @@ Partial Class Form_DIRECTA
         Me.Controls.Add(Me.Label12)
         Me.Controls.Add(Me.Label13)
         Me.Controls.Add(Me.Label14)
+        Me.Controls.AddRange(articulos)
+        Me.Controls.AddRange(piezas)
+        Me.Controls.AddRange(importes)
+        Me.Controls.AddRange(sinUso)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.Name = "Form_DIRECTA"

@@ -100,7 +100,9 @@ Public Class Form_PRINCIPAL
         Form_DIRECTA.ShowDialog()
     End Sub
 
+    ' Form_CONSULTA's designer leaves the form disabled; its opener enables it.
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Form_CONSULTA.Enabled = True
         Form_CONSULTA.ShowDialog()
     End Sub
 

@@ -650,7 +650,7 @@ Public Class IMPRIME_TODO
                 todo_junto = todo_junto & TOTAL_IMPRIME & "| " & Form_ADMIN.DataGridView2.Item("TICKET", renglon).Value.ToString & "|"
                 TOTAL_IMPRIME = ""
 
-                ListBox1.Items.Add(todo_junto & Form_ADMIN.DataGridView2.Item("NUM_cliente", renglon).Value.ToString)
+                ListBox1.Items.Add(todo_junto & Form_ADMIN.DataGridView2.Item("NUM_CLIENTE", renglon).Value.ToString)
 
             End If
 

@@ -65,8 +65,8 @@ Public Class REPORTE_TEMP_IMP
         Next
 
         ' Both columns must exist in VISITAS, or this throws.
-        DataGridView1.Columns("id").Visible = False
-        DataGridView1.Columns("vigencia").Visible = False
+        DataGridView1.Columns("ID").Visible = False
+        DataGridView1.Columns("VIGENCIA").Visible = False
     End Sub
 
     ''' <summary>

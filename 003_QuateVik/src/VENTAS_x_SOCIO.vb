@@ -14,7 +14,7 @@ Public Class VENTAS_x_SOCIO
         Me.Cursor = Cursors.WaitCursor
 
         If DataGridViewVENTAS.Rows.Count > 0 Then 'VACIAR EL DataGridViewVENTAS
-            DataGridViewVENTAS.DataSource = ""
+            DataGridViewVENTAS.DataSource = Nothing
         End If
 
         ' Old columns are removed so the new DataTable creates its own columns with their own
@@ -53,7 +53,7 @@ Public Class VENTAS_x_SOCIO
           " AND (ARTICULO='Mes' OR ARTICULO='Semana' OR ARTICULO='Mes Cancelado' OR ARTICULO='Semana Cancelado') order by TICKET desc"
 
             ' The source is reset before the new table is bound.
-            DataGridViewVENTAS.DataSource = ""
+            DataGridViewVENTAS.DataSource = Nothing
             selectcmd3 = New OleDb.OleDbDataAdapter(sql3, conexionCONSULTA)
             dt3 = New DataTable
             selectcmd3.Fill(dt3)

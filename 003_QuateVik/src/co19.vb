@@ -24,7 +24,7 @@ Public Class co19
     End Sub
     Private Sub PROCESAR()
         ' The previous binding is dropped so a second run rebinds a fresh table.
-        Me.DataGridView1.DataSource = ""
+        Me.DataGridView1.DataSource = Nothing
         Try
             conexionCC.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb;Jet OLEDB:Database Password='DB_PASSWORD'"
         Catch ex As Exception

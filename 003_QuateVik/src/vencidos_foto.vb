@@ -9,7 +9,7 @@ Public Class vencidos_foto
 
     Private Sub vencidos_foto_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         activate_1 = False
-        DataGridView1.DataSource = ""
+        DataGridView1.DataSource = Nothing
         Label4.Text = ""
         PictureBox1.Image = Form_PRINCIPAL.PictureBox5.Image
 
@@ -46,7 +46,7 @@ Public Class vencidos_foto
             ' the number of matched members.
             Label2.Text = DataGridView1.RowCount
             If DataGridView1.RowCount - 1 < 0 Then
-                DataGridView1.DataSource = ""
+                DataGridView1.DataSource = Nothing
             Else
                 DataGridView1.Columns("tel_cliente").Visible = False
                 DataGridView1.Columns("cel_cliente").Visible = False
@@ -77,7 +77,7 @@ Public Class vencidos_foto
 
         If DataGridView1.RowCount > 0 Then
             ' This runs after the sort, so row 0 is the member with the lowest first-column value.
-            Label4.Text = DataGridView1.Item("ID", 0).Value.ToString
+            Label4.Text = DataGridView1.Item("id", 0).Value.ToString
         End If
     End Sub
     Private Sub DataGridView1_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGridView1.SelectionChanged
@@ -86,7 +86,7 @@ Public Class vencidos_foto
         If activate_1 = True Then
             If DataGridView1.RowCount >= 0 Then
                 If DataGridView1.CurrentCell.RowIndex >= 0 Then
-                    Label4.Text = DataGridView1.Item("ID", DataGridView1.CurrentCell.RowIndex).Value.ToString
+                    Label4.Text = DataGridView1.Item("id", DataGridView1.CurrentCell.RowIndex).Value.ToString
 
                 End If
             End If

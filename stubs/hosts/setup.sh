@@ -39,8 +39,15 @@ if ! cmp -s ca.crt /usr/local/share/ca-certificates/gymstubs-ca.crt; then
   update-ca-certificates >/dev/null 2>&1   # its mono-keystore hook runs cert-sync
 fi
 
-# Windows DLL stand-in; each program's App.config maps the DLL names to this path.
+# Windows DLL stand-in; each program's App.config maps the DLL names to this path. Mono also
+# reads those maps from /etc/mono/assemblies, by assembly name: that covers the copies the
+# installer writes under other file names without a .config beside them.
 cc -shared -fPIC -O2 "$stubs/win32/win32.c" -o /usr/local/lib/libwin32stub.so -lfontconfig
+for program in 001_UpdateSGP/src/UpdateSGP 003_QuateVik/src/QuateVik; do
+  name=$(basename $program)
+  mkdir -p /etc/mono/assemblies/$name
+  cp "$stubs/../$(dirname $program)/App.config" /etc/mono/assemblies/$name/$name.config
+done
 
 # Driver download: the zip holds the installer stand-ins as DRIVER DP/01.SDK and 02.RTE setup.exe.
 /usr/bin/python3 - "$state/www/download/DRIVERDP4500.zip" "$stubs/bin" <<'EOF'
