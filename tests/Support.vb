@@ -102,10 +102,12 @@ Public Module Gym
         End While
     End Sub
 
-    ''' <summary>Runs one of the programs as its own process in the working folder.</summary>
-    Public Function RunProgram(exe As String, args As String, Optional timeoutMs As Integer = 60000) As Process
-        Dim p = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args) With {
-            .UseShellExecute = False, .WorkingDirectory = Environment.CurrentDirectory})
+    ''' <summary>Runs one of the programs as its own process in the working folder (System's own Process:
+    ''' the programs compile in a stand-in of the same name).</summary>
+    Public Function RunProgram(exe As String, args As String, Optional timeoutMs As Integer = 60000) As Object
+        Dim psi As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, exe) & """ " & args) With {
+            .UseShellExecute = False, .WorkingDirectory = Environment.CurrentDirectory}
+        Dim p As Object = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {psi})
         p.WaitForExit(timeoutMs)
         Return p
     End Function
