@@ -34,6 +34,7 @@ Public Class SaleTests
     Private Shared Sub Sale(ParamArray steps As Action())
         Dim n = 0, busy = False
         Gym.OnTick = Sub()
+                         Console.Error.WriteLine("DBG " & n & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & ":" & x.Text)) & " | " & String.Join(" / ", Boxes))
                          Dim l = Open(Of Form_LOGIN)()
                          If l IsNot Nothing AndAlso l.Visible Then l.TextBox1.Text = "1120" : l.Button1.PerformClick() : Return
                          If busy OrElse n >= steps.Length Then Return

@@ -17,15 +17,31 @@ Public Module Gym
     Public OnTick As Action
 
     Private Function FindRoot() As String
-        Dim d = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Dim d = New DirectoryInfo(If(Environment.GetEnvironmentVariable("GYM_ROOT"), AppDomain.CurrentDomain.BaseDirectory))
         While Not File.Exists(Path.Combine(d.FullName, "Directory.Build.props"))
             d = d.Parent
         End While
         Return d.FullName
     End Function
 
+    ''' <summary>Disposes every form the last test left (open or a closed default instance): Mono crashes
+    ''' when its finalizer disposes a form at unload.</summary>
+    Private Sub DisposeForms()
+        For Each f In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        For Each program In {GetType(UpdateSGP.Form1), GetType(msg.Form1), GetType(QuateVik.Form_PRINCIPAL)}
+            Dim forms = program.Assembly.GetType(program.Namespace & ".My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+            For Each field In forms.GetType().GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim form = TryCast(field.GetValue(forms), Form)
+                If form IsNot Nothing Then form.Dispose() : field.SetValue(forms, Nothing)
+            Next
+        Next
+    End Sub
+
     ''' <summary>A new empty working folder with the four databases as the installer writes them.</summary>
     Public Function NewWorkFolder() As String
+        If ui IsNot Nothing Then OnUi(AddressOf DisposeForms)
         Dim dir = Path.Combine(Path.GetTempPath(), "gymtest-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         For Each db In {"DATA1", "DBA", "DBVE", "DBVI"}
@@ -38,12 +54,22 @@ Public Module Gym
         Return dir
     End Function
 
+    ''' <summary>Runs SQL on C:\VELNOTOR\GYM\DATA\&lt;db&gt;.mdb of the working folder; gives the rows of its last select.</summary>
+    Public Function Query(db As String, sql As String) As DataTable
+        Dim t As New DataTable
+        Using c As New Mono.Data.Sqlite.SqliteConnection("Data Source=C:\VELNOTOR\GYM\DATA\" & db & ".mdb"), a As New Mono.Data.Sqlite.SqliteDataAdapter(sql, c)
+            a.Fill(t)
+        End Using
+        Return t
+    End Function
+
     ''' <summary>Runs the action on the one UI thread, answering any message box it shows.</summary>
     Public Sub OnUi(action As Action)
         If ui Is Nothing Then
             ui = New Thread(AddressOf Pump) With {.IsBackground = True}
             ui.SetApartmentState(ApartmentState.STA)
             ui.Start()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() OnUi(AddressOf DisposeForms)
         End If
         Dim failure As Exception = Nothing
         Dim done As New ManualResetEventSlim()
@@ -60,7 +86,12 @@ Public Module Gym
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
+    Private context As SynchronizationContext
+    Private pending As Boolean
+
     Private Sub Pump()
+        context = New WindowsFormsSynchronizationContext()
+        SynchronizationContext.SetSynchronizationContext(context)
         Dim answerer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler answerer.Tick, AddressOf AnswerBoxes
         answerer.Start()
@@ -75,22 +106,31 @@ Public Module Gym
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
 
+    ' Message boxes are answered first; the stand-in user acts only while none is open. Its action is
+    ' posted to the message loop, not run inside the tick (Mono holds a timer while its Tick runs), so it
+    ' may act again inside a dialog that its own action opened.
     Private Sub AnswerBoxes(sender As Object, e As EventArgs)
-        Dim act = OnTick
-        If act IsNot Nothing Then
-            Try
-                act()
-            Catch ex As Exception
-                Boxes.Add("OnTick: " & ex.Message)
-            End Try
-        End If
+        Dim shown = False
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "MessageBoxForm" Then
+            If f.GetType().Name <> "MessageBoxForm" Then Continue For
+            shown = True
+            If f.DialogResult = DialogResult.None Then
                 Dim msg = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Boxes.Add(If(msg Is Nothing, f.Text, CStr(msg.GetValue(f))))
                 f.DialogResult = Answer
             End If
         Next
+        Dim act = OnTick
+        If shown OrElse act Is Nothing OrElse pending Then Return
+        pending = True
+        context.Post(Sub(state)
+                         pending = False
+                         Try
+                             act()
+                         Catch ex As Exception
+                             Boxes.Add("OnTick: " & ex.Message)
+                         End Try
+                     End Sub, Nothing)
     End Sub
 
     ''' <summary>Lets the UI thread run its timers and messages for a while.</summary>

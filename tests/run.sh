@@ -3,11 +3,12 @@
 # Ends with a plain "N passed, N failed" line.
 set -eo pipefail
 cd "$(dirname "$0")/.."
-export LANG=es_MX.UTF-8 PATH="$PWD/stubs/bin:$PATH" BROWSER="$PWD/stubs/bin/browser"
+export GYM_ROOT=$PWD LANG=es_MX.UTF-8 PATH="$PWD/stubs/bin:$PATH" BROWSER="$PWD/stubs/bin/browser"
 dotnet build tests/Tests.vbproj -nologo -v q -clp:ErrorsOnly
 out=${BUILDROOT:+$BUILDROOT/Tests/bin}
 out=${out:-tests/bin/Debug}
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+rm -f "$out/results.xml"
 set +e
 # openbox: without a window manager no form is ever activated (Activated handlers never run).
 xvfb-run -a -s "-screen 0 1280x1024x24" bash -c 'openbox >/dev/null 2>&1 & sleep 1; mono "$@"' _ "$runner" "$out/Tests.dll" -noshadow -parallel none -xml "$out/results.xml" "$@"

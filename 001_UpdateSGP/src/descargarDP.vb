@@ -40,7 +40,7 @@ Public Class descargarDP
         AddHandler client.DownloadFileCompleted, AddressOf DownloadFileCompleted
         Try
             Dim uri As New Uri(url)
-            If Not IO.Directory.Exists(IO.Path.GetDirectoryName(filePath)) Then
+            If Not IO.Directory.Exists("C:\ZENTRIX\DRIVERDP") Then
                 Throw New DirectoryNotFoundException("El directorio de destino no existe.")
             End If
             client.DownloadFileAsync(uri, filePath)
@@ -70,8 +70,8 @@ Public Class descargarDP
             Dim zipPath As String = "C:\ZENTRIX\DRIVERDP\DRIVERDP4500.zip"
             Dim extractPath As String = "C:\ZENTRIX\DRIVERDP"
             Try
-                If IO.Directory.Exists("C:\ZENTRIX\DRIVERDP\DRIVER DP") Then
-                    IO.Directory.Delete("C:\ZENTRIX\DRIVERDP\DRIVER DP", True)
+                If IO.Directory.Exists(IO.Path.Combine(extractPath, "DRIVER DP")) Then
+                    IO.Directory.Delete(IO.Path.Combine(extractPath, "DRIVER DP"), True)
                 End If
                 If Not IO.Directory.Exists(extractPath) Then
                     IO.Directory.CreateDirectory(extractPath)

@@ -285,7 +285,7 @@ Partial Class FORM_MILETOR
         Me.LabelSN.ForeColor = System.Drawing.Color.Black
         Me.LabelSN.Location = New System.Drawing.Point(11, 204)
         Me.LabelSN.Name = "LabelSN"
-        Me.LabelSN.Size = New System.Drawing.Size(519, 11)
+        Me.LabelSN.Size = New System.Drawing.Size(519, 13)
         Me.LabelSN.TabIndex = 64
         Me.LabelSN.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '

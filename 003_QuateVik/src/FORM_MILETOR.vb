@@ -5,11 +5,10 @@ Public Class FORM_MILETOR
         Dim cede As String = "C:\VELNOTOR\GYM\SGP.cod"
         If System.IO.File.Exists(cede) Then
             Dim gendat As String = My.Computer.FileSystem.ReadAllText(cede)
-            ' Mid is 1-based, so the first 23 characters are skipped and up to 100 from position
-            ' 24 are shown. A 30-character file shows characters 24 to 30. A file shorter than 24
-            ' characters gives an empty label. If the file is missing, the label keeps its
-            ' designer text.
-            LabelSN.Text = Mid(gendat, 24, 100)
+            ' The first line ("Código de Activación:") is skipped up to its line break, CRLF on
+            ' Windows or LF as msg writes it under Mono, and up to 100 characters of the code are
+            ' shown. If the file is missing, the label keeps its designer text.
+            LabelSN.Text = Mid(gendat, InStr(gendat, vbLf) + 1, 100)
             LabelSN.Refresh()
         End If
 

@@ -34,7 +34,8 @@ Partial Public Class Form_ADMIN
 
     Private Sub Form_ADMIN_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.Cursor = Cursors.Default
-        Me.ActiveForm.Text = "Administrador - " & Form_PRINCIPAL.Label12.Text
+        ' Mono's Form.ActiveForm is not yet this form while Activated runs (after a dialog closes).
+        Me.Text = "Administrador - " & Form_PRINCIPAL.Label12.Text
         ' The date and month setup runs only while act01 is True and then clears it. The steps
         ' after End If run on every activation.
         If act01 = True Then

@@ -675,7 +675,7 @@ Partial Class Form_ADMIN
         'Button8
         '
         Me.Button8.BackColor = System.Drawing.Color.White
-        Me.Button8.Enabled = False
+        Me.Button8.Enabled = True
         Me.Button8.FlatAppearance.BorderSize = 0
         Me.Button8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

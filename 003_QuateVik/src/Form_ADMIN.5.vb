@@ -472,7 +472,8 @@ Partial Public Class Form_ADMIN
 
         ' Needs at least two rows. Reads column 1, the member name, of the current row into
         ' Label83.
-        If DataGridView1.RowCount - 1 > 0 Then
+        ' Mono also raises this while the grid is rebound, before a current cell exists.
+        If DataGridView1.RowCount - 1 > 0 AndAlso DataGridView1.CurrentCell IsNot Nothing Then
             Dim X = DataGridView1.CurrentCell.RowIndex
             Label83.Text = DataGridView1.Item(1, X).Value.ToString
         End If

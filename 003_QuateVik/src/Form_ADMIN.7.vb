@@ -271,6 +271,8 @@ Partial Public Class Form_ADMIN
     ''' </summary>
     Private Sub DataGridView_PZ_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView_PZ.SelectionChanged
         Dim fila As Integer
+        ' Mono raises this while actualiza77 rebinds the grid, before a current cell exists.
+        If DataGridView_PZ.CurrentCell Is Nothing Then Exit Sub
         fila = DataGridView_PZ.CurrentCell.RowIndex
         TextBox_CODIGO.Text = DataGridView_PZ.Item("COD_CORTO", fila).Value.ToString()
         TextBox_CODIGOB.Text = DataGridView_PZ.Item("COD_BARRAS", fila).Value.ToString()

@@ -372,7 +372,7 @@ Partial Public Class Form_ADMIN
 
                     If DataGridView2.RowCount > 0 Then
 
-                        If DataGridView2.CurrentCell.RowIndex > 0 Then
+                        If DataGridView2.CurrentCell.RowIndex >= 0 Then
                             Dim ident As String = DataGridView2.Item(11, DataGridView2.CurrentCell.RowIndex).Value.ToString
                             Dim cellValue As String = ident
                             Label_TICKET_SEL.Text = ident

@@ -99,7 +99,7 @@ Partial Public Class Form_ADMIN
         ComboBoxID8.Text = Form_PRINCIPAL.DataGridView2(4, 37).Value.ToString
 
 
-        ' Rows 0 to 6 hold the memberships: column 2 is the name and column 3 is the cost.
+        ' Rows 0 to 7 hold the memberships: column 2 is the name and column 3 is the cost.
         TextBox_MEM1.Text = Form_PRINCIPAL.DataGridView2(2, 0).Value.ToString
         TextBox_MEM2.Text = Form_PRINCIPAL.DataGridView2(2, 1).Value.ToString
         TextBox_MEM3.Text = Form_PRINCIPAL.DataGridView2(2, 2).Value.ToString
@@ -107,6 +107,7 @@ Partial Public Class Form_ADMIN
         TextBox_MEM5.Text = Form_PRINCIPAL.DataGridView2(2, 4).Value.ToString
         TextBox_MEM6.Text = Form_PRINCIPAL.DataGridView2(2, 5).Value.ToString
         TextBox_MEM7.Text = Form_PRINCIPAL.DataGridView2(2, 6).Value.ToString
+        TextBox_MEM8.Text = Form_PRINCIPAL.DataGridView2(2, 7).Value.ToString
 
         TextBox_MEMC1.Text = Form_PRINCIPAL.DataGridView2(3, 0).Value.ToString
         TextBox_MEMC2.Text = Form_PRINCIPAL.DataGridView2(3, 1).Value.ToString
@@ -115,6 +116,7 @@ Partial Public Class Form_ADMIN
         TextBox_MEMC5.Text = Form_PRINCIPAL.DataGridView2(3, 4).Value.ToString
         TextBox_MEMC6.Text = Form_PRINCIPAL.DataGridView2(3, 5).Value.ToString
         TextBox_MEMC7.Text = Form_PRINCIPAL.DataGridView2(3, 6).Value.ToString
+        TextBox_MEMC8.Text = Form_PRINCIPAL.DataGridView2(3, 7).Value.ToString
 
         ' Column 4, rows 4, 5 and 7, shares a column with the ID values of rows 30 to 37.
         TextBox_CAM.Text = Form_PRINCIPAL.DataGridView2(4, 4).Value.ToString

@@ -760,8 +760,8 @@ Partial Public Class Form_CONSULTA
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
         PrintPreviewDialog1.Activate()
         ' Hides the first item on the preview's toolbar, the print button, so printing goes
-        ' through ButtonIMP. This relies on the toolbar being control 1 of the dialog.
-        CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(0).Visible = False
+        ' through ButtonIMP. Under Mono the toolbar is control 0 of the dialog, a ToolBar.
+        CType(PrintPreviewDialog1.Controls(0), ToolBar).Buttons(0).Visible = False
         PrintPreviewDialog1.ShowDialog()
         ' The preview also draws through PrintPage and advances RENGLON_DEL_DATO, so the counters
         ' are reset once the dialog closes.

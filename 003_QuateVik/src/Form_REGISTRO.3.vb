@@ -50,7 +50,8 @@ Partial Public Class Form_REGISTRO
         End Try
         conexion.Close()
 
-        For j = 0 To DataGridView1.Rows.Count - 1
+        ' The last row is the grid's new row: it has no data row to take a status (Mono refuses the write).
+        For j = 0 To DataGridView1.Rows.Count - 2
 
             If DataGridView1.Rows.Count > 0 Then
                 ahora = Now()
@@ -417,6 +418,65 @@ Partial Public Class Form_REGISTRO
         If e.KeyCode = Keys.Enter Then
             ' Enter is marked as handled here, so the key does nothing else in this box.
             e.Handled = True
+            ' Registers the entry while Label19 asks for it (a member is shown): an expired member in
+            ' VENCIDOS_VISITA, a current one or the visitor 1000 in VISITAS.
+            If Len(TextBox1.Text) >= 4 And Label8.Text <> "" Then
+                Dim vencido As Boolean = Label8.Text = "VENCIDO" And TextBox1.Text <> "1000"
+                Dim ticket_visita As Integer = 0
+                Try
+                    conexionCONSULTA2R.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DBVI.mdb;Jet OLEDB:Database Password='<DBVI_PASSWORD>'"
+                Catch ex As Exception
+                    MsgBox("Error.", MsgBoxStyle.Critical, "VELNOTOR // ERROR CRITICO")
+                End Try
+                conexionCONSULTA2R.Open()
+                Try
+                    Dim sql As String = "insert into VISITAS (CLAVE, NOMBRE, FECHA, VIGENCIA, HORA, TEMPERATURA) values (?, ?, ?, ?, ?, ?)"
+                    If vencido Then sql = "insert into VENCIDOS_VISITA (CLAVE, NOMBRE, FECHA, VIGENCIA, HORA) values (?, ?, ?, ?, ?)"
+                    Dim guardar As New OleDb.OleDbCommand(sql, conexionCONSULTA2R)
+                    hora11 = TimeOfDay
+                    guardar.Parameters.AddWithValue("?", num_usuario1)
+                    guardar.Parameters.AddWithValue("?", nombre_usuario1)
+                    guardar.Parameters.AddWithValue("?", CStr(Now.Date))
+                    guardar.Parameters.AddWithValue("?", fecha_vencimiento1)
+                    guardar.Parameters.AddWithValue("?", hora11)
+                    If vencido = False And My.Settings.TEMPX = True Then guardar.Parameters.AddWithValue("?", InputBox("Temperatura:", "VELNOTOR"))
+                    If vencido = False And My.Settings.TEMPX = False Then guardar.Parameters.AddWithValue("?", "")
+                    guardar.ExecuteNonQuery()
+                    ' The visitor's receipt carries the number of the VISITAS row just stored.
+                    If TextBox1.Text = "1000" Then ticket_visita = New OleDb.OleDbCommand("SELECT Max(ID) As ValorMaximo FROM VISITAS", conexionCONSULTA2R).ExecuteScalar()
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical, "VELNOTOR")
+                End Try
+                conexionCONSULTA2R.Close()
+
+                TextBox2.Text = ""
+                TextBox2.Text = TextBox1.Text
+                mostrar_calendario(TextBox1.Text)
+
+                If TextBox1.Text = "1000" Then
+                    TICKET_mil(ticket_visita)
+                    ' The visit ticket mode (DATOS id 11) prints through Module1, as the sale prints its tickets.
+                    Dim modo As String = Form_PRINCIPAL.DataGridView2.Item(1, 10).Value.ToString
+                    If modo = "IMPRIMIR ORIGINAL" Or modo = "IMPRIMIR ORIGINAL Y COPIA" Then
+                        File.WriteAllLines("C:\VELNOTOR\GYM\TIC\VISITA" & ticket_visita & "C.tic", ListBox1.Items.Cast(Of String))
+                        imprimir_TICKET_VENTA("VISITA" & ticket_visita & "C", ticket_visita)
+                    End If
+                    If modo = "IMPRIMIR ORIGINAL Y COPIA" Then
+                        centrar("Copia GYM", "C"c, 30)
+                        ListBox1.Items(21) = cadena_final
+                        File.WriteAllLines("C:\VELNOTOR\GYM\TIC\VISITA" & ticket_visita & "G.tic", ListBox1.Items.Cast(Of String))
+                        imprimir_TICKET_VENTA("VISITA" & ticket_visita & "G", ticket_visita)
+                    End If
+                End If
+
+                If Label8.Text = "POR VENCER" And My.Settings.activado_VISITAS_porvencer = True Then generar_datos_correo_POR_VENCER_AUTO()
+                If vencido Then
+                    If My.Settings.activado_VISITAS_vencidos = True Then generar_datos_correo_POR_VENCIDOS_AUTO()
+                    playsoundVENCIDO()
+                End If
+                ' Ready for the next member; the name, status and photo stay until Timer1 clears them.
+                TextBox1.Text = ""
+            End If
         End If
     End Sub 'QUITAR SONIDO ENTER TECLADO
 

@@ -210,13 +210,13 @@ Public Class REPORTE_TEMP_IMP
 
             nombreFich = nombreFich + " Reporte Temp " + NOMBRETEMP + ".pdf"
 
-            Dim docsfolder As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\MILETOR GYM PRO"
+            Dim docsfolder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "MILETOR GYM PRO")
 
             If Not System.IO.Directory.Exists(docsfolder) Then
                 MkDir(docsfolder)
             End If
 
-            Dim strpath As String = docsfolder + "\" + nombreFich
+            Dim strpath As String = Path.Combine(docsfolder, nombreFich)
             ' FileMode.Create overwrites an earlier report with the same month and centre name.
             Dim file As New System.IO.FileStream(strpath, System.IO.FileMode.Create, System.IO.FileAccess.Write, System.IO.FileShare.ReadWrite)
             PdfWriter.GetInstance(document, file)

@@ -109,7 +109,9 @@ Public Class VENTAS_x_SOCIO
     Private Sub DataGridViewVENTAS_SelectionChanged(sender As Object, e As System.EventArgs) Handles DataGridViewVENTAS.SelectionChanged
         Dim permitido1 As Boolean = False
 
-        If DataGridViewVENTAS.Rows.Count > 0 Then
+        ' Mono rebinds the grid when the dialog is shown again and raises this with rows but no
+        ' current row yet.
+        If DataGridViewVENTAS.CurrentRow IsNot Nothing Then
             ' This keeps the selected sale's date for the cancel step.
             Label_f_orig_venta.Text = DataGridViewVENTAS.Item("FECHA", DataGridViewVENTAS.CurrentRow.Index).Value
 

@@ -1,0 +1,260 @@
+Imports System.IO
+Imports QuateVik
+Imports Xunit
+
+Public Class CheckInTests
+    Private Shared ReadOnly Property S As QuateVik.My.MySettings
+        Get
+            Return QuateVik.My.MySettings.Default
+        End Get
+    End Property
+
+    ' A fresh working folder with the logos the installer writes, the check-in settings at their defaults.
+    Private Shared Sub Fresh()
+        NewWorkFolder()
+        For Each logo In {"cx90", "cx98", "cx99"}
+            Using b As New Bitmap(40, 20) : b.Save("C:\VELNOTOR\GYM\DATA\" & logo & ".mdb") : End Using
+        Next
+        S.Reset()
+    End Sub
+
+    ' A member expiring `days` from today (negative: already expired).
+    Private Shared Sub Member(id As String, name As String, days As Integer, Optional mail As String = "")
+        Query("DATA1", "insert into CLIENTES (id, nom_cliente, cor_cliente, vig_cliente, ini_cliente, tipo_cliente) values ('" & id & "', '" &
+              name & "', '" & mail & "', '" & Now.Date.AddDays(days).ToString("yyyy-MM-dd") & " 00:00:00', '2020-03-01 00:00:00', 'MENSUAL')")
+    End Sub
+
+    ' The check-in screen as the program opens it: the main form, then its Registro button.
+    Private Shared Function Registro() As Form_REGISTRO
+        Dim p = QuateVik.My.MyProject.Forms.Form_PRINCIPAL
+        p.Show()
+        p.Button1.PerformClick()
+        Wait(300)
+        Return QuateVik.My.MyProject.Forms.Form_REGISTRO
+    End Function
+
+    Private Shared Sub Done(r As Form_REGISTRO)
+        r.Close()
+        QuateVik.My.MyProject.Forms.Form_PRINCIPAL.Close()
+    End Sub
+
+    ' The member number typed, then Enter pressed in the box.
+    Private Shared Sub Enter(r As Form_REGISTRO, number As String)
+        r.TextBox1.Text = number
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r.TextBox1, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ' Q4: a number shows the member (name, status in its colour, membership, photo, the Enter prompt); the
+    ' walk-in 1000 the visitor text; an unknown number nothing.
+    <Fact>
+    Public Sub LookUpShowsMemberAndStatus()
+        Fresh()
+        Member("1234", "ANA LOPEZ", 10)
+        Using b As New Bitmap(30, 30) : b.Save("c:\velnotor\gym\IMG\1234.bmp") : End Using
+        OnUi(Sub()
+                 Dim r = Registro()
+                 r.TextBox1.Text = "1234"
+                 Assert.Equal({"ANA LOPEZ", "VIGENTE", "MENSUAL", " Presione <ENTER> para registrar la entrada"}, {r.Label4.Text, r.Label5.Text, r.LabelTIPO.Text, r.Label19.Text})
+                 Assert.Equal(Color.Lime, r.Label5.ForeColor)
+                 Assert.NotNull(r.PictureBox3.Image)
+                 r.TextBox1.Text = "1000"
+                 Assert.Equal({"Genera un ticket de pago.", " Presione <ENTER> para registrar la (VISITA)"}, {r.Label5.Text, r.Label19.Text})
+                 r.TextBox1.Text = "4321"
+                 Assert.Equal({"", " Ingrese su número de Socio"}, {r.Label8.Text, r.Label19.Text})
+                 Assert.Null(r.PictureBox3.Image)
+                 Assert.False(r.Label2.Visible)
+                 Done(r)
+             End Sub)
+        Assert.Empty(Boxes)
+    End Sub
+
+    ' The status rule: expiring today or earlier is VENCIDO (red), in up to 2 days POR VENCER (orange).
+    <Fact>
+    Public Sub StatusEdges()
+        Fresh()
+        Member("2000", "HOY", 0) : Member("2002", "DOS DIAS", 2) : Member("1999", "AYER", -1)
+        OnUi(Sub()
+                 Dim r = Registro()
+                 For Each c In {("2000", "VENCIDO", Color.Red), ("2002", "POR VENCER", Color.Orange), ("1999", "VENCIDO", Color.Red)}
+                     r.TextBox1.Text = c.Item1
+                     Assert.Equal((c.Item1, c.Item2, c.Item3), (c.Item1, r.Label5.Text, r.Label5.ForeColor))
+                 Next
+                 Done(r)
+             End Sub)
+    End Sub
+
+    ' Q4: Enter stores the current member's visit (temperature asked when TEMPX is on) and readies the box.
+    <Fact>
+    Public Sub EnterStoresVisit()
+        Fresh()
+        S.TEMPX = True
+        Member("1234", "ANA LOPEZ", 10)
+        Gym.OnTick = Sub()
+                         Dim ask = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "VELNOTOR" AndAlso f.GetType() Is GetType(Form))
+                         If ask Is Nothing Then Return
+                         ask.Controls.OfType(Of TextBox).First().Text = "36.5"
+                         ask.DialogResult = DialogResult.OK
+                     End Sub
+        OnUi(Sub()
+                 Dim r = Registro()
+                 Enter(r, "1234")
+                 Assert.Equal("", r.TextBox1.Text)
+                 Assert.Equal("ANA LOPEZ", r.Label4.Text)
+                 Done(r)
+             End Sub)
+        Dim v = Query("DBVI", "select CLAVE, NOMBRE, FECHA, VIGENCIA, TEMPERATURA, HORA from VISITAS").Rows
+        Assert.Equal(1, v.Count)
+        Assert.Equal({"1234", "ANA LOPEZ", Now.Date.ToString("yyyy-MM-dd") & " 00:00:00", Now.Date.AddDays(10).ToString("yyyy-MM-dd") & " 00:00:00", "36.5"},
+                     v(0).ItemArray.Take(5).Select(Function(x) If(TypeOf x Is Date, CDate(x).ToString("yyyy-MM-dd HH:mm:ss"), x.ToString())))
+        Assert.Matches("^\d\d:\d\d:\d\d", v(0)("HORA").ToString())
+        Assert.Equal(0, Query("DBVI", "select * from VENCIDOS_VISITA").Rows.Count)
+        Assert.Empty(Boxes)
+    End Sub
+
+    ' Q4: an expired member's entry goes to VENCIDOS_VISITA and, when enabled, the overdue e-mail is sent.
+    <Fact>
+    Public Sub ExpiredMemberStoredApartAndMailed()
+        Fresh()
+        S.activado_VISITAS_vencidos = True
+        S.AUDIO_VENCIDO = "ACTIVADO"
+        File.WriteAllText("C:\VELNOTOR\GYM\e1.dll", "RIFF")
+        Dim mailbox = "/var/tmp/gymstubs/mail"
+        Dim before = Directory.GetFiles(mailbox).Length
+        Member("3456", "LUIS PEREZ", -5, "luis.perez@example.com")
+        OnUi(Sub()
+                 Dim r = Registro()
+                 Enter(r, "3456")
+                 Done(r)
+             End Sub)
+        Assert.Equal(0, Query("DBVI", "select * from VISITAS").Rows.Count)
+        Assert.Equal("3456", Query("DBVI", "select CLAVE from VENCIDOS_VISITA").Rows(0)(0))
+        Dim mail = Directory.GetFiles(mailbox).OrderBy(Function(f) File.GetLastWriteTime(f)).Last()
+        Assert.Equal(before + 1, Directory.GetFiles(mailbox).Length)
+        Dim text = File.ReadAllText(mail)
+        Assert.Contains("luis.perez@example.com", text)
+        Assert.Contains("Pago VENCIDO: 3456", text)
+        Assert.Empty(Boxes)
+    End Sub
+
+    ' Q4: the walk-in 1000 is stored as a visit and gets its receipt, printed when the visit ticket mode asks.
+    <Fact>
+    Public Sub WalkInGetsReceipt()
+        Fresh()
+        Query("DBA", "update DATOS set BASES_DE_DATOS='IMPRIMIR ORIGINAL' where ID=11; update DATOS set CAMPO1='50' where ID=2")
+        OnUi(Sub()
+                 Dim r = Registro()
+                 Enter(r, "1000")
+                 Done(r)
+             End Sub)
+        Assert.Equal({"1000", "VISITA"}, Query("DBVI", "select CLAVE, NOMBRE from VISITAS").Rows(0).ItemArray)
+        Dim ticket = File.ReadAllLines("C:\VELNOTOR\GYM\TIC\VISITA1C.tic").Select(Function(l) l.Trim())
+        Assert.Contains("Ticket: 1", ticket)
+        Assert.Contains("Cliente: VISITA", ticket)
+        Assert.Contains("Su pago: $50", ticket)
+        Assert.Empty(Boxes)
+    End Sub
+
+    ' Q5: a member without photo (DATOS 14 = SI) is photographed through FOTO01: the mirrored frame is saved
+    ' as IMG\<n>.bmp and shown at the next look-up.
+    <Fact>
+    Public Sub PhotoTakenThroughFoto01()
+        Fresh()
+        Query("DBA", "update DATOS set BASES_DE_DATOS='SI' where ID=14")
+        Member("5678", "EVA RUIZ", 10)
+        Gym.OnTick = Sub()
+                         Dim f = Open(Of FOTO01)()
+                         If f Is Nothing OrElse f.PictureBox1.Image Is Nothing Then Return
+                         Assert.Equal({"Cámara de prueba"}, f.ComboBoxDISP.Items.Cast(Of String))
+                         f.Button2.PerformClick()
+                         f.Button3.PerformClick()
+                     End Sub
+        OnUi(Sub()
+                 Dim r = Registro()
+                 Enter(r, "5678")
+                 Assert.NotNull(r.PictureBox6.Image)
+                 Gym.OnTick = Nothing
+                 r.TextBox1.Text = "5678"
+                 Assert.NotNull(r.PictureBox3.Image)
+                 Assert.False(r.Label3.Visible)
+                 Done(r)
+             End Sub)
+        ' The stand-in camera writes the time at the left of its frame: mirrored, it is at the right.
+        Using b As New Bitmap("c:\velnotor\gym\IMG\5678.bmp")
+            Dim white = Function(x0 As Integer) Enumerable.Range(x0, 100).Any(Function(x) Enumerable.Range(25, 30).Any(Function(y) b.GetPixel(x, y).R > 200 AndAlso b.GetPixel(x, y).B > 200))
+            Assert.Equal((640, False, True), (b.Width, white(0), white(520)))
+        End Using
+        Assert.Empty(Boxes)
+    End Sub
+
+    ' Q4: the boxing round timer counts down, boxes, pauses, resumes and resets (sounds through the stand-in).
+    <Fact>
+    Public Sub BoxingRoundTimer()
+        Fresh()
+        S.boxeo1 = True
+        For Each sound In {"b1", "f1", "s1", "T1"}
+            File.WriteAllText("C:\VELNOTOR\GYM\" & sound & ".dll", "RIFF")
+        Next
+        OnUi(Sub()
+                 Dim r = Registro()
+                 r.Button2.PerformClick()
+                 Assert.True(r.Panel1.Visible)
+                 r.Button3.PerformClick()
+                 Wait(5500)
+                 Assert.Equal({"BOX", "R1", "2"}, {r.TextBoxBOX.Text, r.TextBox4.Text, r.TextBoxT_MIN.Text})
+                 r.Button4.PerformClick()
+                 Dim paused = r.TextBoxT_SEG1.Text & r.TextBoxT_SEG2.Text
+                 Wait(2200)
+                 Assert.Equal(("PAUSA", "Reanudar", paused), (r.TextBoxBOX.Text, r.Button4.Text, r.TextBoxT_SEG1.Text & r.TextBoxT_SEG2.Text))
+                 r.Button4.PerformClick()
+                 Wait(2200)
+                 Assert.NotEqual(paused, r.TextBoxT_SEG1.Text & r.TextBoxT_SEG2.Text)
+                 r.Button5.PerformClick()
+                 Wait(2200)
+                 Assert.Equal({"---", "R-", "3", "00"}, {r.TextBoxBOX.Text, r.TextBox4.Text, r.TextBoxT_MIN.Text, r.TextBoxT_SEG1.Text & r.TextBoxT_SEG2.Text})
+                 Assert.False(r.Button4.Enabled)
+                 Done(r)
+             End Sub)
+        Assert.Empty(Boxes)
+    End Sub
+
+    ' Q4: 15 s after an entry the name, status and photo leave the screen (Timer1).
+    <Fact>
+    Public Sub ScreenClearsAfterTimer1()
+        Fresh()
+        Member("1234", "ANA LOPEZ", 10)
+        Using b As New Bitmap(30, 30) : b.Save("c:\velnotor\gym\IMG\1234.bmp") : End Using
+        OnUi(Sub()
+                 Dim r = Registro()
+                 Enter(r, "1234")
+                 Wait(14000)
+                 Assert.Equal(("ANA LOPEZ", True), (r.Label4.Text, r.PictureBox6.Visible))
+                 Wait(1500)
+                 Assert.Equal(("", "", False), (r.Label4.Text, r.Label5.Text, r.PictureBox6.Visible))
+                 Done(r)
+             End Sub)
+    End Sub
+    <Fact>
+    Public Sub ZScratch()
+        Fresh()
+        S.nll1 = True : S.CALEND = True : S.activado_VISITAS_porvencer = True : S.reloj_activado = True : S.reloj_color = "VERDE"
+        Member("7777", "POR VENCER UNO", 1, "uno@example.com")
+        Query("DBVE", "insert into VENTAS (NOMBRE, NUM_CLIENTE, FECHA, ARTICULO, TOTAL, TICKET) values ('POR VENCER UNO', '7777', '" & Now.Date.AddDays(-29).ToString("yyyy-MM-dd") & " 00:00:00', 'MENSUAL', 300, 1)")
+        Query("DBVI", "insert into VISITAS (CLAVE, NOMBRE, FECHA) values ('7777', 'X', '" & Now.Date.AddDays(-3).ToString("yyyy-MM-dd") & " 00:00:00')")
+        Dim before = Directory.GetFiles("/var/tmp/gymstubs/mail").Length
+        OnUi(Sub()
+                 Dim r = Registro()
+                 r.Activate() : r.TextBox1.Focus() : Wait(500)
+                 Console.WriteLine("numlock={0}", My.Computer.Keyboard.NumLock)
+                 Enter(r, "7777")
+                 Console.WriteLine("cal={0} dates={1} L5={2}", r.MonthCalendarNEW.Visible, r.DataGridViewVISITAS.Rows.Count, r.Label5.Text)
+                 Wait(31000)
+                 Console.WriteLine("clock={0} {1}{2}{3}{4} col={5}", r.TextBox_RELOJ.Visible, r.TextBox_RELOJ.Text, r.TextBox_RELOJ2.Text, r.TextBox_RELOJm.Text, r.TextBox_RELOJm2.Text, r.TextBox_RELOJ.ForeColor)
+                 Dim bmp As New Bitmap(r.Width, r.Height) : r.DrawToBitmap(bmp, New Rectangle(0, 0, r.Width, r.Height)) : bmp.Save("/tmp/b_checkin_scratch.png")
+                 File.WriteAllText("C:\VELNOTOR\GYM\DATA\id.sen", "")
+                 Wait(1000)
+                 Console.WriteLine("after id.sen visible={0} disposed={1}", r.Visible, r.IsDisposed)
+                 QuateVik.My.MyProject.Forms.Form_PRINCIPAL.Close()
+             End Sub)
+        Console.WriteLine("mails +{0}; boxes: {1}", Directory.GetFiles("/var/tmp/gymstubs/mail").Length - before, String.Join(" | ", Boxes))
+    End Sub
+End Class
