@@ -9,42 +9,43 @@ Public Class AdminTests
         End Get
     End Property
 
-    ' Message-box answers by position in Boxes (the rest get Gym.Answer).
-    Private Shared answers As DialogResult() = {}
+    ' Answers message boxes by their text while set (Gym.Answer answers one way only).
+    Private Shared rule As Func(Of String, DialogResult)
 
-    ' A new program's Admin, opened from the main form's button: one step per tick, posted to the topmost
-    ' form so that a step may open a dialog that the next steps work in; login as ADMIN first (Button8).
+    ' A new program's Admin, opened from the main form's button: one step per tick, the next one also while
+    ' a step waits in a dialog it opened (steps act on the topmost form); login as ADMIN first (Button8).
     Private Shared Sub Admin(ParamArray steps As Action())
         Dim all = {CType(Sub() A.Button8.PerformClick(), Action)}.Concat(steps).Concat({CType(Sub() A.Close(), Action)}).ToArray()
         Dim n = 0, failure As Exception = Nothing, running As New Stack(Of Form)
         Gym.OnTick = Sub()
-                         If Boxes.Count < answers.Length Then Gym.Answer = answers(Boxes.Count)
-                         File.AppendAllText("/tmp/admin2/m.txt", Boxes.Count & " " & Gym.Answer.ToString & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name & f.Visible)) & vbLf)
-                         If Application.OpenForms.Count > 2 Then File.AppendAllText("/tmp/admin2/m.txt", Environment.StackTrace & vbLf)
                          Dim l = Open(Of Form_LOGIN)()
                          If l IsNot Nothing AndAlso l.Visible Then l.TextBox1.Text = "1120" : l.Button1.PerformClick() : Return
                          Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible)
-                         If n >= all.Length OrElse TypeOf top Is Form_LOGIN OrElse top.GetType().Name = "MessageBoxForm" OrElse
-                            (running.Count > 0 AndAlso running.Peek() Is top) Then Return
-                         Dim s = all(n) : n += 1 : running.Push(top)
-                         top.BeginInvoke(Sub()
-                                             Try
-                                                 s()
-                                             Catch ex As Exception
-                                                 failure = ex : n = all.Length
-                                                 For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) Not TypeOf x Is Form_PRINCIPAL).Reverse().ToList()
-                                                     f.Close()
-                                                 Next
-                                             Finally
-                                                 running.Pop()
-                                             End Try
-                                         End Sub)
+                         If n >= all.Length OrElse (running.Count > 0 AndAlso running.Peek() Is top) Then Return
+                         n += 1 : running.Push(top)
+                         Try
+                             all(n - 1)()
+                         Catch ex As Exception
+                             failure = ex : n = all.Length
+                             For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) Not TypeOf x Is Form_PRINCIPAL).Reverse().ToList()
+                                 f.Close()
+                             Next
+                         Finally
+                             running.Pop()
+                         End Try
                      End Sub
+        Dim t As New Timer With {.Interval = 30, .Enabled = rule IsNot Nothing}
+        AddHandler t.Tick, Sub()
+                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.DialogResult = DialogResult.None).ToList()
+                                   Dim text = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                                   Boxes.Add(text) : f.DialogResult = rule(text)
+                               Next
+                           End Sub
         QuateVik.My.MyProject.Forms.Form_ADMIN = Nothing
         Dim p = QuateVik.My.MyProject.Forms.Form_PRINCIPAL
         p.Show()
         p.Button4.PerformClick()
-        Gym.OnTick = Nothing : answers = {}
+        Gym.OnTick = Nothing : rule = Nothing : t.Dispose()
         p.Close()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
@@ -192,7 +193,7 @@ Public Class AdminTests
             Member(m.Item1, D(m.Item2))
         Next
         Dim listed As String = Nothing
-        answers = {DialogResult.Yes, DialogResult.Yes}
+        Gym.Answer = DialogResult.Yes
         OnUi(Sub() Admin(Tab(6), Sub()
                                      A.Button6.PerformClick()
                                      listed = A.Label106.Text
@@ -200,7 +201,7 @@ Public Class AdminTests
         Assert.Equal("3", listed)
         Assert.Equal({"P3"}, Col(Query("DATA1", "select id from CLIENTES")))
         Member("P4", D(-95)) : Member("P5", D(-120))
-        answers = {DialogResult.Yes, DialogResult.No, DialogResult.Yes, DialogResult.OK, DialogResult.No}
+        rule = Function(text) If(text.StartsWith("Desea eliminar") OrElse text.EndsWith("P5"), DialogResult.No, DialogResult.Yes)
         Boxes.Clear()
         OnUi(Sub() Admin(Tab(6), Sub() A.Button6.PerformClick(), Sub() A.Button7.PerformClick()))
         Assert.Equal({"DESEA INICIAR LA ELIMINACIÓN?", "Desea eliminar 2 elementos en un solo movimento?" & vbCr & "Al responder NO, se preguntará uno por uno.",
@@ -208,10 +209,139 @@ Public Class AdminTests
         Assert.Equal({"P3", "P5"}, Col(Query("DATA1", "select id from CLIENTES order by id")))
         Assert.Empty(Col(Query("DATA1", "select * from ELIMINADOS")))
     End Sub
+    Private Shared Sub Venta(fecha As String, articulo As String, total As Integer, resp As String, ticket As Integer, Optional idv As Integer = 0)
+        Query("DBVE", "insert into VENTAS (NOMBRE, NUM_CLIENTE, CUENTA, FECHA, ARTICULO, PZ, PRECIO_UNIT, DESCUENTO, TOTAL, RESPONSABLE, TICKET, HORA, IDV) values " &
+              "('', '1000', 'CONTADO', '" & fecha & "', '" & articulo & "', 1, " & total & ", 0, " & total & ", '" & resp & "', " & ticket & ", '10:30:00', " & idv & ")")
+    End Sub
+
+    ' Sales in March and July 2024: tickets 10 (ADMIN, one IDv sale), 11 (MARIA), 12.
+    Private Shared Sub Sales2024()
+        Venta("2024-03-03 00:00:00", "AGUA", 100, "ADMIN", 10, 1) : Venta("2024-03-03 00:00:00", "TOALLA", 50, "ADMIN", 10)
+        Venta("2024-03-20 00:00:00", "MEMBRESIA", 200, "MARIA", 11) : Venta("2024-07-10 00:00:00", "BOX", 40, "ADMIN", 12)
+    End Sub
+
+    Private Shared Function Totals() As String
+        Return A.Label88.Text & " $" & A.Label5.Text
+    End Function
+
+    ' A cell of the sales grid clicked, as the form handles it (CellClick).
+    Private Shared Sub Click(row As Integer)
+        A.DataGridView2.CurrentCell = A.DataGridView2(1, row)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(A.DataGridView2, {New DataGridViewCellEventArgs(1, row)})
+    End Sub
+
+    ' Sales report: today's on opening, Buscar (Button5), another day, the week, a year, a month; grouped by
+    ' ticket, responsable and IDv.
     <Fact>
-    Public Sub Probe()
+    Public Sub SalesReportByDayWeekYearMonthAndGrouped()
         NewWorkFolder()
-        answers = {DialogResult.Yes, DialogResult.No, DialogResult.Yes}
-        OnUi(Sub() Admin(Sub() File.AppendAllText("/tmp/admin2/m.txt", "R:" & MsgBox("a", vbYesNo) & MsgBox("b", vbYesNo) & MsgBox("c", vbYesNo) & vbLf)))
+        Venta(D(0), "AGUA", 15, "ADMIN", 1) : Venta(D(0), "PROTEINA", 350, "ADMIN", 1) : Venta(D(0), "MEMBRESIA", 300, "MARIA", 2)
+        Venta(D(-7), "BOX", 80, "MARIA", 3)
+        Sales2024()
+        Dim seen As New List(Of String)
+        OnUi(Sub() Admin(Tab(4), Sub() seen.Add(Totals()),
+                         Sub()
+                             Venta(D(0), "AGUA", 30, "ADMIN", 4)
+                             A.Button5.PerformClick() : seen.Add(Totals())
+                             A.NumericUpDown5.Value = -7 : seen.Add(Totals())
+                             A.ListBox3.SelectedIndex = 3 : seen.Add(Totals())
+                             A.ListBox3.SelectedIndex = 2 : A.ComboBox2.Text = "2024" : seen.Add(Totals())
+                             A.ListBox3.SelectedIndex = 1 : A.ComboBox12.Text = "MARZO" : seen.Add(Totals())
+                             A.CheckBox2.Checked = True : Click(0)
+                             seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text)
+                             A.CheckBox3.Checked = True : Click(2)
+                             seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text)
+                             A.CheckBox4.Checked = True : Click(2)
+                             seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text)
+                         End Sub, Shot("sales")))
+        Assert.Equal({"3 $665", "4 $695", "1 $80", "4 $695", "4 $390", "3 $350", "10 ADMIN $ 150", "Ventas: 1 Tickets: 1 MARIA $ 200",
+                      "N/A |Tickets: 2 N/A |IDv Seleccionado: False $ 250"}, seen)
+    End Sub
+
+    ' Rules of the ranges: a week runs Monday to Sunday around today; a month from its 1st to its last day
+    ' (February of a leap year); a year from 1 January to 31 December.
+    <Fact>
+    Public Sub WeekMonthAndYearRanges()
+        NewWorkFolder()
+        Dim monday = -((Now.DayOfWeek + 6) Mod 7)
+        For Each day In {monday - 1, monday, monday + 6, monday + 7}
+            Venta(D(day), "X", 1, "ADMIN", 1)
+        Next
+        For Each day In {"2024-01-31", "2024-02-01", "2024-02-29", "2024-03-01", "2023-12-31", "2025-01-01"}
+            Venta(day & " 00:00:00", "Y", 10, "ADMIN", 2)
+        Next
+        Dim seen As New List(Of String)
+        OnUi(Sub() Admin(Tab(4), Sub()
+                                     A.ListBox3.SelectedIndex = 3 : seen.Add(Totals())
+                                     A.ListBox3.SelectedIndex = 1 : A.ComboBox2.Text = "2024" : A.ComboBox12.Text = "FEBRERO" : seen.Add(Totals())
+                                     A.ListBox3.SelectedIndex = 2 : seen.Add(Totals())
+                                 End Sub))
+        Assert.Equal({"2 $2", "2 $20", "4 $40"}, seen)
+    End Sub
+    ' FORM_CHART (Button11) shows the year's tickets and amounts by month, then the month's by day.
+    <Fact>
+    Public Sub ChartShowsYearAndMonthFigures()
+        NewWorkFolder()
+        Sales2024()
+        Dim c As FORM_CHART = Nothing
+        Dim seen As New List(Of String)
+        Dim look = Sub() seen.Add(c.Label_label.Text & "|" & String.Join(",", c.Chart1.Series("Tickets").Points.Select(Function(p) p.YValues(0))) & "|" &
+                                  String.Join(",", c.Chart2.Series("Ventas").Points.Select(Function(p) p.YValues(0)).Where(Function(v) v > 0)))
+        OnUi(Sub() Admin(Tab(4), Sub()
+                                     c = QuateVik.My.MyProject.Forms.FORM_CHART
+                                     A.ListBox3.SelectedIndex = 2 : A.ComboBox2.Text = "2024"
+                                     A.Button11.PerformClick()
+                                 End Sub, Shot("chart_year"), Sub() seen.AddRange({c.Label3.Text, c.L3.Text, c.Label7.Text, c.L7.Text}), look, Sub() c.Close(),
+                         Sub()
+                             A.ListBox3.SelectedIndex = 1 : A.ComboBox12.Text = "MARZO"
+                             A.Button11.PerformClick()
+                         End Sub, Shot("chart_month"), look, Sub() c.Close()))
+        Assert.Equal({"Mar: 3 Tickets", "Mar: $ 350", "Jul: 1 Tickets", "Jul: $ 40", "Gráfica Anual / 2024|0,0,3,0,0,0,1,0,0,0,0,0|350,40",
+                      "Gráfica Mensual / MARZO / 2024|0,0,2" & String.Concat(Enumerable.Repeat(",0", 16)) & ",1" & String.Concat(Enumerable.Repeat(",0", 11)) & "|150,200"}, seen)
+    End Sub
+
+    ' The text of the new PDFs of the printer stand-in holding the sales list header, once there are n.
+    Private Shared Function Printed(before As String(), n As Integer) As String
+        For i = 1 To 600
+            Dim texts = Directory.GetFiles("/var/tmp/gymstubs/pdf", "*.pdf").Except(before).Select(Function(f)
+                                                                                                      Shell("pdftotext " & f & " /tmp/admin2.txt", AppWinStyle.Hide, True)
+                                                                                                      Return If(File.Exists("/tmp/admin2.txt"), File.ReadAllText("/tmp/admin2.txt"), "")
+                                                                                                  End Function).Where(Function(t) t.Contains("GimnasioDemo")).ToArray()
+            If texts.Length >= n Then Return String.Join(vbLf, texts)
+            Threading.Thread.Sleep(100)
+        Next
+        Return ""
+    End Function
+
+    ' IMPRIME_TODO: all the month's sales (Button15) previewed and printed; then only the selected row
+    ' (Button16), printed after its preview.
+    <Fact>
+    Public Sub PrintsAllAndSelectedSales()
+        NewWorkFolder()
+        Sales2024()
+        Dim before = Directory.GetFiles("/var/tmp/gymstubs/pdf", "*.pdf")
+        Dim p As IMPRIME_TODO = Nothing
+        Dim lists As New List(Of String)
+        Dim preview = Sub()
+                          p.Button2.PerformClick()
+                      End Sub
+        OnUi(Sub() Admin(Tab(4), Sub()
+                                     p = QuateVik.My.MyProject.Forms.IMPRIME_TODO
+                                     A.ListBox3.SelectedIndex = 1 : A.ComboBox2.Text = "2024" : A.ComboBox12.Text = "MARZO"
+                                     A.Button15.PerformClick()
+                                 End Sub, Sub() lists.Add(String.Join(vbLf, p.ListBox1.Items.Cast(Of String))), Sub() p.Button5.PerformClick(),
+                         preview, Shot("print_preview"), Sub() Open(Of PrintPreviewDialog)().Close(), Sub() p.Close(),
+                         Sub()
+                             A.DataGridView2.ClearSelection() : A.DataGridView2.Rows(2).Selected = True
+                             A.Button16.PerformClick()
+                         End Sub, preview, Sub() Open(Of PrintPreviewDialog)().Close(), Sub() lists.Add(String.Join(vbLf, p.ListBox1.Items.Cast(Of String))),
+                         Sub() p.Button5.PerformClick(), Sub() p.Close()))
+        Assert.Contains("|MEMB|MAR|CONTA|20/03/2024|10:30|", lists(0))
+        Assert.EndsWith(" Total: $ 350" & vbLf & "Ventas: 3", lists(0))
+        Assert.DoesNotContain("|AGUA|", lists(1))
+        Assert.Contains("      Total: $200", lists(1))
+        Dim pdf = Printed(before, 2)
+        Assert.Contains("Total: $ 350", pdf)
+        Assert.Contains("Total: $200", pdf)
     End Sub
 End Class

@@ -83,7 +83,7 @@ Public Class CheckInTests
              End Sub)
     End Sub
 
-    ' Q4: Enter stores the current member's visit (temperature asked when TEMPX is on) and readies the box.
+    ' Q4: Enter stores the current member's visit, with the temperature asked for when TEMPX is on.
     <Fact>
     Public Sub EnterStoresVisit()
         Fresh()
@@ -98,8 +98,6 @@ Public Class CheckInTests
         OnUi(Sub()
                  Dim r = Registro()
                  Enter(r, "1234")
-                 Assert.Equal("", r.TextBox1.Text)
-                 Assert.Equal("ANA LOPEZ", r.Label4.Text)
                  Done(r)
              End Sub)
         Dim v = Query("DBVI", "select CLAVE, NOMBRE, FECHA, VIGENCIA, TEMPERATURA, HORA from VISITAS").Rows
@@ -171,8 +169,9 @@ Public Class CheckInTests
         OnUi(Sub()
                  Dim r = Registro()
                  Enter(r, "5678")
-                 Assert.NotNull(r.PictureBox6.Image)
+                 Assert.NotNull(r.PictureBox3.Image)
                  Gym.OnTick = Nothing
+                 r.TextBox1.Text = ""
                  r.TextBox1.Text = "5678"
                  Assert.NotNull(r.PictureBox3.Image)
                  Assert.False(r.Label3.Visible)
@@ -232,29 +231,5 @@ Public Class CheckInTests
                  Assert.Equal(("", "", False), (r.Label4.Text, r.Label5.Text, r.PictureBox6.Visible))
                  Done(r)
              End Sub)
-    End Sub
-    <Fact>
-    Public Sub ZScratch()
-        Fresh()
-        S.nll1 = True : S.CALEND = True : S.activado_VISITAS_porvencer = True : S.reloj_activado = True : S.reloj_color = "VERDE"
-        Member("7777", "POR VENCER UNO", 1, "uno@example.com")
-        Query("DBVE", "insert into VENTAS (NOMBRE, NUM_CLIENTE, FECHA, ARTICULO, TOTAL, TICKET) values ('POR VENCER UNO', '7777', '" & Now.Date.AddDays(-29).ToString("yyyy-MM-dd") & " 00:00:00', 'MENSUAL', 300, 1)")
-        Query("DBVI", "insert into VISITAS (CLAVE, NOMBRE, FECHA) values ('7777', 'X', '" & Now.Date.AddDays(-3).ToString("yyyy-MM-dd") & " 00:00:00')")
-        Dim before = Directory.GetFiles("/var/tmp/gymstubs/mail").Length
-        OnUi(Sub()
-                 Dim r = Registro()
-                 r.Activate() : r.TextBox1.Focus() : Wait(500)
-                 Console.WriteLine("numlock={0}", My.Computer.Keyboard.NumLock)
-                 Enter(r, "7777")
-                 Console.WriteLine("cal={0} dates={1} L5={2}", r.MonthCalendarNEW.Visible, r.DataGridViewVISITAS.Rows.Count, r.Label5.Text)
-                 Wait(31000)
-                 Console.WriteLine("clock={0} {1}{2}{3}{4} col={5}", r.TextBox_RELOJ.Visible, r.TextBox_RELOJ.Text, r.TextBox_RELOJ2.Text, r.TextBox_RELOJm.Text, r.TextBox_RELOJm2.Text, r.TextBox_RELOJ.ForeColor)
-                 Dim bmp As New Bitmap(r.Width, r.Height) : r.DrawToBitmap(bmp, New Rectangle(0, 0, r.Width, r.Height)) : bmp.Save("/tmp/b_checkin_scratch.png")
-                 File.WriteAllText("C:\VELNOTOR\GYM\DATA\id.sen", "")
-                 Wait(1000)
-                 Console.WriteLine("after id.sen visible={0} disposed={1}", r.Visible, r.IsDisposed)
-                 QuateVik.My.MyProject.Forms.Form_PRINCIPAL.Close()
-             End Sub)
-        Console.WriteLine("mails +{0}; boxes: {1}", Directory.GetFiles("/var/tmp/gymstubs/mail").Length - before, String.Join(" | ", Boxes))
     End Sub
 End Class

@@ -12,27 +12,23 @@ Public Class ConsultaTests
     End Function
 
     ' The stand-in user: shows the main form, then runs each step once the top visible form is of its type
-    ' (posted, so that a dialog a step opens gets its own steps); ends when all ran and no form is shown.
-    ' After a failed step it closes the forms left.
+    ' (a dialog a step opens gets its own steps); ends when all ran and no form is shown. After a failed
+    ' step it closes the forms left.
     Private Shared Sub Play(ParamArray steps As KeyValuePair(Of Type, Action(Of Form))())
         Dim k = 0, failure As Exception = Nothing
         OnUi(Sub()
-                 Dim main = QuateVik.My.MyProject.Forms.Form_PRINCIPAL
-                 main.Show()
+                 QuateVik.My.MyProject.Forms.Form_PRINCIPAL.Show()
                  Gym.OnTick = Sub()
                                   Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible)
                                   If failure Is Nothing AndAlso k < steps.Length AndAlso top IsNot Nothing AndAlso top.GetType() Is steps(k).Key Then
-                                      Dim s = steps(k).Value
                                       k += 1
-                                      top.BeginInvoke(Sub()
-                                                          Try
-                                                              s(top)
-                                                          Catch ex As Exception
-                                                              failure = ex
-                                                          End Try
-                                                      End Sub)
-                                  ElseIf failure IsNot Nothing AndAlso top IsNot Nothing Then
-                                      top.Close()
+                                      Try
+                                          steps(k - 1).Value.Invoke(top)
+                                      Catch ex As Exception
+                                          failure = ex
+                                      End Try
+                                  ElseIf failure IsNot Nothing Then
+                                      top?.Close()
                                   End If
                               End Sub
                  Dim t = Environment.TickCount
@@ -40,12 +36,6 @@ Public Class ConsultaTests
                      Wait(100)
                  End While
                  Gym.OnTick = Nothing
-                 ' The program has ended: its (hidden) forms go too, so that the next test starts them afresh.
-                 Dim all = QuateVik.My.MyProject.Forms
-                 For Each m In all.GetType().GetFields().Where(Function(x) GetType(Form).IsAssignableFrom(x.FieldType))
-                     CType(m.GetValue(all), Form)?.Dispose()
-                     m.SetValue(all, Nothing)
-                 Next
              End Sub)
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
         Assert.Equal(steps.Length, k)
@@ -106,7 +96,8 @@ Public Class ConsultaTests
                                       End Sub))
     End Sub
 
-    Private Shared Sub RightClick(c As Control, x As Integer, y As Integer, Optional b As MouseButtons = MouseButtons.Right)
+    ' A mouse button pressed on the control at (x, y), through its MouseDown handlers.
+    Private Shared Sub Press(c As Control, x As Integer, y As Integer, Optional b As MouseButtons = MouseButtons.Right)
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(b, 1, x, y, 0)})
     End Sub
 
@@ -116,7 +107,7 @@ Public Class ConsultaTests
         While Not text.Contains(needle) AndAlso Environment.TickCount - t < 30000
             Threading.Thread.Sleep(500)
             text = ""
-            For Each f In Directory.GetFiles(folder).Except(before)
+            For Each f In Directory.GetFiles(folder).Except(before).Where(Function(n) Not n.EndsWith(".part"))
                 text &= If(f.EndsWith(".pdf"), Pdf(f), File.ReadAllText(f))
             Next
         End While
@@ -162,16 +153,16 @@ Public Class ConsultaTests
              Shown(Of Form_CONSULTA)(Sub(f)
                                          Dim cal = f.MonthCalendarNEW
                                          Dim r = f.DataGridView1.GetCellDisplayRectangle(2, 0, False)
-                                         RightClick(f.DataGridView1, r.X + 2, r.Y + 2)
+                                         Press(f.DataGridView1, r.X + 2, r.Y + 2)
                                          Assert.Null(f.DataGridView1.ContextMenuStrip)
-                                         RightClick(f.DataGridView1, r.X + 2, r.Y + r.Height + 2)
+                                         Press(f.DataGridView1, r.X + 2, r.Y + r.Height + 2)
                                          Assert.Same(f.Menu_VER_VISITAS, f.DataGridView1.ContextMenuStrip)
                                          f.MostrarVisitasAnterioresToolStripMenuItem.PerformClick()
                                          Assert.True(cal.Visible)
                                          Assert.Equal(Now.Month, cal.ActiveMonth.Month)
                                          Dim marks = cal.Dates.Where(Function(x) x.Date.Year > 1).Select(Function(x) x.Date.ToString("yyyy-MM-dd 00:00:00") & x.Text)
                                          Assert.Equal({D(0) & "✓", D(-1) & "✓", D(-3) & "✓", D(-10) & "1", D(20) & "$"}, marks)
-                                         RightClick(cal, 3, 3, MouseButtons.Left)
+                                         Press(cal, 3, 3, MouseButtons.Left)
                                          Assert.Equal(Now.AddMonths(-1).Month, cal.ActiveMonth.Month)
                                          f.Close()
                                      End Sub),
@@ -231,7 +222,7 @@ Public Class ConsultaTests
         Assert.DoesNotContain("36.5", before)
     End Sub
 
-    ' A membership sale of member 5 (ANA LOPEZ) or another member, as the sales screens store it.
+    ' A sale row of a member, as the sales screens store it.
     Private Shared Sub Sale(member As String, fecha As String, articulo As String, pz As Integer, total As Integer, ticket As Integer)
         Query("DBVE", "insert into VENTAS (NOMBRE,NUM_CLIENTE,CUENTA,FECHA,ARTICULO,PZ,PRECIO_UNIT,DESCUENTO,TOTAL,RESPONSABLE,TICKET,HORA,IDV) values " &
               "('SOCIO " & member & "','" & member & "','SOCIO " & member & "','" & fecha & "','" & articulo & "'," & pz & "," & total / pz & ",0," & total & ",'ADMIN'," & ticket & ",'08:00:00',1)")
@@ -332,11 +323,12 @@ Public Class ConsultaTests
              Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))
     End Sub
 
-    ' Q11: the activation code as msg writes SGP.cod, the licensee (the main form's centre) and the links.
+    ' Q11: the activation code as msg writes SGP.cod (in a label high enough for Mono to draw it), the licensee
+    ' (the main form's centre) and the links.
     <Fact>
     Public Sub AboutShowsActivationCodeLicenseeAndLinks()
         NewWorkFolder()
-        Dim code = "A1B2C3D4E5-F6G7H8I9J0-K1L2M3N4O5-P6Q7R8S9T0-U1V2W3X4Y5-Z6"
+        Dim code = "A1B2C3D4E5-F6G7H8I9J0-K1L2M3N4O5-P6Q7R8S9T0-U1V2W3X4Y5-Z6", before = Directory.GetFiles(".")
         Using w = My.Computer.FileSystem.OpenTextFileWriter("C:\VELNOTOR\GYM\SGP.cod", False)
             w.WriteLine("Código de Activación:")
             w.WriteLine(code)
@@ -344,6 +336,7 @@ Public Class ConsultaTests
         Play(Shown(Of Form_PRINCIPAL)(Sub(p) p.Button7.PerformClick()),
              Shown(Of FORM_MILETOR)(Sub(m)
                                         Assert.Equal(code, m.LabelSN.Text.TrimEnd())
+                                        Assert.InRange(m.LabelSN.Font.Height, 1, m.LabelSN.Height)
                                         Assert.Equal("Autorizado a: " & QuateVik.My.MyProject.Forms.Form_PRINCIPAL.Label12.Text, m.LabelAUT.Text)
                                         For Each c As Control In {m.PictureBox3, m.PictureBox2, m.PictureBox1, m.Label24}
                                             GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
@@ -351,7 +344,7 @@ Public Class ConsultaTests
                                         m.Button1.PerformClick()
                                     End Sub),
              Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))
-        Dim links = NewFiles(Environment.CurrentDirectory, {}, "http://www.contoso.example")
+        Dim links = NewFiles(".", before, "http://www.contoso.example")
         For Each a In {"https://www.facebook.com/contosopage", "https://wa.me/15550100000", "mailto:contacto@contoso.example", "http://www.contoso.example"}
             Assert.Contains(a & vbLf, links)
         Next

@@ -64,6 +64,9 @@ Public Class Form1
         ' with the contact icons and the cancel button.
         If cadena = "2356" Then
             Me.WindowState = FormWindowState.Normal 'mostramos si la clave es 2356
+            ' Mono restores a form that started minimized with the code boxes under their backing bars.
+            TextBoxSN_SOL.BringToFront()
+            TextBox2.BringToFront()
             Me.Refresh()
             Label1.Text = "Error: No activado."
             Label2.Text = "Contactenos, nosotros podemos ayudarle."

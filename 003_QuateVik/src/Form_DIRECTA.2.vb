@@ -94,6 +94,10 @@ Partial Public Class Form_DIRECTA
         End If
         TextBox_BUSCAR.Focus()
     End Sub
+    ' Mono does not activate this form again when a dialog over it (Form_LOGIN) closes: it only re-enables it.
+    Private Sub Form_DIRECTA_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.EnabledChanged
+        If Me.Enabled And unavez = False Then Form_DIRECTA_Activated(sender, e)
+    End Sub
     Private Sub suma_todo()
         tt_TODOx.Text = 0
         Dim todo As Integer

@@ -177,7 +177,7 @@ Partial Public Class Form_DIRECTA
                 Dim consultaTicket As String = "SELECT Max(TICKET) As ValorMaximo FROM VENTAS"
                 Dim AdapTicket As OleDbCommand = New OleDbCommand(consultaTicket, conexionMM)
                 Dim dsTicket As OleDbDataAdapter = New OleDbDataAdapter(AdapTicket)
-                ticketmasuno = AdapTicket.ExecuteScalar
+                ticketmasuno = "0" & AdapTicket.ExecuteScalar
                 ' The next ticket is the highest stored TICKET plus one, e.g. a maximum of 1520
                 ' gives 1521. Both variables start from the same number, but num_ticketX is later
                 ' rewritten as label text.

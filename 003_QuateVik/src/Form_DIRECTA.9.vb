@@ -29,7 +29,7 @@ Partial Public Class Form_DIRECTA
             sql = "SELECT Max(TICKET) As ValorMaximo FROM VENTAS"
             Dim consulta As New OleDbCommand(sql, conexionMM)
             Dim obtenerDatos As New OleDbDataAdapter(consulta)
-            Dim NUM_REG_DB As Integer = consulta.ExecuteScalar
+            Dim NUM_REG_DB As Integer = "0" & consulta.ExecuteScalar
             num_ticketX = CStr(NUM_REG_DB + 1)
             num_ticketDB = NUM_REG_DB + 1
         Catch ex As Exception

@@ -11,6 +11,13 @@ Public Class Form_PRINCIPAL
     ''' column and row), the centre name and the logos.
     ''' </summary>
     Private Sub Form_PRINCIPAL_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cargar_datos()
+        Label12.Text = importa_descifrado(My.Settings.CENTRO_TEXTO)
+        cargar_logos()
+    End Sub
+
+    ' Also before each sale: the sale screen takes prices and stock from DataGridView2.
+    Private Sub cargar_datos()
         Dim ds As DataTable
         Dim SQL As String
         Try
@@ -30,9 +37,6 @@ Public Class Form_PRINCIPAL
             MsgBox(ex.Message, MsgBoxStyle.Critical, "VELNOTOR")
         End Try
         conexionX.Close()
-
-        Label12.Text = importa_descifrado(My.Settings.CENTRO_TEXTO)
-        cargar_logos()
     End Sub
 
     ''' <summary>
@@ -97,6 +101,7 @@ Public Class Form_PRINCIPAL
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        cargar_datos()
         Form_DIRECTA.ShowDialog()
     End Sub
 

@@ -449,6 +449,7 @@ Partial Public Class Form_REGISTRO
                 End Try
                 conexionCONSULTA2R.Close()
 
+                ' The photo step (TextBox2_TextChanged), also for the same number entered again.
                 TextBox2.Text = ""
                 TextBox2.Text = TextBox1.Text
                 mostrar_calendario(TextBox1.Text)
@@ -474,8 +475,6 @@ Partial Public Class Form_REGISTRO
                     If My.Settings.activado_VISITAS_vencidos = True Then generar_datos_correo_POR_VENCIDOS_AUTO()
                     playsoundVENCIDO()
                 End If
-                ' Ready for the next member; the name, status and photo stay until Timer1 clears them.
-                TextBox1.Text = ""
             End If
         End If
     End Sub 'QUITAR SONIDO ENTER TECLADO

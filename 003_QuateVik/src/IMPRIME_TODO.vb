@@ -466,9 +466,9 @@ Public Class IMPRIME_TODO
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
         PrintPreviewDialog1.Activate()
         ' Hides the toolbar's first button, so no print can start from the preview with the
-        ' counters already advanced past the data. This assumes Controls(1) is the dialog's
-        ' ToolStrip; if it is not, CType throws.
-        CType(PrintPreviewDialog1.Controls.Item(1), ToolStrip).Items.Item(0).Visible = False
+        ' counters already advanced past the data. Mono's preview dialog holds its ToolBar as
+        ' Controls(0) (Controls(1) is the preview control).
+        CType(PrintPreviewDialog1.Controls.Item(0), ToolBar).Buttons.Item(0).Visible = False
         PrintPreviewDialog1.ShowDialog()
 
         ' The preview leaves RENGLON_DEL_DATO at the end of the list. Resetting it after the
@@ -495,6 +495,8 @@ Public Class IMPRIME_TODO
         PrintDocument1.DefaultPageSettings.Landscape = True
         PrintPreviewDialog1.Document = PrintDocument1
 
+        ' Mono's preview leaves its own controller on the document; a print needs the standard one.
+        PrintDocument1.PrintController = New StandardPrintController()
         PrintDocument1.Print()
 
         RENGLON_DEL_DATO = 0
@@ -687,7 +689,7 @@ Public Class IMPRIME_TODO
         PrintPreviewDialog1.PrintPreviewControl.Zoom = 1
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
         PrintPreviewDialog1.Activate()
-        CType(PrintPreviewDialog1.Controls.Item(1), ToolStrip).Items.Item(0).Visible = False
+        CType(PrintPreviewDialog1.Controls.Item(0), ToolBar).Buttons.Item(0).Visible = False
 
         PrintPreviewDialog1.ShowDialog()
 
@@ -772,6 +774,8 @@ Public Class IMPRIME_TODO
         PrintDocumentTICKET.DefaultPageSettings.Landscape = False
         PrintPreviewDialog1.Document = PrintDocumentTICKET
 
+        ' Mono's preview leaves its own controller on the document; a print needs the standard one.
+        PrintDocumentTICKET.PrintController = New StandardPrintController()
         PrintDocumentTICKET.Print()
         RENGLON_DEL_DATO = 0
         HASTA_OK = 0
