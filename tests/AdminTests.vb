@@ -304,6 +304,7 @@ Public Class AdminTests
     Private Shared Function Printed(before As String(), n As Integer) As String
         For i = 1 To 600
             Dim texts = Directory.GetFiles("/var/tmp/gymstubs/pdf", "*.pdf").Except(before).Select(Function(f)
+                                                                                                      File.Delete("/tmp/admin2.txt")
                                                                                                       Shell("pdftotext " & f & " /tmp/admin2.txt", AppWinStyle.Hide, True)
                                                                                                       Return If(File.Exists("/tmp/admin2.txt"), File.ReadAllText("/tmp/admin2.txt"), "")
                                                                                                   End Function).Where(Function(t) t.Contains("GimnasioDemo")).ToArray()
