@@ -54,15 +54,6 @@ Public Class AdminTests
         Return Sub() A.TabControl1.SelectedIndex = i
     End Function
 
-    Private Shared Function Shot(name As String) As Action
-        Return Sub()
-                   For Each f As Form In Application.OpenForms
-                       f.Refresh()
-                   Next
-                   Shell("import -window root /tmp/admin2/" & name & ".png", AppWinStyle.Hide, True)
-               End Sub
-    End Function
-
     Private Shared Function Col(t As DataTable) As String()
         Return t.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
     End Function
@@ -83,7 +74,7 @@ Public Class AdminTests
                              A.TextBox_US2.Text = "MARIA" : A.TextBox_CO2.Text = "4321" : A.ComboBox_T2.Text = "ADMINISTRADOR"
                              A.TextBox_US7.Text = "PEDRO" : A.TextBox_CO7.Text = "7777"
                              A.Button2.PerformClick()
-                         End Sub, Shot("users")))
+                         End Sub))
         Assert.Equal({"1|ADMIN|1120|ADMINISTRADOR", "2|MARIA|4321|ADMINISTRADOR", "3|||USUARIO", "7|PEDRO|7777|USUARIO"},
                      Col(Query("DBA", "select * from USUARIOS where ID in (1, 2, 3, 7) order by ID")))
         Assert.Contains("Debe reinicar el Sistema-Gym para aplicar los cambios de las sesiones de usuario.", Boxes)
@@ -111,7 +102,7 @@ Public Class AdminTests
                                          A.Button1.PerformClick()
                                      End Sub))
             QuateVik.My.MySettings.Default.Reload()
-            OnUi(Sub() Admin(Tab(5), Shot("config"), Sub() shown = String.Join(",", {A.TextBox_MEM1.Text, A.TextBox_MEMC1.Text, A.TextBoxMEMS1.Text, A.ComboBoxID1.Text,
+            OnUi(Sub() Admin(Tab(5), Sub() shown = String.Join(",", {A.TextBox_MEM1.Text, A.TextBox_MEMC1.Text, A.TextBoxMEMS1.Text, A.ComboBoxID1.Text,
                     A.TextBox_MEM8.Text, A.TextBox_MEMC8.Text, A.TextBoxMEMS8.Text, A.TextBox_CAM.Text, A.ComboBox1.Text, A.TextBox_VISITA.Text,
                     A.ComboBox_RELOJ_C.Text, A.ComboC1.Text, A.ComboBoxIMP.Text, A.CheckBoxDESCUENTOS.Checked.ToString}.Concat(combos().Select(Function(c) c.Text)))))
         Finally
@@ -149,7 +140,7 @@ Public Class AdminTests
                                    A.Button13.PerformClick()
                                    A.NumericUpDown1.Value = 5 : A.Button12.PerformClick()
                                    A.NumericUpDown1.Value = 3 : A.Button12.PerformClick()
-                               End Sub, Shot("articles"))
+                               End Sub)
                  Dim d = QuateVik.My.MyProject.Forms.Form_DIRECTA
                  Gym.OnTick = Sub()
                                   If Not d.Visible OrElse Not d.Button3.Visible Then Return
@@ -179,7 +170,7 @@ Public Class AdminTests
                                                                                            A.ListBox1.SelectedIndex = i
                                                                                            A.Button10.PerformClick()
                                                                                            counts.Add(A.Label9.Text)
-                                                                                       End Sub, Action))).Concat({Shot("members")}).ToArray()))
+                                                                                       End Sub, Action))).ToArray()))
         ' this month (1st..today), all expired (<= today), today, expiring in 1-4 days, current (> today), deleted < 150 days
         Assert.Equal({"2", "4", If(Now.Day = 1, "2", "1"), "2", "3", "1"}, counts)
     End Sub
@@ -197,7 +188,7 @@ Public Class AdminTests
         OnUi(Sub() Admin(Tab(6), Sub()
                                      A.Button6.PerformClick()
                                      listed = A.Label106.Text
-                                 End Sub, Shot("purge"), Sub() A.Button7.PerformClick()))
+                                 End Sub, Sub() A.Button7.PerformClick()))
         Assert.Equal("3", listed)
         Assert.Equal({"P3"}, Col(Query("DATA1", "select id from CLIENTES")))
         Member("P4", D(-95)) : Member("P5", D(-120))
@@ -209,6 +200,7 @@ Public Class AdminTests
         Assert.Equal({"P3", "P5"}, Col(Query("DATA1", "select id from CLIENTES order by id")))
         Assert.Empty(Col(Query("DATA1", "select * from ELIMINADOS")))
     End Sub
+
     Private Shared Sub Venta(fecha As String, articulo As String, total As Integer, resp As String, ticket As Integer, Optional idv As Integer = 0)
         Query("DBVE", "insert into VENTAS (NOMBRE, NUM_CLIENTE, CUENTA, FECHA, ARTICULO, PZ, PRECIO_UNIT, DESCUENTO, TOTAL, RESPONSABLE, TICKET, HORA, IDV) values " &
               "('', '1000', 'CONTADO', '" & fecha & "', '" & articulo & "', 1, " & total & ", 0, " & total & ", '" & resp & "', " & ticket & ", '10:30:00', " & idv & ")")
@@ -253,7 +245,7 @@ Public Class AdminTests
                              seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text)
                              A.CheckBox4.Checked = True : Click(2)
                              seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text)
-                         End Sub, Shot("sales")))
+                         End Sub))
         Assert.Equal({"3 $665", "4 $695", "1 $80", "4 $695", "4 $390", "3 $350", "10 ADMIN $ 150", "Ventas: 1 Tickets: 1 MARIA $ 200",
                       "N/A |Tickets: 2 N/A |IDv Seleccionado: False $ 250"}, seen)
     End Sub
@@ -278,6 +270,7 @@ Public Class AdminTests
                                  End Sub))
         Assert.Equal({"2 $2", "2 $20", "4 $40"}, seen)
     End Sub
+
     ' FORM_CHART (Button11) shows the year's tickets and amounts by month, then the month's by day.
     <Fact>
     Public Sub ChartShowsYearAndMonthFigures()
@@ -291,11 +284,11 @@ Public Class AdminTests
                                      c = QuateVik.My.MyProject.Forms.FORM_CHART
                                      A.ListBox3.SelectedIndex = 2 : A.ComboBox2.Text = "2024"
                                      A.Button11.PerformClick()
-                                 End Sub, Shot("chart_year"), Sub() seen.AddRange({c.Label3.Text, c.L3.Text, c.Label7.Text, c.L7.Text}), look, Sub() c.Close(),
+                                 End Sub, Sub() seen.AddRange({c.Label3.Text, c.L3.Text, c.Label7.Text, c.L7.Text}), look, Sub() c.Close(),
                          Sub()
                              A.ListBox3.SelectedIndex = 1 : A.ComboBox12.Text = "MARZO"
                              A.Button11.PerformClick()
-                         End Sub, Shot("chart_month"), look, Sub() c.Close()))
+                         End Sub, look, Sub() c.Close()))
         Assert.Equal({"Mar: 3 Tickets", "Mar: $ 350", "Jul: 1 Tickets", "Jul: $ 40", "Gráfica Anual / 2024|0,0,3,0,0,0,1,0,0,0,0,0|350,40",
                       "Gráfica Mensual / MARZO / 2024|0,0,2" & String.Concat(Enumerable.Repeat(",0", 16)) & ",1" & String.Concat(Enumerable.Repeat(",0", 11)) & "|150,200"}, seen)
     End Sub
@@ -304,9 +297,10 @@ Public Class AdminTests
     Private Shared Function Printed(before As String(), n As Integer) As String
         For i = 1 To 600
             Dim texts = Directory.GetFiles("/var/tmp/gymstubs/pdf", "*.pdf").Except(before).Select(Function(f)
-                                                                                                      File.Delete("/tmp/admin2.txt")
-                                                                                                      Shell("pdftotext " & f & " /tmp/admin2.txt", AppWinStyle.Hide, True)
-                                                                                                      Return If(File.Exists("/tmp/admin2.txt"), File.ReadAllText("/tmp/admin2.txt"), "")
+                                                                                                      Dim txt = Path.GetFullPath("pdf.txt")
+                                                                                                      File.Delete(txt)
+                                                                                                      Shell("pdftotext " & f & " " & txt, AppWinStyle.Hide, True)
+                                                                                                      Return If(File.Exists(txt), File.ReadAllText(txt), "")
                                                                                                   End Function).Where(Function(t) t.Contains("GimnasioDemo")).ToArray()
             If texts.Length >= n Then Return String.Join(vbLf, texts)
             Threading.Thread.Sleep(100)
@@ -323,15 +317,13 @@ Public Class AdminTests
         Dim before = Directory.GetFiles("/var/tmp/gymstubs/pdf", "*.pdf")
         Dim p As IMPRIME_TODO = Nothing
         Dim lists As New List(Of String)
-        Dim preview = Sub()
-                          p.Button2.PerformClick()
-                      End Sub
+        Dim preview As Action = Sub() p.Button2.PerformClick()
         OnUi(Sub() Admin(Tab(4), Sub()
                                      p = QuateVik.My.MyProject.Forms.IMPRIME_TODO
                                      A.ListBox3.SelectedIndex = 1 : A.ComboBox2.Text = "2024" : A.ComboBox12.Text = "MARZO"
                                      A.Button15.PerformClick()
                                  End Sub, Sub() lists.Add(String.Join(vbLf, p.ListBox1.Items.Cast(Of String))), Sub() p.Button5.PerformClick(),
-                         preview, Shot("print_preview"), Sub() Open(Of PrintPreviewDialog)().Close(), Sub() p.Close(),
+                         preview, Sub() Open(Of PrintPreviewDialog)().Close(), Sub() p.Close(),
                          Sub()
                              A.DataGridView2.ClearSelection() : A.DataGridView2.Rows(2).Selected = True
                              A.Button16.PerformClick()
@@ -344,5 +336,67 @@ Public Class AdminTests
         Dim pdf = Printed(before, 2)
         Assert.Contains("Total: $ 350", pdf)
         Assert.Contains("Total: $200", pdf)
+    End Sub
+
+    ' USB backup: Mono lists no drive as removable (its drive types on Linux have none), so the list stays
+    ' empty, the status says so and the copy stays off.
+    <Fact>
+    Public Sub UsbBackupFindsNoRemovableDrive()
+        NewWorkFolder()
+        Dim seen As String = Nothing
+        OnUi(Sub() Admin(Tab(7), Sub()
+                                     A.Button18.PerformClick()
+                                     seen = A.ComboBoxUNIDADES.Items.Count & "|" & A.LabelST.Text & "|" & A.ButtonRaUSB.Enabled
+                                 End Sub))
+        Assert.Equal("0|No se encuentra unidad USB disponible.|False", seen)
+    End Sub
+
+    ' co19: closed 20 days ago, reopened 5 days ago (days picked keep the time of day, as in the picker):
+    ' each member's days left from the day before closing move to the reopening; one expired before it stays.
+    <Fact>
+    Public Sub ClosureCreditMovesExpiryDates()
+        NewWorkFolder()
+        For Each m In {("1", 0), ("2", -21), ("3", -20), ("4", 10)}
+            Member(m.Item1, D(m.Item2))
+        Next
+        Dim c As co19 = Nothing, preview As String() = Nothing
+        Gym.Answer = DialogResult.Yes
+        OnUi(Sub() Admin(Tab(5), Sub()
+                                     c = QuateVik.My.MyProject.Forms.co19
+                                     A.Button17.PerformClick()
+                                 End Sub,
+                         Sub()
+                             c.DateTimePicker1.Value = Now.AddDays(-20) : c.DateTimePicker2.Value = Now.AddDays(-5)
+                             c.Button1.PerformClick()
+                             preview = CType(c.Controls.Find("DataVISUAL", True)(0), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", {"SOCIO", "DIAS1a", "FECHA2a", "VERIFICADO"}.Select(Function(n) Convert.ToString(r.Cells(n).Value)))).ToArray()
+                         End Sub, Sub() c.Button2.PerformClick(), Sub() c.Close()))
+        Dim F = Function(days As Integer) Now.Date.AddDays(days).ToString("dd/MM/yyyy")
+        Assert.Equal({"1|21|" & F(16) & "|**", "3|1|" & F(-4) & "|**", "4|31|" & F(26) & "|**"}, preview)
+        Assert.Equal({"1|" & D(16) & "|ADMINISTRADOR", "2|" & D(-21) & "|ADMIN", "3|" & D(-4) & "|ADMINISTRADOR", "4|" & D(26) & "|ADMINISTRADOR"},
+                     Col(Query("DATA1", "select id, strftime('%Y-%m-%d %H:%M:%S', vig_cliente), responsable from CLIENTES where id <> '1000' order by id")))
+        Assert.Contains("Los cambios fueron realizados.", Boxes)
+    End Sub
+
+    ' Form_LOGO (Button22): the image chosen for the screen logo becomes cx99, which the main form shows.
+    <Fact>
+    Public Sub ChosenImageBecomesMainLogo()
+        Dim dir = NewWorkFolder()
+        Dim png = Path.Combine(dir, "logo.png")
+        Using b As New Bitmap(40, 30)
+            b.Save(png, Imaging.ImageFormat.Png)
+        End Using
+        Dim l As Form_LOGO = Nothing, shown As Size
+        OnUi(Sub() Admin(Tab(5), Sub()
+                                     l = QuateVik.My.MyProject.Forms.Form_LOGO
+                                     A.Button22.PerformClick()
+                                 End Sub, Sub() l.Button1.PerformClick(),
+                         Sub()
+                             Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(l.OpenFileDialog1)
+                             CType(field("fileNameComboBox"), ComboBox).Text = png
+                             CType(field("openSaveButton"), Button).PerformClick()
+                         End Sub, Sub() shown = QuateVik.My.MyProject.Forms.Form_PRINCIPAL.PictureBox5.Image.Size, Sub() l.Close()))
+        Assert.Equal(File.ReadAllBytes(png), File.ReadAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb"))
+        Assert.Equal(New Size(40, 30), shown)
+        Assert.Contains("Logo guardado.", Boxes)
     End Sub
 End Class

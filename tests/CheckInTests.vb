@@ -9,15 +9,6 @@ Public Class CheckInTests
         End Get
     End Property
 
-    ' A fresh working folder with the logos the installer writes, the check-in settings at their defaults.
-    Private Shared Sub Fresh()
-        NewWorkFolder()
-        For Each logo In {"cx90", "cx98", "cx99"}
-            Using b As New Bitmap(40, 20) : b.Save("C:\VELNOTOR\GYM\DATA\" & logo & ".mdb") : End Using
-        Next
-        S.Reset()
-    End Sub
-
     ' A member expiring `days` from today (negative: already expired).
     Private Shared Sub Member(id As String, name As String, days As Integer, Optional mail As String = "")
         Query("DATA1", "insert into CLIENTES (id, nom_cliente, cor_cliente, vig_cliente, ini_cliente, tipo_cliente) values ('" & id & "', '" &
@@ -48,7 +39,7 @@ Public Class CheckInTests
     ' walk-in 1000 the visitor text; an unknown number nothing.
     <Fact>
     Public Sub LookUpShowsMemberAndStatus()
-        Fresh()
+        NewWorkFolder()
         Member("1234", "ANA LOPEZ", 10)
         Using b As New Bitmap(30, 30) : b.Save("c:\velnotor\gym\IMG\1234.bmp") : End Using
         OnUi(Sub()
@@ -71,7 +62,7 @@ Public Class CheckInTests
     ' The status rule: expiring today or earlier is VENCIDO (red), in up to 2 days POR VENCER (orange).
     <Fact>
     Public Sub StatusEdges()
-        Fresh()
+        NewWorkFolder()
         Member("2000", "HOY", 0) : Member("2002", "DOS DIAS", 2) : Member("1999", "AYER", -1)
         OnUi(Sub()
                  Dim r = Registro()
@@ -86,7 +77,7 @@ Public Class CheckInTests
     ' Q4: Enter stores the current member's visit, with the temperature asked for when TEMPX is on.
     <Fact>
     Public Sub EnterStoresVisit()
-        Fresh()
+        NewWorkFolder()
         S.TEMPX = True
         Member("1234", "ANA LOPEZ", 10)
         Gym.OnTick = Sub()
@@ -112,7 +103,7 @@ Public Class CheckInTests
     ' Q4: an expired member's entry goes to VENCIDOS_VISITA and, when enabled, the overdue e-mail is sent.
     <Fact>
     Public Sub ExpiredMemberStoredApartAndMailed()
-        Fresh()
+        NewWorkFolder()
         S.activado_VISITAS_vencidos = True
         S.AUDIO_VENCIDO = "ACTIVADO"
         File.WriteAllText("C:\VELNOTOR\GYM\e1.dll", "RIFF")
@@ -137,7 +128,7 @@ Public Class CheckInTests
     ' Q4: the walk-in 1000 is stored as a visit and gets its receipt, printed when the visit ticket mode asks.
     <Fact>
     Public Sub WalkInGetsReceipt()
-        Fresh()
+        NewWorkFolder()
         Query("DBA", "update DATOS set BASES_DE_DATOS='IMPRIMIR ORIGINAL' where ID=11; update DATOS set CAMPO1='50' where ID=2")
         OnUi(Sub()
                  Dim r = Registro()
@@ -156,7 +147,7 @@ Public Class CheckInTests
     ' as IMG\<n>.bmp and shown at the next look-up.
     <Fact>
     Public Sub PhotoTakenThroughFoto01()
-        Fresh()
+        NewWorkFolder()
         Query("DBA", "update DATOS set BASES_DE_DATOS='SI' where ID=14")
         Member("5678", "EVA RUIZ", 10)
         Gym.OnTick = Sub()
@@ -188,7 +179,7 @@ Public Class CheckInTests
     ' Q4: the boxing round timer counts down, boxes, pauses, resumes and resets (sounds through the stand-in).
     <Fact>
     Public Sub BoxingRoundTimer()
-        Fresh()
+        NewWorkFolder()
         S.boxeo1 = True
         For Each sound In {"b1", "f1", "s1", "T1"}
             File.WriteAllText("C:\VELNOTOR\GYM\" & sound & ".dll", "RIFF")
@@ -219,7 +210,7 @@ Public Class CheckInTests
     ' Q4: 15 s after an entry the name, status and photo leave the screen (Timer1).
     <Fact>
     Public Sub ScreenClearsAfterTimer1()
-        Fresh()
+        NewWorkFolder()
         Member("1234", "ANA LOPEZ", 10)
         Using b As New Bitmap(30, 30) : b.Save("c:\velnotor\gym\IMG\1234.bmp") : End Using
         OnUi(Sub()

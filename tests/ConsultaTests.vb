@@ -173,7 +173,6 @@ Public Class ConsultaTests
     <Fact>
     Public Sub ConsultaMailsTheExpiredMember()
         Visits()
-        File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx90.mdb", UpdateSGP.My.Resources.miletorGYMPRObw22)
         Dim folder = "/var/tmp/gymstubs/mail", before = Directory.GetFiles(folder)
         Play(Shown(Of Form_PRINCIPAL)(Sub(p) p.Button3.PerformClick()),
              Shown(Of Form_CONSULTA)(Sub(f) f.Button2.PerformClick()),

@@ -90,8 +90,8 @@ Public Class InstallerTests
     <Fact>
     Public Sub InstallWritesEveryPayloadAndFinishes()
         NewWorkFolder()
-        For Each db In {"DATA1", "DBA", "DBVE", "DBVI"}
-            File.Delete("C:\VELNOTOR\GYM\DATA\" & db & ".mdb")
+        For Each name In {"DATA1", "DBA", "DBVE", "DBVI", "cx99", "cx98", "cx90"}
+            File.Delete("C:\VELNOTOR\GYM\DATA\" & name & ".mdb")
         Next
         OnUi(Sub()
                  Dim f1 = Installer()

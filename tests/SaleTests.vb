@@ -245,7 +245,6 @@ Public Class SaleTests
     <Fact>
     Public Sub CobrarPrintsOriginalAndCopy()
         Shop(mode:="IMPRIMIR ORIGINAL Y COPIA")
-        File.Copy(Path.Combine(Root, "001_UpdateSGP/src/My/Resources/miletorGYMPRObw22.png"), "C:\VELNOTOR\GYM\DATA\cx98.mdb")
         Dim pdfs = "/var/tmp/gymstubs/pdf", before = Directory.GetFiles(pdfs)
         OnUi(Sub() Sale(AddressOf Pause, Sub() Press(F.Button2), AddressOf Login, Sub() F.Button31.PerformClick()))
         Assert.Equal({"Favor de entregar el Ticket al cliente." & vbCr & "<ENTER> para continuar..."}, Boxes)

@@ -44,10 +44,17 @@ Public Module Gym
         If ui IsNot Nothing Then OnUi(AddressOf DisposeForms)
         Dim dir = Path.Combine(Path.GetTempPath(), "gymtest-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
+        Dim installed = Path.Combine(Root, "001_UpdateSGP/src/My/Resources/")
         For Each db In {"DATA1", "DBA", "DBVE", "DBVI"}
-            File.Copy(Path.Combine(Root, "001_UpdateSGP/src/My/Resources/" & db & ".mdb"), Path.Combine(dir, "C:\VELNOTOR\GYM\DATA\" & db & ".mdb"))
+            File.Copy(installed & db & ".mdb", Path.Combine(dir, "C:\VELNOTOR\GYM\DATA\" & db & ".mdb"))
         Next
+        ' The logos as the installer writes them (ticket, screen, e-mail header).
+        File.Copy(installed & "logoSAYprueba22.png", Path.Combine(dir, "C:\VELNOTOR\GYM\DATA\cx99.mdb"))
+        File.Copy(installed & "miletorGYMPRObw22.png", Path.Combine(dir, "C:\VELNOTOR\GYM\DATA\cx98.mdb"))
+        File.Copy(installed & "miletorGYMPRObw22.png", Path.Combine(dir, "C:\VELNOTOR\GYM\DATA\cx90.mdb"))
         Environment.CurrentDirectory = dir
+        QuateVik.My.MySettings.Default.Reset()
+        msg.My.MySettings.Default.Reset()
         Boxes.Clear()
         Answer = DialogResult.OK
         OnTick = Nothing

@@ -85,7 +85,7 @@ Public Class Form1
             abrir_archivo()
 
         Else 'SI NO ES ESA CLAVE..NO HACER NADA Y CERRAR
-            ' Any other argument, including none, hides the form and ends the message loop.
+            ' Any other argument, including none, hides the form and ends the program.
             Me.Visible = False
             Me.Update()
             End

@@ -266,12 +266,11 @@ Partial Public Class Form_ADMIN
     End Sub
 
     ''' <summary>
-    ''' This needs CurrentCell to be set, because reading RowIndex on Nothing throws, for example
-    ''' while the grid has no rows. DBNull cells become "" through ToString.
+    ''' Fills the edit boxes from the current row; with no current cell (Mono raises this while
+    ''' actualiza77 rebinds the grid) there is nothing to show. DBNull cells become "" through ToString.
     ''' </summary>
     Private Sub DataGridView_PZ_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView_PZ.SelectionChanged
         Dim fila As Integer
-        ' Mono raises this while actualiza77 rebinds the grid, before a current cell exists.
         If DataGridView_PZ.CurrentCell Is Nothing Then Exit Sub
         fila = DataGridView_PZ.CurrentCell.RowIndex
         TextBox_CODIGO.Text = DataGridView_PZ.Item("COD_CORTO", fila).Value.ToString()

@@ -73,7 +73,8 @@ Public Class co19
             ' Example: closure 10/03 gives a base of 09/03, and expiry 20/03 gives 11 days.
             For fila4 As Integer = 0 To DataGridView1.Rows.Count - 1
                 Dim fecha_DIFF As Date = #1/28/2016#
-                fecha_DIFF = DateTimePicker1.Value
+                ' The picked day carries the picker's time of day, which DateDiff would count as a lost day.
+                fecha_DIFF = DateTimePicker1.Value.Date
                 fecha_DIFF = fecha_DIFF.AddDays(-1)
 
                 Dim f33 As String = fecha_DIFF.ToString("MM/dd/yyyy")
