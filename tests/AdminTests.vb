@@ -329,7 +329,7 @@ Public Class AdminTests
                              A.Button16.PerformClick()
                          End Sub, preview, Sub() Open(Of PrintPreviewDialog)().Close(), Sub() lists.Add(String.Join(vbLf, p.ListBox1.Items.Cast(Of String))),
                          Sub() p.Button5.PerformClick(), Sub() p.Close()))
-        Assert.Contains("|MEMB|MAR|CONTA|20/03/2024|10:30|", lists(0))
+        Assert.Contains("|MEMB|MAR|CONTA|20/03/2024|10:30|$ 200", lists(0))
         Assert.EndsWith(" Total: $ 350" & vbLf & "Ventas: 3", lists(0))
         Assert.DoesNotContain("|AGUA|", lists(1))
         Assert.Contains("      Total: $200", lists(1))

@@ -101,25 +101,6 @@ Public Class ConsultaTests
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(b, 1, x, y, 0)})
     End Sub
 
-    ' Text of the files that appear in a folder within 30 s, pdftotext for PDFs, with runs of blanks as one space.
-    Private Shared Function NewFiles(folder As String, before As String(), needle As String) As String
-        Dim t = Environment.TickCount, text = ""
-        While Not text.Contains(needle) AndAlso Environment.TickCount - t < 30000
-            Threading.Thread.Sleep(500)
-            text = ""
-            For Each f In Directory.GetFiles(folder).Except(before).Where(Function(n) Not n.EndsWith(".part"))
-                text &= If(f.EndsWith(".pdf"), Pdf(f), File.ReadAllText(f))
-            Next
-        End While
-        Return text
-    End Function
-
-    Private Shared Function Pdf(file As String) As String
-        Dim psi As New ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Dim p As Object = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {psi})
-        Return Text.RegularExpressions.Regex.Replace(p.StandardOutput.ReadToEnd(), "[ \t]+", " ")
-    End Function
-
     ' Q8: the day's sheet goes to the (PDF) printer; the preview shows it without its own print button.
     <Fact>
     Public Sub ConsultaPrintsAndPreviewsTheDay()

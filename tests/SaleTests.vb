@@ -67,14 +67,6 @@ Public Class SaleTests
         Return Query("DBVE", "select ARTICULO, PZ, PRECIO_UNIT, DESCUENTO, TOTAL, RESPONSABLE, TICKET, NUM_CLIENTE, NOMBRE from VENTAS order by ID").Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToArray()
     End Function
 
-    ' The text of a PDF, runs of spaces as one (poppler's pdftotext, through System's own Process: the
-    ' programs' stand-in hides it).
-    Private Shared Function PdfText(pdf As String) As String
-        Dim psi As New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
-        Dim p = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {psi})
-        Return System.Text.RegularExpressions.Regex.Replace(p.StandardOutput.ReadToEnd(), " +", " ")
-    End Function
-
     Private Shared Function Stock(id As Integer) As Long
         Return Query("DBA", "select EXISTENCIA from DATOS where ID=" & id).Rows(0)(0)
     End Function
@@ -250,7 +242,7 @@ Public Class SaleTests
         Assert.Equal({"Favor de entregar el Ticket al cliente." & vbCr & "<ENTER> para continuar..."}, Boxes)
         Dim texts As New List(Of String)
         For i = 1 To 300
-            texts = Directory.GetFiles(pdfs).Except(before).Select(AddressOf PdfText).Where(Function(t) t.Contains("PROTEINA WHE")).ToList()
+            texts = Directory.GetFiles(pdfs).Except(before).Select(AddressOf Pdf).Where(Function(t) t.Contains("PROTEINA WHE")).ToList()
             If texts.Count = 2 Then Exit For
             Threading.Thread.Sleep(100)
         Next

@@ -149,6 +149,25 @@ Public Module Gym
         End While
     End Sub
 
+    ' Text of the files that appear in a folder within 30 s, pdftotext for PDFs, with runs of blanks as one space.
+    Public Function NewFiles(folder As String, before As String(), needle As String) As String
+        Dim t = Environment.TickCount, text = ""
+        While Not text.Contains(needle) AndAlso Environment.TickCount - t < 30000
+            Threading.Thread.Sleep(500)
+            text = ""
+            For Each f In Directory.GetFiles(folder).Except(before).Where(Function(n) Not n.EndsWith(".part"))
+                text &= If(f.EndsWith(".pdf"), Pdf(f), File.ReadAllText(f))
+            Next
+        End While
+        Return text
+    End Function
+
+    Public Function Pdf(file As String) As String
+        Dim psi As New ProcessStartInfo("pdftotext", "-layout """ & file & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim p As Object = GetType(ProcessStartInfo).Assembly.GetType("System.Diagnostics.Process").GetMethod("Start", {GetType(ProcessStartInfo)}).Invoke(Nothing, {psi})
+        Return Text.RegularExpressions.Regex.Replace(p.StandardOutput.ReadToEnd(), "[ \t]+", " ")
+    End Function
+
     ''' <summary>Runs one of the programs as its own process in the working folder (System's own Process:
     ''' the programs compile in a stand-in of the same name).</summary>
     Public Function RunProgram(exe As String, args As String, Optional timeoutMs As Integer = 60000) As Object

@@ -84,6 +84,8 @@ Namespace Global.System.Data.OleDb
         Private Shared Function AlmacenDeFecha(v As Object) As Object
             Dim f As DateTime
             If TypeOf v Is DateTime Then Return Canon(v)
+            ' A number bound to a text column is stored as Jet writes it (-300, not SQLite's -300.0).
+            If TypeOf v Is Double OrElse TypeOf v Is Single OrElse TypeOf v Is Decimal Then Return Convert.ToString(v, CultureInfo.InvariantCulture)
             If TypeOf v Is String AndAlso Regex.IsMatch(v, "^\d{1,2}/\d{1,2}/\d{4}") AndAlso DateTime.TryParse(v, f) Then Return Canon(f)
             Return v
         End Function
