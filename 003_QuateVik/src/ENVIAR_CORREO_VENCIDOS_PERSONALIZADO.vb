@@ -8,6 +8,17 @@ Public Class ENVIAR_CORREO_VENCIDOS_PERSONALIZADO
         Me.Cursor = Cursors.WaitCursor
         Using registro As New Form_REGISTRO
             registro.PictureBox_ENCABEZADO.Image = Form_PRINCIPAL.PictureBox6.Image
+            ' The notice greets the member and gives the expiry, as the check-in look-up leaves them.
+            Dim conexion As New OleDb.OleDbConnection
+            conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DATA1.mdb"
+            Dim tabla As New DataTable
+            Dim adaptador As New OleDb.OleDbDataAdapter("select nom_cliente, vig_cliente from CLIENTES where id = ?", conexion)
+            adaptador.SelectCommand.Parameters.AddWithValue("?", TextBox_NUM_CLIENTE.Text)
+            adaptador.Fill(tabla)
+            If tabla.Rows.Count > 0 Then
+                registro.nombre_usuario1 = tabla.Rows(0)("nom_cliente").ToString
+                registro.fecha_vencimiento1 = tabla.Rows(0)("vig_cliente")
+            End If
             registro.crear_imagen_VENCIDO()
             registro.enviar_correo_VENCIDO("Pago VENCIDO: " & TextBox_NUM_CLIENTE.Text, "", TextBox_CORREO.Text, "", "", "", "", "", "", "C:\VELNOTOR\gym\tic\VENCIDO.png")
         End Using

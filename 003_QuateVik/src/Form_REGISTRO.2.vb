@@ -10,8 +10,8 @@ Partial Public Class Form_REGISTRO
     Inherits System.Windows.Forms.Form
 
     Dim Xconexion As New OleDb.OleDbConnection
-    Dim nombre_usuario1 As String
-    Dim fecha_vencimiento1 As String
+    Friend nombre_usuario1 As String
+    Friend fecha_vencimiento1 As String
     Dim codigo_ok As String
     Dim conexionCONSULTA2R As New OleDb.OleDbConnection
 
