@@ -251,6 +251,23 @@ Public Class ActivationHelperTests
              End Sub)
     End Sub
 
+    ' M2: closing saves the settings, as the program does on exit; the next start still has 10 attempts left.
+    <Fact>
+    Public Sub AttemptsLeftHoldAcrossStarts()
+        NewWorkFolder()
+        OnUi(Sub()
+                 For Each start In {1, 2}
+                     Dim f = msg.My.MyProject.Forms.Form1
+                     f.cadena = "2356"
+                     f.Show()
+                     Assert.Equal("10 intentos restantes.", f.LabelINTENTOS.Text)
+                     f.Button1.PerformClick()
+                     msg.My.MySettings.Default.Save()
+                     msg.My.MySettings.Default.Reload()
+                 Next
+             End Sub)
+    End Sub
+
     ' M4: every link hands its address to the browser (the stand-in records it in browser.log).
     <Fact>
     Public Sub LinksOpenInBrowser()
