@@ -331,13 +331,13 @@ Public Class ConsultaTests
     End Sub
 
     ' Q11: the hidden entry (double-click on the version) shows the six instalments, all VENCIDO on this data
-    ' (a wrong code changes nothing), and closing ends the program. Closing calls Application.Exit inside
-    ' FormClosing, which Mono 6.8 re-enters without end (the process dies of a stack overflow); disposing
+    ' (a wrong code changes nothing), with their states and Cerrar inside the dialog, and closing ends the
+    ' program. Closing calls Application.Exit inside FormClosing, which Mono 6.8 re-enters without end (the process dies of a stack overflow); disposing
     ' the dialog raises FormClosing once, so the same exit shows here: every form of the program is closed.
     <Fact>
     Public Sub HiddenActivationEntryEndsTheProgramOnVencido()
         NewWorkFolder()
-        Dim main As Form_PRINCIPAL = Nothing
+        Dim main As Form_PRINCIPAL = Nothing, outside = "?"
         Play(Shown(Of Form_PRINCIPAL)(Sub(p)
                                           main = p
                                           p.Button7.PerformClick()
@@ -347,8 +347,11 @@ Public Class ConsultaTests
                                            a.TextBox1.Text = "1234567"
                                            a.Button1.PerformClick()
                                            Assert.Equal(Enumerable.Repeat("VENCIDO", 6), {a.Label_ESTADO1.Text, a.Label_ESTADO2.Text, a.Label_ESTADO3.Text, a.Label_ESTADO4.Text, a.Label_ESTADO5.Text, a.Label_ESTADO6.Text})
+                                           outside = String.Join(" ", From c As Control In {a.Label_ESTADO1, a.Label_ESTADO2, a.Label_ESTADO3, a.Label_ESTADO4, a.Label_ESTADO5, a.Label_ESTADO6, a.Button8}
+                                                                      Where Not a.ClientRectangle.Contains(c.Bounds) Select c.Name)
                                            a.Dispose()
                                        End Sub))
+        Assert.Equal("", outside)
         Assert.True(main.IsDisposed)
         Assert.Equal("", Query("DBA", "select group_concat(BASES_DE_DATOS, '') from DATOS where ID between 50 and 55").Rows(0)(0).ToString())
     End Sub

@@ -62,8 +62,8 @@ Public Class Form_ACTIVACION
         Me.MaximizeBox = False
         Me.FormBorderStyle = FormBorderStyle.None
         Dim sz As Size
-        sz.Width = 735
-        sz.Height = 345
+        sz.Width = 735 * CurrentAutoScaleDimensions.Width / 6
+        sz.Height = 345 * CurrentAutoScaleDimensions.Height / 13
         Me.Size = sz
         Me.Refresh()
         If Label_ESTADO1.Text = "VENCIDO" Or Label_ESTADO2.Text = "VENCIDO" Or Label_ESTADO3.Text = "VENCIDO" Or Label_ESTADO4.Text = "VENCIDO" Or Label_ESTADO5.Text = "VENCIDO" Or Label_ESTADO6.Text = "VENCIDO" Then
@@ -76,13 +76,15 @@ Public Class Form_ACTIVACION
     End Sub
 
     Private Sub Form_ACTIVACION_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The sizes below are in the designer's scale (AutoScaleDimensions 6 x 13); the controls were
+        ' scaled to the current font's, and so is the window.
         Me.WindowState = FormWindowState.Normal
         Me.MaximizeBox = False
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.FormBorderStyle = FormBorderStyle.None
         Dim sz As Size
-        sz.Width = 735
-        sz.Height = 345
+        sz.Width = 735 * CurrentAutoScaleDimensions.Width / 6
+        sz.Height = 345 * CurrentAutoScaleDimensions.Height / 13
         Me.Size = sz
 
         Label_ESTADO1.Text = Form_PRINCIPAL.DataGridView2.Item(1, 49).Value
@@ -389,8 +391,8 @@ Public Class Form_ACTIVACION
         Me.StartPosition = FormStartPosition.CenterScreen
         Me.FormBorderStyle = FormBorderStyle.None
         Dim sz As Size
-        sz.Width = 735
-        sz.Height = 345
+        sz.Width = 735 * CurrentAutoScaleDimensions.Width / 6
+        sz.Height = 345 * CurrentAutoScaleDimensions.Height / 13
         Me.Size = sz
         Me.Close()
     End Sub
