@@ -399,4 +399,23 @@ Public Class AdminTests
         Assert.Equal(New Size(40, 30), shown)
         Assert.Contains("Logo guardado.", Boxes)
     End Sub
+
+    ' Form_LOGO (Button22): the gym's name typed and saved shows on the main form at once and is kept for
+    ' the next start.
+    <Fact>
+    Public Sub GymNameSavedShowsOnMainForm()
+        NewWorkFolder()
+        Dim l As Form_LOGO = Nothing, shown = ""
+        OnUi(Sub() Admin(Tab(5), Sub()
+                                     l = QuateVik.My.MyProject.Forms.Form_LOGO
+                                     A.Button22.PerformClick()
+                                 End Sub, Sub()
+                                              l.TextBox1.Text = "Peña Gimnasio Fit"
+                                              l.Button4.PerformClick()
+                                              shown = QuateVik.My.MyProject.Forms.Form_PRINCIPAL.Label12.Text
+                                          End Sub, Sub() l.Close()))
+        QuateVik.My.MySettings.Default.Reload()
+        Assert.Equal({"Peña Gimnasio Fit", "Peña Gimnasio Fit"}, {shown, importa_descifrado(QuateVik.My.MySettings.Default.CENTRO_TEXTO)})
+        Assert.Contains("Nombre guardado.", Boxes)
+    End Sub
 End Class
