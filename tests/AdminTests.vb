@@ -338,17 +338,30 @@ Public Class AdminTests
         Assert.Contains("Total: $200", pdf)
     End Sub
 
-    ' USB backup: Mono lists no drive as removable (its drive types on Linux have none), so the list stays
-    ' empty, the status says so and the copy stays off.
+    ' USB backup onto a stick folder plugged in through GYM_USB: listed with its free space; the copy writes the
+    ' four databases and SGP.cod under the dated backup name on the stick and records the date.
     <Fact>
-    Public Sub UsbBackupFindsNoRemovableDrive()
-        NewWorkFolder()
+    Public Sub UsbBackupCopiesToStick()
+        Dim stick = Path.Combine(NewWorkFolder(), "stick")
+        Directory.CreateDirectory(stick)
+        File.WriteAllText("C:\VELNOTOR\GYM\SGP.cod", "Código de Activación:" & vbCrLf & "1234")
         Dim seen As String = Nothing
-        OnUi(Sub() Admin(Tab(7), Sub()
-                                     A.Button18.PerformClick()
-                                     seen = A.ComboBoxUNIDADES.Items.Count & "|" & A.LabelST.Text & "|" & A.ButtonRaUSB.Enabled
-                                 End Sub))
-        Assert.Equal("0|No se encuentra unidad USB disponible.|False", seen)
+        Environment.SetEnvironmentVariable("GYM_USB", stick)
+        Try
+            OnUi(Sub() Admin(Tab(7), Sub()
+                                         seen = A.ComboBoxUNIDADES.Text & "|" & A.LabelST.Text & "|" & A.LabelESPACIO.Text
+                                         A.ButtonRaUSB.PerformClick()
+                                     End Sub))
+        Finally
+            Environment.SetEnvironmentVariable("GYM_USB", Nothing)
+        End Try
+        Assert.Matches("^" & stick & "/\|Unidad USB disponible\.\|[\d.]+ GB\(s\) libres$", seen)
+        Dim backup = Directory.GetDirectories(stick).Single()
+        Assert.StartsWith(Now.ToString("yyyy_MM_dd") & " Respaldo SGP ", Path.GetFileName(backup))
+        For Each f In {"DATA\DBA.mdb", "DATA\DBVI.mdb", "DATA\DBVE.mdb", "DATA\DATA1.mdb", "SGP.cod"}
+            Assert.Equal(File.ReadAllBytes("C:\VELNOTOR\GYM\" & f), File.ReadAllBytes(backup & "\" & f.Replace("DATA\", "")))
+        Next
+        Assert.Equal(Now.ToShortDateString, QuateVik.My.MySettings.Default.ULRR)
     End Sub
 
     ' co19: closed 20 days ago, reopened 5 days ago (days picked keep the time of day, as in the picker):

@@ -610,6 +610,11 @@ Partial Public Class Form_ADMIN
     ''' returns True.
     ''' </summary>
     Private Function CargarUnidades() As Object
+        ' Setting DataSource below raises SelectedIndexChanged, whose handler calls this again; Windows ignores a
+        ' DataSource set while one is being set, Mono does not (endless), so a call within a call does nothing.
+        Static cargando As Boolean
+        If cargando Then Return True
+        cargando = True
         'creamos la tabla
         Dim dt As DataTable = New DataTable()
         'creamos las columas
@@ -644,6 +649,7 @@ Partial Public Class Form_ADMIN
         'establece el valor a devolver
         ComboBoxUNIDADES.ValueMember = "Unidad"
         ComboBoxUNIDADES.DataSource = dt
+        cargando = False
         Return True
     End Function
 
