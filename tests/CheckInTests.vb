@@ -207,6 +207,29 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
+    ' Q4: with the Num Lock setting on, the entry box turns the keyboard's Num Lock on (sent once, nothing typed
+    ' into the box) and a number typed then stores the visit; with it off nothing is sent.
+    <Fact>
+    Public Sub NumLockOnFocus()
+        NewWorkFolder()
+        Member("1234", "ANA LOPEZ", 10)
+        Dim keyboard = QuateVik.My.MyProject.Computer.Keyboard
+        OnUi(Sub()
+                 Assert.False(keyboard.NumLock)
+                 Dim r = Registro()
+                 Assert.Equal((False, ""), (keyboard.NumLock, r.TextBox1.Text))
+                 Done(r)
+                 S.nll1 = True
+                 r = Registro()
+                 Assert.Equal((True, ""), (keyboard.NumLock, r.TextBox1.Text))
+                 Enter(r, "1234")
+                 Assert.Equal(("ANA LOPEZ", True), (r.Label4.Text, keyboard.NumLock))
+                 Done(r)
+             End Sub)
+        Assert.Equal(1, Query("DBVI", "select * from VISITAS").Rows.Count)
+        Assert.Empty(Boxes)
+    End Sub
+
     ' Q4: 15 s after an entry the name, status and photo leave the screen (Timer1).
     <Fact>
     Public Sub ScreenClearsAfterTimer1()

@@ -1,6 +1,7 @@
 ' Stand-in for the Windows Script Host COM object "WScript.Shell" (CreateObject("WScript.Shell")),
 ' which this machine lacks. Only the members the programs call: CreateShortcut(...).TargetPath/Save
-' (UpdateSGP Form1) and SendKeys (QuateVik Form_REGISTRO, Num Lock).
+' (UpdateSGP Form1) and SendKeys (QuateVik Form_REGISTRO, Num Lock: pressed on the X server through
+' the XTest extension, libXtst).
 
 Namespace Global.WScript
 
@@ -11,9 +12,22 @@ Namespace Global.WScript
             Return New WshShortcut(pathLink)
         End Function
 
-        ' The keys go to the focused window of this program, as Windows' SendKeys does.
+        Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
+        Private Declare Function XKeysymToKeycode Lib "libX11.so.6" (ByVal display As IntPtr, ByVal keysym As IntPtr) As Byte
+        Private Declare Function XTestFakeKeyEvent Lib "libXtst.so.6" (ByVal display As IntPtr, ByVal keycode As Integer, ByVal press As Boolean, ByVal delay As IntPtr) As Integer
+        Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+
+        ' The keys go to the focused window of this program, as Windows' SendKeys does. Num Lock is the
+        ' keyboard's own key: it is pressed and released on the X server, which toggles its Num Lock
+        ' (closing the display waits until the server has done so).
         Public Sub SendKeys(ByVal keys As String, Optional ByVal wait As Boolean = False)
-            If wait Then
+            If keys = "{NUMLOCK}" Then
+                Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+                Dim numLockKey As Integer = XKeysymToKeycode(display, New IntPtr(&HFF7F)) ' XK_Num_Lock
+                XTestFakeKeyEvent(display, numLockKey, True, IntPtr.Zero)
+                XTestFakeKeyEvent(display, numLockKey, False, IntPtr.Zero)
+                XCloseDisplay(display)
+            ElseIf wait Then
                 System.Windows.Forms.SendKeys.SendWait(keys)
             Else
                 System.Windows.Forms.SendKeys.Send(keys)

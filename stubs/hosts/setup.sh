@@ -12,7 +12,8 @@ mkdir -p "$state"/{ca,www/download,mail,pdf,log}
 
 packages="mono-complete xvfb xauth libmono-sqlite4.0-cil libsqlite3-0 sqlite3 ca-certificates
   ca-certificates-mono python3 python3-aiosmtpd openssl cups cups-client cups-bsd
-  printer-driver-cups-pdf xdg-utils poppler-utils imagemagick fontconfig libfontconfig-dev gcc libc6-dev openbox"
+  printer-driver-cups-pdf xdg-utils poppler-utils imagemagick fontconfig libfontconfig-dev gcc libc6-dev openbox
+  libxtst6"
 if ! dpkg -s $packages >/dev/null 2>&1; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends $packages >/dev/null
