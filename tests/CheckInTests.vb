@@ -74,7 +74,8 @@ Public Class CheckInTests
              End Sub)
     End Sub
 
-    ' Q4: Enter stores the current member's visit, with the temperature asked for when TEMPX is on.
+    ' Q4: Enter stores the current member's visit once (pressed again, nothing), with the temperature asked
+    ' for when TEMPX is on.
     <Fact>
     Public Sub EnterStoresVisit()
         NewWorkFolder()
@@ -88,6 +89,7 @@ Public Class CheckInTests
                      End Sub
         OnUi(Sub()
                  Dim r = Registro()
+                 Enter(r, "1234")
                  Enter(r, "1234")
                  Done(r)
              End Sub)
@@ -230,7 +232,8 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
-    ' Q4: 15 s after an entry the name, status and photo leave the screen (Timer1).
+    ' Q4: 15 s after an entry the member leaves the screen (Timer1): name, status, photo, number, welcome and
+    ' membership, and the box is empty for the next member.
     <Fact>
     Public Sub ScreenClearsAfterTimer1()
         NewWorkFolder()
@@ -240,9 +243,11 @@ Public Class CheckInTests
                  Dim r = Registro()
                  Enter(r, "1234")
                  Wait(14000)
-                 Assert.Equal(("ANA LOPEZ", True), (r.Label4.Text, r.PictureBox6.Visible))
+                 Assert.Equal(("ANA LOPEZ", True, "1234", True), (r.Label4.Text, r.PictureBox6.Visible, r.Label6.Text, r.Label2.Visible))
                  Wait(1500)
                  Assert.Equal(("", "", False), (r.Label4.Text, r.Label5.Text, r.PictureBox6.Visible))
+                 Assert.Equal({"", "", "", " Ingrese su número de Socio"}, {r.TextBox1.Text, r.Label6.Text, r.LabelTIPO.Text, r.Label19.Text})
+                 Assert.Equal((False, Nothing), (r.Label2.Visible, r.PictureBox3.Image))
                  Done(r)
              End Sub)
     End Sub

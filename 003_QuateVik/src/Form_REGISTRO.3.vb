@@ -411,6 +411,8 @@ Partial Public Class Form_REGISTRO
         Label5.Text = ""
         Label5.Refresh()
 
+        ' The emptied box takes the number, photo, welcome and membership off (TextBox1_TextChanged).
+        TextBox1.Text = ""
     End Sub
 
 
@@ -475,6 +477,10 @@ Partial Public Class Form_REGISTRO
                     If My.Settings.activado_VISITAS_vencidos = True Then generar_datos_correo_POR_VENCIDOS_AUTO()
                     playsoundVENCIDO()
                 End If
+                ' Stored once: Enter again stores nothing, and the next number typed replaces this one. The
+                ' member stays shown until Timer1 empties the box.
+                Label8.Text = ""
+                TextBox1.SelectAll()
             End If
         End If
     End Sub 'QUITAR SONIDO ENTER TECLADO
