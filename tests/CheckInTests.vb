@@ -74,7 +74,8 @@ Public Class CheckInTests
              End Sub)
     End Sub
 
-    ' Q4: Enter stores the current member's visit, with the temperature asked for when TEMPX is on.
+    ' Q4: Enter stores the current member's visit once (pressed again, nothing), with the temperature asked
+    ' for when TEMPX is on.
     <Fact>
     Public Sub EnterStoresVisit()
         NewWorkFolder()
@@ -88,6 +89,7 @@ Public Class CheckInTests
                      End Sub
         OnUi(Sub()
                  Dim r = Registro()
+                 Enter(r, "1234")
                  Enter(r, "1234")
                  Done(r)
              End Sub)
@@ -207,7 +209,31 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
-    ' Q4: 15 s after an entry the name, status and photo leave the screen (Timer1).
+    ' Q4: with the Num Lock setting on, the entry box turns the keyboard's Num Lock on (sent once, nothing typed
+    ' into the box) and a number typed then stores the visit; with it off nothing is sent.
+    <Fact>
+    Public Sub NumLockOnFocus()
+        NewWorkFolder()
+        Member("1234", "ANA LOPEZ", 10)
+        Dim keyboard = QuateVik.My.MyProject.Computer.Keyboard
+        OnUi(Sub()
+                 Assert.False(keyboard.NumLock)
+                 Dim r = Registro()
+                 Assert.Equal((False, ""), (keyboard.NumLock, r.TextBox1.Text))
+                 Done(r)
+                 S.nll1 = True
+                 r = Registro()
+                 Assert.Equal((True, ""), (keyboard.NumLock, r.TextBox1.Text))
+                 Enter(r, "1234")
+                 Assert.Equal(("ANA LOPEZ", True), (r.Label4.Text, keyboard.NumLock))
+                 Done(r)
+             End Sub)
+        Assert.Equal(1, Query("DBVI", "select * from VISITAS").Rows.Count)
+        Assert.Empty(Boxes)
+    End Sub
+
+    ' Q4: 15 s after an entry the member leaves the screen (Timer1): name, status, photo, number, welcome and
+    ' membership, and the box is empty for the next member.
     <Fact>
     Public Sub ScreenClearsAfterTimer1()
         NewWorkFolder()
@@ -217,9 +243,11 @@ Public Class CheckInTests
                  Dim r = Registro()
                  Enter(r, "1234")
                  Wait(14000)
-                 Assert.Equal(("ANA LOPEZ", True), (r.Label4.Text, r.PictureBox6.Visible))
+                 Assert.Equal(("ANA LOPEZ", True, "1234", True), (r.Label4.Text, r.PictureBox6.Visible, r.Label6.Text, r.Label2.Visible))
                  Wait(1500)
                  Assert.Equal(("", "", False), (r.Label4.Text, r.Label5.Text, r.PictureBox6.Visible))
+                 Assert.Equal({"", "", "", " Ingrese su número de Socio"}, {r.TextBox1.Text, r.Label6.Text, r.LabelTIPO.Text, r.Label19.Text})
+                 Assert.Equal((False, Nothing), (r.Label2.Visible, r.PictureBox3.Image))
                  Done(r)
              End Sub)
     End Sub
