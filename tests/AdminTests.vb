@@ -126,14 +126,16 @@ Public Class AdminTests
                      Col(Query("DBA", "select BASES_DE_DATOS from DATOS where ID between 11 and 14 order by ID")))
     End Sub
 
-    ' Articles tab: an article edited (Button13) and its stock added to twice (Button12) in DATOS; the sale
-    ' screen then shows its button name and stock.
+    ' Articles tab: only the columns the code leaves visible, in the order of the labels above the grid; an
+    ' article edited (Button13) and its stock added to twice (Button12) in DATOS; the sale screen then shows its
+    ' button name and stock.
     <Fact>
     Public Sub ArticleEditedAndStockAddedShowInSale()
         NewWorkFolder()
-        Dim sale As String = Nothing
+        Dim sale As String = Nothing, columns As String = Nothing
         OnUi(Sub()
                  Admin(Tab(1), Sub()
+                                   columns = String.Join(",", From c As DataGridViewColumn In A.DataGridView_PZ.Columns Where c.Visible Order By c.DisplayIndex Select c.Name)
                                    A.DataGridView_PZ.CurrentCell = A.DataGridView_PZ(0, 2)
                                    A.TextBox_DESCRIPCION.Text = "AGUA NATURAL" : A.TextBox_NOMCORTO.Text = "AGUA" : A.TextBox_CODIGO.Text = "A1"
                                    A.TextBox_CODIGOB.Text = "7501" : A.TextBox_PRECIO.Text = "15" : A.Check_LIMITE.Checked = True
@@ -155,6 +157,7 @@ Public Class AdminTests
         Assert.Equal({"3|AGUA NATURAL|AGUA|A1|7501|15|8"}, Col(Query("DBA", "select ID, DESCRIPCION, NOM_CORTO, COD_CORTO, COD_BARRAS, PRECIO_ART, EXISTENCIA from DATOS where ID = 3")))
         Assert.Equal({"True"}, Col(Query("DBA", "select T1 from DATOS where ID = 15")))
         Assert.Equal("AGUA|8", sale)
+        Assert.Equal("ID,COD_CORTO,COD_BARRAS,NOM_CORTO,DESCRIPCION,PRECIO_ART,EXISTENCIA", columns)
     End Sub
 
     ' Members report: each category counted at its date edges (the walk-in 1000 expired in 2016).
@@ -308,8 +311,8 @@ Public Class AdminTests
         Return ""
     End Function
 
-    ' IMPRIME_TODO: all the month's sales (Button15) previewed and printed; then only the selected row
-    ' (Button16), printed after its preview.
+    ' IMPRIME_TODO: all the month's sales (Button15) previewed and printed; then only the rows of the ticket
+    ' selected by grouping (Button16), printed after its preview.
     <Fact>
     Public Sub PrintsAllAndSelectedSales()
         NewWorkFolder()
@@ -325,17 +328,19 @@ Public Class AdminTests
                                  End Sub, Sub() lists.Add(String.Join(vbLf, p.ListBox1.Items.Cast(Of String))), Sub() p.Button5.PerformClick(),
                          preview, Sub() Open(Of PrintPreviewDialog)().Close(), Sub() p.Close(),
                          Sub()
-                             A.DataGridView2.ClearSelection() : A.DataGridView2.Rows(2).Selected = True
+                             A.CheckBox2.Checked = True : Click(0)
                              A.Button16.PerformClick()
                          End Sub, preview, Sub() Open(Of PrintPreviewDialog)().Close(), Sub() lists.Add(String.Join(vbLf, p.ListBox1.Items.Cast(Of String))),
                          Sub() p.Button5.PerformClick(), Sub() p.Close()))
         Assert.Contains("|MEMB|MAR|CONTA|20/03/2024|10:30|$ 200", lists(0))
         Assert.EndsWith(" Total: $ 350" & vbLf & "Ventas: 3", lists(0))
-        Assert.DoesNotContain("|AGUA|", lists(1))
-        Assert.Contains("      Total: $200", lists(1))
+        Assert.DoesNotContain("|MEMB", lists(1))
+        Assert.Contains("|AGUA|", lists(1))
+        Assert.Contains("|TOAL|", lists(1))
+        Assert.Contains("      Total: $150", lists(1))
         Dim pdf = Printed(before, 2)
         Assert.Contains("Total: $ 350", pdf)
-        Assert.Contains("Total: $200", pdf)
+        Assert.Contains("Total: $150", pdf)
     End Sub
 
     ' USB backup onto a stick folder plugged in through GYM_USB: listed with its free space; the copy writes the

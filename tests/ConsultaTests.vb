@@ -58,7 +58,7 @@ Public Class ConsultaTests
     End Function
 
     ' Q8: the day's lists; the expired member's status and photo; other days only after an ADMINISTRADOR login,
-    ' each day holding only its own visits; closing ends the login.
+    ' each day holding only its own visits; closing ends the login, and opened again it lists the day again.
     <Fact>
     Public Sub ConsultaListsTheDayAndBackDatesAfterAdminLogin()
         Dim dir = Visits()
@@ -92,8 +92,14 @@ Public Class ConsultaTests
              Shown(Of Form_PRINCIPAL)(Sub(p)
                                           Assert.Equal("", p.Label_TU.Text)
                                           Assert.False(c.NumericUpDown1.Enabled)
-                                          p.Close()
-                                      End Sub))
+                                          p.Button3.PerformClick()
+                                      End Sub),
+             Shown(Of Form_CONSULTA)(Sub(f)
+                                         Assert.Equal({"5 08:00:00", "6 09:00:00"}, {Rows(f.DataGridView1), Rows(f.DataGridView2)})
+                                         Assert.Equal("SIGUE VENCIDO", f.Label7.Text)
+                                         f.Close()
+                                     End Sub),
+             Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))
     End Sub
 
     ' A mouse button pressed on the control at (x, y), through its MouseDown handlers.
@@ -101,21 +107,22 @@ Public Class ConsultaTests
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(b, 1, x, y, 0)})
     End Sub
 
-    ' Q8: the day's sheet goes to the (PDF) printer; the preview shows it without its own print button.
+    ' Q8: the preview shows the day's sheet without its own print button; printed after it, the sheet goes to
+    ' the (PDF) printer.
     <Fact>
-    Public Sub ConsultaPrintsAndPreviewsTheDay()
+    Public Sub ConsultaPreviewsAndPrintsTheDay()
         Visits()
         Dim folder = "/var/tmp/gymstubs/pdf", before = Directory.GetFiles(folder)
         Play(Shown(Of Form_PRINCIPAL)(Sub(p) p.Button3.PerformClick()),
-             Shown(Of Form_CONSULTA)(Sub(f)
-                                         f.ButtonIMP.PerformClick()
-                                         f.Button3.PerformClick()
-                                     End Sub),
+             Shown(Of Form_CONSULTA)(Sub(f) f.Button3.PerformClick()),
              Shown(Of PrintPreviewDialog)(Sub(v)
                                               Assert.False(CType(v.Controls(0), ToolBar).Buttons(0).Visible)
                                               v.Close()
                                           End Sub),
-             Shown(Of Form_CONSULTA)(Sub(f) f.Close()),
+             Shown(Of Form_CONSULTA)(Sub(f)
+                                         f.ButtonIMP.PerformClick()
+                                         f.Close()
+                                     End Sub),
              Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))
         Dim sheet = NewFiles(folder, before, "*VENCIDOS que se registraron: 1")
         Assert.Contains("VIGENTES-Fecha:" & Now.ToString("dd/MM/yyyy"), sheet)
@@ -282,7 +289,8 @@ Public Class ConsultaTests
         Assert.Equal(Now.Date, CDate(Vence("9")))
     End Sub
 
-    ' Q10: the members whose pass ends today, the first one's photo shown; one without photo shows none.
+    ' Q10: the members whose pass ends today, the first one's photo shown; one without photo shows none. Opened
+    ' again, it lists them again.
     <Fact>
     Public Sub ExpiringTodayWithPhoto()
         Dim dir = NewWorkFolder()
@@ -298,6 +306,12 @@ Public Class ConsultaTests
                                          Assert.Equal("12", v.Label4.Text)
                                          Assert.Null(v.PictureBox2.Image)
                                          Assert.True(v.Button2.Visible)
+                                         v.Close()
+                                     End Sub),
+             Shown(Of Form_PRINCIPAL)(Sub(p) p.Button6.PerformClick()),
+             Shown(Of vencidos_foto)(Sub(v)
+                                         Assert.Equal({"2", "11"}, {v.Label2.Text, v.Label4.Text})
+                                         Assert.NotNull(v.PictureBox2.Image)
                                          v.Close()
                                      End Sub),
              Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))

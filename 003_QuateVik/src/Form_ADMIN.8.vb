@@ -381,7 +381,7 @@ Partial Public Class Form_ADMIN
                             Dim sumatot As Integer = 0
                             For j As Integer = 0 To DataGridView2.RowCount - 1
                                 If DataGridView2.Item(11, j).Value.ToString = cellValue Then
-                                    DataGridView2.Item(11, j).Selected = True
+                                    DataGridView2.Rows(j).Selected = True
                                     ' This ends up holding the RESPONSABLE of the last row with
                                     ' this ticket.
                                     Label_RESPONSABLE.Text = DataGridView2.Item(10, j).Value
@@ -416,7 +416,7 @@ Partial Public Class Form_ADMIN
                             For j As Integer = 0 To DataGridView2.RowCount - 1
                                 If DataGridView2.Item("RESPONSABLE", j).Value.ToString = cellValue Then
                                     SUXVENTAS = SUXVENTAS + 1
-                                    DataGridView2.Item(11, j).Selected = True
+                                    DataGridView2.Rows(j).Selected = True
                                     sumado = sumado + Me.DataGridView2.Item("TOTAL", j).Value
                                     ' Tickets are counted by change of ticket number between
                                     ' consecutive matching rows, so the count is right only while
@@ -460,7 +460,7 @@ Partial Public Class Form_ADMIN
                             ' the label shows as tickets.
                             For j As Integer = 0 To DataGridView2.RowCount - 1
                                 If DataGridView2.Item("IDV", j).Value.ToString = cellValue Then
-                                    DataGridView2.Item(11, j).Selected = True
+                                    DataGridView2.Rows(j).Selected = True
                                     sumado = sumado + Me.DataGridView2.Item("TOTAL", j).Value
                                     contador_idv = contador_idv + 1
 

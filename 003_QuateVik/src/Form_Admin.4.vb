@@ -370,6 +370,9 @@ Partial Public Class Form_ADMIN
 
         ' Both grids share one DataTable, so an edit to a row here is also visible through
         ' DataGridView2, and any reads from it will see the change.
+        ' Mono binds a grid again when its handle is created (here when its tab is first shown), which
+        ' drops the column settings below, so the handle is created first.
+        Dim handle_PZ As IntPtr = DataGridView_PZ.Handle
         DataGridView_PZ.DataSource = Form_PRINCIPAL.DataGridView2.DataSource
 
         ' Columns are looked up by name. A name missing from DATOS returns Nothing, and setting
@@ -388,6 +391,9 @@ Partial Public Class Form_ADMIN
         DataGridView_PZ.Columns("COD_BARRAS").DisplayIndex = 2
         DataGridView_PZ.Columns("NOM_CORTO").DisplayIndex = 3
         DataGridView_PZ.Columns("DESCRIPCION").DisplayIndex = 4
+        ' Mono puts a column after the one of lower index already at its place, which moved COD_BARRAS
+        ' behind NOM_CORTO and DESCRIPCION; set again, it goes back before them.
+        DataGridView_PZ.Columns("COD_BARRAS").DisplayIndex = 2
 
         ' A DisplayIndex must be less than the column count, so this needs at least 13 columns.
         DataGridView_PZ.Columns("PRECIO_ART").DisplayIndex = 9
@@ -401,6 +407,11 @@ Partial Public Class Form_ADMIN
 
         DataGridView_PZ.Columns("PRECIO_ART").Width = 60
         DataGridView_PZ.Columns("EXISTENCIA").Width = 60
+        ' The widths are in the designer's scale (AutoScaleDimensions 6 x 13), as the header labels above the
+        ' grid; those were scaled to the current font's, and so are the columns.
+        For Each columna As DataGridViewColumn In DataGridView_PZ.Columns
+            columna.Width = columna.Width * CurrentAutoScaleDimensions.Width / 6
+        Next
 
         DataGridView_PZ.Columns("ID").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         DataGridView_PZ.Columns("PRECIO_ART").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter

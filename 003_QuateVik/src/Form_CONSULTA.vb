@@ -691,6 +691,8 @@ Partial Public Class Form_CONSULTA
         ListBox_IMPRIMIR.Items.Add("")
         PrintDocument1.DefaultPageSettings.Landscape = True
         PrintPreviewDialog1.Document = PrintDocument1
+        ' Mono's preview leaves its own controller on the document; a print needs the standard one.
+        PrintDocument1.PrintController = New Printing.StandardPrintController()
         PrintDocument1.Print()
         ' Print raises the PrintPage calls before it returns, so the counters are reset only after
         ' the whole sheet is sent. The next print then starts from the first line.

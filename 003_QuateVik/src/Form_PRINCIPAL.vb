@@ -100,31 +100,39 @@ Public Class Form_PRINCIPAL
         Form_REGISTRO.Show()
     End Sub
 
+    ' Each dialog below is disposed once closed, so that the next opening gets a new one, as the first
+    ' (Mono reuses a closed dialog with new handles: its grids raise their handlers before Load).
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         cargar_datos()
         Form_DIRECTA.ShowDialog()
+        Form_DIRECTA.Dispose()
     End Sub
 
     ' Form_CONSULTA's designer leaves the form disabled; its opener enables it.
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Form_CONSULTA.Enabled = True
         Form_CONSULTA.ShowDialog()
+        Form_CONSULTA.Dispose()
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Form_ADMIN.ShowDialog()
+        Form_ADMIN.Dispose()
     End Sub
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         VENTAS_x_SOCIO.ShowDialog()
+        VENTAS_x_SOCIO.Dispose()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         vencidos_foto.ShowDialog()
+        vencidos_foto.Dispose()
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         FORM_MILETOR.ShowDialog()
+        FORM_MILETOR.Dispose()
     End Sub
 
     ' codigo_act counts its 30 seconds from a field set once per instance, so it gets a new one
