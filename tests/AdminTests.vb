@@ -126,16 +126,18 @@ Public Class AdminTests
                      Col(Query("DBA", "select BASES_DE_DATOS from DATOS where ID between 11 and 14 order by ID")))
     End Sub
 
-    ' Articles tab: only the columns the code leaves visible, in the order of the labels above the grid; an
-    ' article edited (Button13) and its stock added to twice (Button12) in DATOS; the sale screen then shows its
-    ' button name and stock.
+    ' Articles tab: only the columns the code leaves visible, in the order of the labels above the grid, with the
+    ' vertical scroll bar down the grid's right edge; an article edited (Button13) and its stock added to twice
+    ' (Button12) in DATOS; the sale screen then shows its button name and stock.
     <Fact>
     Public Sub ArticleEditedAndStockAddedShowInSale()
         NewWorkFolder()
-        Dim sale As String = Nothing, columns As String = Nothing
+        Dim sale As String = Nothing, columns As String = Nothing, barAlongRightEdge = False
         OnUi(Sub()
                  Admin(Tab(1), Sub()
                                    columns = String.Join(",", From c As DataGridViewColumn In A.DataGridView_PZ.Columns Where c.Visible Order By c.DisplayIndex Select c.Name)
+                                   Dim bar = A.DataGridView_PZ.Controls.OfType(Of VScrollBar)().Single()
+                                   barAlongRightEdge = bar.Visible AndAlso bar.Right = A.DataGridView_PZ.ClientSize.Width AndAlso bar.Top = 0 AndAlso bar.Height > A.DataGridView_PZ.ClientSize.Height / 2
                                    A.DataGridView_PZ.CurrentCell = A.DataGridView_PZ(0, 2)
                                    A.TextBox_DESCRIPCION.Text = "AGUA NATURAL" : A.TextBox_NOMCORTO.Text = "AGUA" : A.TextBox_CODIGO.Text = "A1"
                                    A.TextBox_CODIGOB.Text = "7501" : A.TextBox_PRECIO.Text = "15" : A.Check_LIMITE.Checked = True
@@ -158,6 +160,7 @@ Public Class AdminTests
         Assert.Equal({"True"}, Col(Query("DBA", "select T1 from DATOS where ID = 15")))
         Assert.Equal("AGUA|8", sale)
         Assert.Equal("ID,COD_CORTO,COD_BARRAS,NOM_CORTO,DESCRIPCION,PRECIO_ART,EXISTENCIA", columns)
+        Assert.True(barAlongRightEdge)
     End Sub
 
     ' Members report: each category counted at its date edges (the walk-in 1000 expired in 2016).
@@ -219,10 +222,14 @@ Public Class AdminTests
         Return A.Label88.Text & " $" & A.Label5.Text
     End Function
 
-    ' A cell of the sales grid clicked, as the form handles it (CellClick).
+    ' A cell of the sales grid clicked with the mouse: the left button pressed and released over it, through the
+    ' grid's own handling of those window messages (which also selects the clicked row).
     Private Shared Sub Click(row As Integer)
-        A.DataGridView2.CurrentCell = A.DataGridView2(1, row)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(A.DataGridView2, {New DataGridViewCellEventArgs(1, row)})
+        Dim cell = A.DataGridView2.GetCellDisplayRectangle(1, row, False)
+        Dim at = New IntPtr((cell.Y + cell.Height \ 2) << 16 Or (cell.X + cell.Width \ 2))
+        For Each buttonMessage In {&H201, &H202}
+            GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(A.DataGridView2, {Message.Create(A.DataGridView2.Handle, buttonMessage, New IntPtr(1), at)})
+        Next
     End Sub
 
     ' Sales report: today's on opening, Buscar (Button5), another day, the week, a year, a month; grouped by
@@ -234,6 +241,7 @@ Public Class AdminTests
         Venta(D(-7), "BOX", 80, "MARIA", 3)
         Sales2024()
         Dim seen As New List(Of String)
+        Dim grouped = Sub() seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text & " rows " & A.DataGridView2.SelectedRows.Count)
         OnUi(Sub() Admin(Tab(4), Sub() seen.Add(Totals()),
                          Sub()
                              Venta(D(0), "AGUA", 30, "ADMIN", 4)
@@ -243,14 +251,14 @@ Public Class AdminTests
                              A.ListBox3.SelectedIndex = 2 : A.ComboBox2.Text = "2024" : seen.Add(Totals())
                              A.ListBox3.SelectedIndex = 1 : A.ComboBox12.Text = "MARZO" : seen.Add(Totals())
                              A.CheckBox2.Checked = True : Click(0)
-                             seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text)
+                             grouped()
                              A.CheckBox3.Checked = True : Click(2)
-                             seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text)
+                             grouped()
                              A.CheckBox4.Checked = True : Click(2)
-                             seen.Add(A.Label_TICKET_SEL.Text & " " & A.Label_RESPONSABLE.Text & " " & A.Label_TOTAL_TICKET_CEL.Text)
+                             grouped()
                          End Sub))
-        Assert.Equal({"3 $665", "4 $695", "1 $80", "4 $695", "4 $390", "3 $350", "10 ADMIN $ 150", "Ventas: 1 Tickets: 1 MARIA $ 200",
-                      "N/A |Tickets: 2 N/A |IDv Seleccionado: False $ 250"}, seen)
+        Assert.Equal({"3 $665", "4 $695", "1 $80", "4 $695", "4 $390", "3 $350", "10 ADMIN $ 150 rows 2", "Ventas: 1 Tickets: 1 MARIA $ 200 rows 1",
+                      "N/A |Tickets: 2 N/A |IDv Seleccionado: False $ 250 rows 2"}, seen)
     End Sub
 
     ' Rules of the ranges: a week runs Monday to Sunday around today; a month from its 1st to its last day

@@ -361,9 +361,10 @@ Partial Public Class Form_ADMIN
     ''' <summary>
     ''' Three modes chosen by check box: CheckBox2 groups by ticket (column 11), CheckBox3 by
     ''' RESPONSABLE, CheckBox4 by IDV. Each marks the matching rows as selected and writes the count
-    ''' and total to the labels.
+    ''' and total to the labels. Mono raises CellClick on the button's press, before it selects the clicked row
+    ''' alone, so the handler runs on CellMouseClick, which comes after.
     ''' </summary>
-    Private Sub DataGridView2_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+    Private Sub DataGridView2_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DataGridView2.CellMouseClick
 
         If DataGridView2.Rows.Count > 0 Then
             If DataGridView2.CurrentCell.RowIndex >= 0 Then
