@@ -288,6 +288,44 @@ Public Class ActivationHelperTests
                       "mailto:contacto@renvovel.example"}, File.ReadAllLines("browser.log").OrderBy(Function(l) l, StringComparer.Ordinal))
     End Sub
 
+    ' M4: the form starts minimized and Load shows it. Each contact icon and its name stay in front of the
+    ' highlight box that the mouse over the icon shows, so a click reaches the icon; the code boxes stay in
+    ' front of their bars. Asks the X server which window is on top at each control's centre.
+    <Fact>
+    Public Sub ContactIconsStayInFrontOfTheirHighlight()
+        NewWorkFolder()
+        OnUi(Sub()
+                 Dim f = ShowMsg("6225")
+                 For Each icon In {({f.PictureBox1, f.Label6, f.PictureBox3}), ({f.PictureBox2, f.Label7, f.PictureBox4}), ({f.PictureBox5, f.Label8, f.PictureBox6})}
+                     InstallerTests.Raise(icon(0), "OnMouseEnter")
+                     Wait(300)
+                     Assert.True(icon(2).Visible)
+                     Assert.Equal({icon(0).Name, icon(1).Name}, {TopAt(f, icon(0)), TopAt(f, icon(1))})
+                     InstallerTests.Raise(icon(0), "OnMouseLeave")
+                 Next
+                 Assert.Equal({"TextBoxSN_SOL", "TextBox2"}, {TopAt(f, f.TextBoxSN_SOL), TopAt(f, f.TextBox2)})
+             End Sub)
+    End Sub
+
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XOpenDisplay(name As IntPtr) As IntPtr
+    End Function
+
+    <Runtime.InteropServices.DllImport("libX11")>
+    Private Shared Function XTranslateCoordinates(display As IntPtr, source As IntPtr, target As IntPtr, x As Integer, y As Integer, ByRef targetX As Integer, ByRef targetY As Integer, ByRef child As IntPtr) As Boolean
+    End Function
+
+    ' The name of the control whose window the X server shows on top at the centre of c.
+    Private Shared Function TopAt(f As Form, c As Control) As String
+        Static display As IntPtr = XOpenDisplay(IntPtr.Zero)
+        Dim window = f.Handle, child = f.Handle, x = 0, y = 0
+        Do While child <> IntPtr.Zero
+            window = child
+            XTranslateCoordinates(display, f.Handle, window, c.Left + c.Width \ 2, c.Top + c.Height \ 2, x, y, child)
+        Loop
+        Return Control.FromHandle(window)?.Name
+    End Function
+
     ' M6: the 51st click on Label11 opens desbloqueo.
     <Fact>
     Public Sub Label11FiftyOneClicksOpensDesbloqueo()

@@ -64,9 +64,12 @@ Public Class Form1
         ' with the contact icons and the cancel button.
         If cadena = "2356" Then
             Me.WindowState = FormWindowState.Normal 'mostramos si la clave es 2356
-            ' Mono restores a form that started minimized with the code boxes under their backing bars.
-            TextBoxSN_SOL.BringToFront()
-            TextBox2.BringToFront()
+            ' Mono stacks a form's controls in their order only when it shows the form at normal size. This
+            ' one started minimized, so they stay as they were made: the code boxes under their bars and the
+            ' highlight boxes over the contact icons. Raising each, from the last to the first, restores it.
+            For i = 1 To Controls.Count
+                Controls(Controls.Count - 1).BringToFront()
+            Next
             Me.Refresh()
             Label1.Text = "Error: No activado."
             Label2.Text = "Contactenos, nosotros podemos ayudarle."
