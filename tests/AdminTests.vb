@@ -412,15 +412,17 @@ Public Class AdminTests
             b.Save(png, Imaging.ImageFormat.Png)
         End Using
         Dim l As Form_LOGO = Nothing, shown As Size
+        ' Types into the file dialog and presses Open: first the work folder, as a user enters it whatever folder
+        ' the dialog remembers, then the image's name, a step later so the dialog ends the listing it started.
+        Dim typeAndOpen = Function(typed As String) CType(Sub()
+                                                              Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(l.OpenFileDialog1)
+                                                              CType(field("fileNameComboBox"), ComboBox).Text = typed
+                                                              CType(field("openSaveButton"), Button).PerformClick()
+                                                          End Sub, Action)
         OnUi(Sub() Admin(Tab(5), Sub()
                                      l = QuateVik.My.MyProject.Forms.Form_LOGO
                                      A.Button22.PerformClick()
-                                 End Sub, Sub() l.Button1.PerformClick(),
-                         Sub()
-                             Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(l.OpenFileDialog1)
-                             CType(field("fileNameComboBox"), ComboBox).Text = png
-                             CType(field("openSaveButton"), Button).PerformClick()
-                         End Sub, Sub() shown = QuateVik.My.MyProject.Forms.Form_PRINCIPAL.PictureBox5.Image.Size, Sub() l.Close()))
+                                 End Sub, Sub() l.Button1.PerformClick(), typeAndOpen(dir), typeAndOpen(Path.GetFileName(png)), Sub() shown = QuateVik.My.MyProject.Forms.Form_PRINCIPAL.PictureBox5.Image.Size, Sub() l.Close()))
         Assert.Equal(File.ReadAllBytes(png), File.ReadAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb"))
         Assert.Equal(New Size(40, 30), shown)
         Assert.Contains("Logo guardado.", Boxes)
