@@ -189,6 +189,9 @@ Partial Public Class Form_ADMIN
 
     End Sub
     Private Sub Form_ADMIN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' actualiza77 makes the articles grid's handle while its tab is hidden; the grid paints and turns its scroll
+        ' bars on, but Mono places only scroll bars that show, so the grid places them once its tab shows.
+        AddHandler DataGridView_PZ.VisibleChanged, Sub() DataGridView_PZ.PerformLayout()
         Dim mes_ac As Integer
         Dim aaño_ac As Integer
         ' ya_entro is False only while the checkbox is set from the saved value.

@@ -371,10 +371,8 @@ Partial Public Class Form_ADMIN
         ' Both grids share one DataTable, so an edit to a row here is also visible through
         ' DataGridView2, and any reads from it will see the change.
         ' Mono binds a grid again when its handle is created (here when its tab is first shown), which
-        ' drops the column settings below, so the handle is created first. The hidden grid then paints and turns
-        ' its scroll bars on, but Mono places only scroll bars that show, so the grid places them once it shows.
+        ' drops the column settings below, so the handle is created first.
         Dim handle_PZ As IntPtr = DataGridView_PZ.Handle
-        AddHandler DataGridView_PZ.VisibleChanged, Sub() DataGridView_PZ.PerformLayout()
         DataGridView_PZ.DataSource = Form_PRINCIPAL.DataGridView2.DataSource
 
         ' Columns are looked up by name. A name missing from DATOS returns Nothing, and setting
