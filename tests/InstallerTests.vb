@@ -138,6 +138,7 @@ Public Class InstallerTests
                      f1.CheckBoxACCESO.Checked = False
                      f1.CheckBoxREINSTALAR.Checked = tick
                      f1.CheckBoxLOGOS.Checked = tick
+                     If tick Then File.Delete("C:\VELNOTOR\GYM\DATA\cx98.mdb") ' one logo missing: all three are still written
                      f1.Button1.Enabled = True
                      f1.Button1.PerformClick()
                      Dim mine = Text.Encoding.ASCII.GetBytes("mine")

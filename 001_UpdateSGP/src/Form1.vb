@@ -26,7 +26,7 @@ Public Class Form1
             respuesta = AddFontResource(fuenteX)
             ' AddFontResource returns the number of fonts added. Only a result of exactly 1 is
             ' counted as a step, and 0 means the load failed.
-            If respuesta = 1 Then
+            If (respuesta And &HFFFFFFFFL) = 1 Then
                 movimientos += 1
             End If
 
@@ -125,6 +125,7 @@ Public Class Form1
         ' box. Everything below runs on the UI thread, so each control is repainted with Refresh
         ' because the form cannot repaint itself until this handler returns.
         se_puede_cerrar = False
+        Try
         CheckBoxACCESO.Enabled = False
         CheckBoxLOGOS.Enabled = False
         CheckBoxREINSTALAR.Enabled = False
@@ -378,11 +379,11 @@ Public Class Form1
 
         'Solo si está activo, los reemplaza
         If CheckBoxLOGOS.Checked Then
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb", cx99)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb", If(cx99, My.Resources.logoSAYprueba22))
             cx99 = Nothing
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx98.mdb", cx98)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx98.mdb", If(cx98, My.Resources.miletorGYMPRObw22))
             cx98 = Nothing
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx90.mdb", cx90)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx90.mdb", If(cx90, My.Resources.miletorGYMPRObw22))
             cx90 = Nothing
         End If
 
@@ -414,8 +415,10 @@ Public Class Form1
         Button2.Visible = True
         Button2.Refresh()
 
-        ' The install has finished, so closing is allowed again.
-        se_puede_cerrar = True
+        Finally
+            ' The install has ended, so closing is allowed again.
+            se_puede_cerrar = True
+        End Try
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
