@@ -35,6 +35,9 @@ Public Class descargarDP
         If IO.File.Exists(filePath) Then
             Kill(filePath)
         End If
+        If client IsNot Nothing Then
+            client.Dispose()
+        End If
         client = New WebClient()
         AddHandler client.DownloadProgressChanged, AddressOf DownloadProgressChanged
         AddHandler client.DownloadFileCompleted, AddressOf DownloadFileCompleted
@@ -90,6 +93,7 @@ Public Class descargarDP
                 PictureBoxDESCOMPRIMIDO.Refresh()
                 Button1.Enabled = False
                 Button1.Refresh()
+                Button3.Enabled = True
                 MsgBox("Ocurrió un error: " & ex.Message)
             End Try
         Else
@@ -127,7 +131,7 @@ Public Class descargarDP
         MsgBox("En la siguiente instalación todo dar siguiente (next) hasta finalizar.")
         MsgBox("En caso de que pida reiniciar (restart) la computadora ponga NO.")
         Try
-            Dim process As New Process()
+            Using process As New Process()
             process.StartInfo.FileName = "C:\ZENTRIX\DRIVERDP\DRIVER DP\01.SDK\setup.exe"
             process.StartInfo.UseShellExecute = False
             process.StartInfo.CreateNoWindow = True
@@ -145,7 +149,9 @@ Public Class descargarDP
                 Button1.Enabled = True
                 MsgBox("La instalación falló Error: " & CStr(process.ExitCode))
             End If
+            End Using
         Catch ex As Exception
+            Button1.Enabled = True
             MsgBox("Ocurrió un error: " & ex.Message)
         End Try
     End Sub
@@ -167,7 +173,7 @@ Public Class descargarDP
         MsgBox("En la siguiente instalación todo dar siguiente (next) hasta finalizar.")
         MsgBox("En caso de que pida reiniciar (restart) la computadora ponga NO.")
         Try
-            Dim process As New Process()
+            Using process As New Process()
             process.StartInfo.FileName = "C:\ZENTRIX\DRIVERDP\DRIVER DP\02.RTE\setup.exe"
             process.StartInfo.UseShellExecute = False
             process.StartInfo.CreateNoWindow = True
@@ -185,7 +191,9 @@ Public Class descargarDP
                 Button2.Enabled = True
                 MsgBox("La instalación falló Error: " & CStr(process.ExitCode))
             End If
+            End Using
         Catch ex As Exception
+            Button2.Enabled = True
             MsgBox("Ocurrió un error: " & ex.Message)
         End Try
     End Sub
