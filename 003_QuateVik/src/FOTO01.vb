@@ -70,12 +70,21 @@ Public Class FOTO01
 
         ' The frame belongs to the capture device and is not kept after this handler, so a copy is
         ' what gets shown and later stored.
-        BMP = DirectCast(eventArgs.Frame.Clone(), Bitmap)
+        Dim cuadro As Bitmap = DirectCast(eventArgs.Frame.Clone(), Bitmap)
 
         ' Mirrors the preview, so the still taken by Button2 is mirrored too.
-        BMP.RotateFlip(RotateFlipType.RotateNoneFlipX)
-        PictureBox1.Image = BMP
+        cuadro.RotateFlip(RotateFlipType.RotateNoneFlipX)
+        Me.BeginInvoke(New Action(Of Bitmap)(AddressOf MostrarCuadro), cuadro)
 
+    End Sub
+
+    Private Sub MostrarCuadro(ByVal cuadro As Bitmap)
+        Dim anterior As Bitmap = BMP
+        BMP = cuadro
+        PictureBox1.Image = BMP
+        If anterior IsNot Nothing AndAlso anterior IsNot PictureBox2.Image AndAlso anterior IsNot foto1 AndAlso anterior IsNot foto2 AndAlso anterior IsNot foto3 Then
+            anterior.Dispose()
+        End If
     End Sub
 
     Private Sub FOTO01_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
