@@ -23,6 +23,9 @@ Partial Public Class Form_ADMIN
                 If (TextBox_MEMC1.Text = "") Or (TextBoxMEMS1.Text = "") Then
 
                     MsgBox("¡Verifique! no puede dejar vacios los precios mensuales ni semanales.")
+                    conexion.Close()
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
 
 
 
@@ -34,6 +37,9 @@ Partial Public Class Form_ADMIN
                 If (TextBox_MEMC2.Text = "") Or (TextBoxMEMS2.Text = "") Then
 
                     MsgBox("¡Verifique! no puede dejar vacios los precios mensuales ni semanales.")
+                    conexion.Close()
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
 
 
 
@@ -46,6 +52,9 @@ Partial Public Class Form_ADMIN
                 If (TextBox_MEMC3.Text = "") Or (TextBoxMEMS3.Text = "") Then
 
                     MsgBox("¡Verifique! no puede dejar vacios los precios mensuales ni semanales.")
+                    conexion.Close()
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
 
 
 
@@ -58,6 +67,9 @@ Partial Public Class Form_ADMIN
                 If (TextBox_MEMC4.Text = "") Or (TextBoxMEMS4.Text = "") Then
 
                     MsgBox("¡Verifique! no puede dejar vacios los precios mensuales ni semanales.")
+                    conexion.Close()
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
 
 
 
@@ -70,6 +82,9 @@ Partial Public Class Form_ADMIN
                 If (TextBox_MEMC5.Text = "") Or (TextBoxMEMS5.Text = "") Then
 
                     MsgBox("¡Verifique! no puede dejar vacios los precios mensuales ni semanales.")
+                    conexion.Close()
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
 
 
 
@@ -83,6 +98,9 @@ Partial Public Class Form_ADMIN
                 If (TextBox_MEMC6.Text = "") Or (TextBoxMEMS6.Text = "") Then
 
                     MsgBox("¡Verifique! no puede dejar vacios los precios mensuales ni semanales.")
+                    conexion.Close()
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
 
 
 
@@ -95,6 +113,9 @@ Partial Public Class Form_ADMIN
                 If (TextBox_MEMC7.Text = "") Or (TextBoxMEMS7.Text = "") Then
 
                     MsgBox("¡Verifique! no puede dejar vacios los precios mensuales ni semanales.")
+                    conexion.Close()
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
 
 
 
@@ -107,6 +128,9 @@ Partial Public Class Form_ADMIN
                 If (TextBox_MEMC8.Text = "") Or (TextBoxMEMS8.Text = "") Then
 
                     MsgBox("¡Verifique! no puede dejar vacios los precios mensuales ni semanales.")
+                    conexion.Close()
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
 
 
 
@@ -317,10 +341,9 @@ Partial Public Class Form_ADMIN
         conexion.Close()
 
 
-        ' This runs after the database writes. Row 6 has therefore already received TextBox_IMP as
-        ' it was before the next line copies ComboBox1 into it, so the printer picked in ComboBox1
-        ' reaches the database on the following save. Being outside the Try block, it also runs
-        ' when saving failed.
+        ' This runs after the database writes. Row 6 has already received TextBox_IMP, which
+        ' ComboBox1_SelectedIndexChanged keeps equal to the printer picked in ComboBox1. Being
+        ' outside the Try block, it also runs when saving failed.
         SetDefaultPrinter(ComboBox1.Text)
         TextBox_IMP.Text = ComboBox1.Text
 
