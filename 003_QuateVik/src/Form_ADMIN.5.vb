@@ -299,7 +299,7 @@ Partial Public Class Form_ADMIN
 
         vfecha = Now.Date
         vfecha_transicional = Now.Date
-        vfecha_transicional = CDate(vfecha_transicional.ToString("MM/01/yyyy"))
+        vfecha_transicional = New Date(vfecha_transicional.Year, vfecha_transicional.Month, 1)
 
         Label85.Text = vfecha_limite
         Label86.Text = vfecha_transicional
