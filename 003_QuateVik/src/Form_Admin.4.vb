@@ -54,9 +54,11 @@ Partial Public Class Form_ADMIN
             Form_PRINCIPAL.DataGridView3.DataSource = ds
 
         Catch ex As Exception
-            ' If either Fill fails, that grid keeps the data source it had before, and the cell
-            ' reads below run against the older data.
+            ' If either Fill fails, the message is shown, the connection is closed and none of
+            ' the cell reads below run.
             MsgBox(ex.Message, MsgBoxStyle.Critical, "VELNOTOR")
+            conexionX.Close()
+            Exit Sub
 
         End Try
 
