@@ -198,6 +198,16 @@ Public Class SaleTests
         Assert.True(File.Exists("C:\VELNOTOR\GYM\TIC\58C.tic"))
     End Sub
 
+    ' A price with cents: the total keeps them.
+    <Fact>
+    Public Sub CentsStayInTheTotal()
+        Shop()
+        Query("DBA", "update DATOS set PRECIO_ART='15.5' where ID=1")
+        Dim total As String = Nothing
+        OnUi(Sub() Sale(AddressOf Pause, Sub() Press(F.Button1), Sub() Press(F.Button2), Sub() total = F.tt_TODO.Text))
+        Assert.Equal("365.5", total)
+    End Sub
+
     ' Closing with a total asks to cancel the sale: No keeps it, Yes closes storing nothing.
     <Fact>
     Public Sub ClosingWithTotalAsksToCancel()

@@ -100,7 +100,7 @@ Partial Public Class Form_DIRECTA
     End Sub
     Private Sub suma_todo()
         tt_TODOx.Text = 0
-        Dim todo As Integer
+        Dim todo As Double
         todo = 0
         For i = 1 To 500
             todo = todo + Val(ListBox_TOTAL.Items(i))
