@@ -41,8 +41,8 @@ Partial Public Class Form_DIRECTA
         If permite = True Then
 
             ' With stock control on, a unit is added only while stock is greater than the quantity
-            ' already on the line. If it is not, the message below is shown and the line is left
-            ' as it is.
+            ' already on the line. If it is not, a left-click shows the message below and the line
+            ' is left as it is.
             If ListBox_EXISTENCIA.Items(Y2) > ListBox_PZ.Items(Y2) Then
 
                 If e.Button = Windows.Forms.MouseButtons.Left Then
@@ -60,7 +60,7 @@ Partial Public Class Form_DIRECTA
                 End If
 
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -127,7 +127,7 @@ Partial Public Class Form_DIRECTA
                 End If
 
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -190,7 +190,7 @@ Partial Public Class Form_DIRECTA
                 End If
 
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -253,7 +253,7 @@ Partial Public Class Form_DIRECTA
                 End If
 
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -316,7 +316,7 @@ Partial Public Class Form_DIRECTA
                 End If
 
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -379,7 +379,7 @@ Partial Public Class Form_DIRECTA
                 End If
 
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
