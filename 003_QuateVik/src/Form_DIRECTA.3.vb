@@ -362,7 +362,7 @@ Partial Public Class Form_DIRECTA
                 End If
                 ' Here the receipt is rebuilt only when stock allows the click.
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If

@@ -33,8 +33,8 @@ Partial Public Class Form_DIRECTA
         ' is a Boolean.
         If EXISTENCIA = True Then
 
-            ' This compares the raw items without Val. It runs before the mouse button is tested,
-            ' so right clicks also reach the message below when stock is not greater than the
+            ' This compares the raw items without Val, before the mouse button is tested. Only a
+            ' left click shows the message below when stock is not greater than the
             ' quantity. Stock must be strictly greater: with stock 5, quantity 4 can rise to 5,
             ' and then the next click is refused.
             If ListBox_EXISTENCIA.Items(VALOR) > ListBox_PZ.Items(VALOR) Then
@@ -54,7 +54,7 @@ Partial Public Class Form_DIRECTA
                 End If
                 ' This runs whenever stock is sufficient, whichever button was pressed.
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -115,7 +115,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -172,7 +172,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -229,7 +229,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -285,7 +285,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 
@@ -343,7 +343,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "MILETOR-SYSTEMS")
             End If
 

@@ -49,7 +49,7 @@ Partial Public Class Form_DIRECTA
                 End If
                 ' Reached only when the stock check passes, whether or not the count changed.
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "ORBITA-SOFT")
             End If
         End If
@@ -97,8 +97,8 @@ Partial Public Class Form_DIRECTA
 
         If a_label = True Then
 
-            ' Stock must be above the count after any removal above, or the message is shown
-            ' instead.
+            ' Stock must be above the count after any removal above, or a left click shows the
+            ' message instead.
             If ListBox_EXISTENCIA.Items(C) > ListBox_PZ.Items(C) Then
                 If e.Button = MouseButtons.Left Then
                     If Val(ListBox_PZ.Items(C)) <= 49 Then
@@ -111,7 +111,7 @@ Partial Public Class Form_DIRECTA
                 End If
 
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "ORBITA-SOFT")
             End If
 
@@ -167,7 +167,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "ORBITA-SOFT")
             End If
         End If
@@ -226,7 +226,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "ORBITA-SOFT")
             End If
 
@@ -284,7 +284,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "ORBITA-SOFT")
             End If
         End If
@@ -340,7 +340,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 Call filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "ORBITA-SOFT")
             End If
 

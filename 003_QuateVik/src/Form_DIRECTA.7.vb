@@ -49,7 +49,7 @@ Partial Public Class Form_DIRECTA
                 ' This runs on any button once the stock test passes, including after a
                 ' right-click decrement or a press that added nothing.
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -93,7 +93,7 @@ Partial Public Class Form_DIRECTA
                     ListBox1.Items(H) = cadena_final
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -136,7 +136,7 @@ Partial Public Class Form_DIRECTA
                     ListBox1.Items(H) = cadena_final
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -179,7 +179,7 @@ Partial Public Class Form_DIRECTA
                     ListBox1.Items(H) = cadena_final
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -221,7 +221,7 @@ Partial Public Class Form_DIRECTA
                     ListBox1.Items(H) = cadena_final
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -263,7 +263,7 @@ Partial Public Class Form_DIRECTA
                     ListBox1.Items(H) = cadena_final
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If

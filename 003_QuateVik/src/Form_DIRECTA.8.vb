@@ -49,7 +49,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -101,7 +101,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -152,7 +152,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -203,7 +203,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
@@ -254,7 +254,7 @@ Partial Public Class Form_DIRECTA
                     End If
                 End If
                 filtrado01()
-            Else
+            ElseIf e.Button = Windows.Forms.MouseButtons.Left Then
                 MsgBox("No hay existencia suficiente del Artículo Seleccionado.", MsgBoxStyle.Information, "VELNOTOR")
             End If
         End If
