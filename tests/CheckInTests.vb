@@ -102,6 +102,23 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
+    ' With the calendar on, a member who has bought nothing yet checks in: the visit is stored, the calendar shown.
+    <Fact>
+    Public Sub CalendarForMemberWithoutSales()
+        NewWorkFolder()
+        S.CALEND = True
+        Member("1234", "ANA LOPEZ", 10)
+        Dim shown As Boolean
+        OnUi(Sub()
+                 Dim r = Registro()
+                 Enter(r, "1234")
+                 shown = r.MonthCalendarNEW.Visible
+                 Done(r)
+             End Sub)
+        Assert.True(shown)
+        Assert.Equal(1, Query("DBVI", "select * from VISITAS").Rows.Count)
+    End Sub
+
     ' Q4: an expired member's entry goes to VENCIDOS_VISITA and, when enabled, the overdue e-mail is sent.
     <Fact>
     Public Sub ExpiredMemberStoredApartAndMailed()

@@ -903,6 +903,7 @@ Partial Public Class Form_CONSULTA
         Dim FECHA_ACTUAL As Date = DateAndTime.Now.Date
 
         Dim SQL_SELECT_CONSULTA_R2 As Object = ""     ' sql de select visitas basicas 
+        If LAST_DATE = "" Then LAST_DATE = FECHA_ACTUAL.ToString()
         ULTIMO_PAGO = Convert.ToDateTime(LAST_DATE) 'ultima fecha de pago
         ' The range starts five months before the last payment: a payment on 10 June starts it on
         ' 10 January.
@@ -917,6 +918,7 @@ Partial Public Class Form_CONSULTA
             adapatadorCONSULTA_R2.Fill(tablaVISITAS)
             DataGridViewVISITAS.DataSource = tablaVISITAS
         Catch ex As Exception
+            DataGridViewVISITAS.DataSource = Nothing
             MsgBox(ex.Message, MsgBoxStyle.Critical, "VELNOTOR VISITAS_R // 1000")
         End Try
         conexionCONSULTA2R.Close()
@@ -944,9 +946,8 @@ Partial Public Class Form_CONSULTA
         'FIN ESPACIO PARA UNA CONEXION A DATA1, Y ASI PODER BUSCAR EL VENCIMIENTO DEL CLIENTE 
 
         Dim sva2() As Pabo.Calendar.DateItem 'arreglo con fechas y las prendidas
-        ' 366 slots hold the visits plus the payment and vig_cliente marks, so at most 364 visits
-        ' fit.
-        ReDim sva2(365)
+        ' At least 366 slots, enough for the visits plus the payment and vig_cliente marks.
+        ReDim sva2(Math.Max(365, DataGridViewVISITAS.Rows.Count + 1))
         sva2.Initialize()
         Dim FECHA_FIN As Date = CDate((DateAndTime.Now.Date).ToShortDateString)
         Dim getUpper_french_date1 As DateTime = FECHA_FIN

@@ -87,6 +87,7 @@ Partial Public Class Form_REGISTRO
             Dim otro_hoy As String = ""
             SQL_DIAS_VISITADOS = ""
 
+            If ultima_vigencia = "" Then ultima_vigencia = fecha_actual.ToString()
             fecha_actual = Convert.ToDateTime(ultima_vigencia)
 
             ' The window runs from five months before the latest VENTAS date up to today. For
@@ -108,6 +109,7 @@ Partial Public Class Form_REGISTRO
 
                 DataGridViewVISITAS.DataSource = dtMonth_DIAS_VISITADOS
             Catch ex As Exception
+                DataGridViewVISITAS.DataSource = Nothing
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "VELNOTOR VISITAS_R // 1000")
             End Try
 
@@ -137,8 +139,8 @@ Partial Public Class Form_REGISTRO
 
             conexionCONSULTA2R.Close()
 
-            ' Holds 366 items. Each visit row takes one slot and two more marks follow it, so at
-            ' most 364 visit rows fit. Several visits on one day each use their own slot.
+            ' Holds 366 items, enlarged below when there are more visit rows. Each visit row takes
+            ' one slot and two more marks follow it. Several visits on one day each use their own slot.
             Dim dates(365) As Pabo.Calendar.DateItem
 
             dates.Initialize()
@@ -154,6 +156,7 @@ Partial Public Class Form_REGISTRO
 
             Dim Registros_verdes As Integer
             Registros_verdes = DataGridViewVISITAS.Rows.Count
+            ReDim dates(Math.Max(365, Registros_verdes + 1))
 
 
             For i As Integer = 0 To Registros_verdes - 1 Step 1
@@ -361,14 +364,21 @@ Partial Public Class Form_REGISTRO
             Dim LINE As Integer = 0
             LINE = CInt(Int((11 * Rnd()) + CSng(0)))
 
-            printGraphics.DrawString("VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies",
-            New Font("Verdana", 22, FontStyle.Bold), New SolidBrush(Color.FromArgb(1, 0, 0, 0)),
-            (50 * i * -1) + LINE, (i * 25) - 10)
+            Using marca As New Font("Verdana", 22, FontStyle.Bold), tinta As New SolidBrush(Color.FromArgb(1, 0, 0, 0))
+                printGraphics.DrawString("VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies",
+                marca, tinta,
+                (50 * i * -1) + LINE, (i * 25) - 10)
+            End Using
         Next
 
 
         'PARA GUADAR LA IMAGEN NUEVA
+        printGraphics.Dispose()
         artwork.Save("C:\VELNOTOR\gym\tic\VENCIDO.png", ImageFormat.Png)
+        artwork.Dispose()
+        printFont.Dispose()
+        blanco.Dispose()
+        Linea_NEGRA.Dispose()
 
     End Sub
 
@@ -496,14 +506,21 @@ Partial Public Class Form_REGISTRO
             Dim LINE As Integer = 0
             LINE = CInt(Int((11 * Rnd()) + CSng(0)))
 
-            printGraphics.DrawString("VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies",
-            New Font("Verdana", 22, FontStyle.Bold), New SolidBrush(Color.FromArgb(1, 0, 0, 0)),
-            (50 * i * -1) + LINE, (i * 25) - 10)
+            Using marca As New Font("Verdana", 22, FontStyle.Bold), tinta As New SolidBrush(Color.FromArgb(1, 0, 0, 0))
+                printGraphics.DrawString("VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies VelnoTor Technologies",
+                marca, tinta,
+                (50 * i * -1) + LINE, (i * 25) - 10)
+            End Using
         Next
 
 
         'PARA GUADAR LA IMAGEN NUEVA
+        printGraphics.Dispose()
         artwork.Save("C:\VELNOTOR\gym\tic\POR_VENCER.png", ImageFormat.Png)
+        artwork.Dispose()
+        printFont.Dispose()
+        blanco.Dispose()
+        Linea_NEGRA.Dispose()
 
 
     End Sub
@@ -590,6 +607,10 @@ Partial Public Class Form_REGISTRO
                 Message.Bcc.Add("contacto@renvovel.com")
             End If
 
+            If Len(correo2) > 7 Then
+                Message.To.Add(correo2)
+            End If
+
             If Len(correo3) > 7 Then
                 Message.To.Add(correo3)
             End If
@@ -668,10 +689,11 @@ Partial Public Class Form_REGISTRO
             Try
                 'COMANDO QUE ENVIA EL EMAIL
                 Smtp_Server.Send(Message)
-                att.Dispose()
             Catch ex As SmtpException
                 Message.Dispose()
                 recurso.Dispose()
+            Finally
+                att.Dispose()
             End Try
             Message.Dispose()
             recurso.Dispose()
@@ -704,6 +726,10 @@ Partial Public Class Form_REGISTRO
 
             If Len(correo1) > 7 Then
                 Message.Bcc.Add("contacto@renvovel.com")
+            End If
+
+            If Len(correo2) > 7 Then
+                Message.To.Add(correo2)
             End If
 
             If Len(correo3) > 7 Then
