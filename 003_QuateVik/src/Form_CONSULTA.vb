@@ -531,8 +531,11 @@ Partial Public Class Form_CONSULTA
         ' the picture is cleared.
         If File.Exists("c:\velnotor\gym\IMG\" & Label4.Text & ".bmp") Then
             Dim fs As New FileStream("c:\velnotor\gym\IMG\" & Label4.Text & ".bmp", FileMode.Open, FileAccess.Read)
-            PictureBox2.Image = System.Drawing.Image.FromStream(fs)
-            fs.Close()
+            Try
+                PictureBox2.Image = System.Drawing.Image.FromStream(fs)
+            Finally
+                fs.Close()
+            End Try
         Else
             PictureBox2.Image = Nothing
         End If
@@ -637,8 +640,11 @@ Partial Public Class Form_CONSULTA
 
         If File.Exists("c:\velnotor\gym\IMG\" & Label5.Text & ".bmp") Then
             Dim fs As New FileStream("c:\velnotor\gym\IMG\" & Label5.Text & ".bmp", FileMode.Open, FileAccess.Read)
-            PictureBox3.Image = System.Drawing.Image.FromStream(fs)
-            fs.Close()
+            Try
+                PictureBox3.Image = System.Drawing.Image.FromStream(fs)
+            Finally
+                fs.Close()
+            End Try
         Else
             PictureBox3.Image = Nothing
         End If

@@ -224,8 +224,11 @@ Partial Public Class Form_REGISTRO
 
                 Dim fs As FileStream
                 fs = New FileStream("c:\velnotor\gym\IMG\" & TextBox1.Text & ".bmp", IO.FileMode.Open, IO.FileAccess.Read)
-                PictureBox3.Image = System.Drawing.Bitmap.FromStream(fs)
-                fs.Close()
+                Try
+                    PictureBox3.Image = System.Drawing.Bitmap.FromStream(fs)
+                Finally
+                    fs.Close()
+                End Try
 
 
             Else
@@ -324,8 +327,11 @@ Partial Public Class Form_REGISTRO
                 Dim fs As FileStream
                 fs = New FileStream("c:\velnotor\gym\IMG\" & Label18.Text & ".bmp", IO.FileMode.Open, IO.FileAccess.Read)
 
-                PictureBox6.Image = System.Drawing.Bitmap.FromStream(fs)
-                fs.Close()
+                Try
+                    PictureBox6.Image = System.Drawing.Bitmap.FromStream(fs)
+                Finally
+                    fs.Close()
+                End Try
 
 
             Else
@@ -420,6 +426,7 @@ Partial Public Class Form_REGISTRO
         If e.KeyCode = Keys.Enter Then
             ' Enter is marked as handled here, so the key does nothing else in this box.
             e.Handled = True
+            e.SuppressKeyPress = True
             ' Registers the entry while Label19 asks for it (a member is shown): an expired member in
             ' VENCIDOS_VISITA, a current one or the visitor 1000 in VISITAS.
             If Len(TextBox1.Text) >= 4 And Label8.Text <> "" Then
@@ -819,7 +826,7 @@ Partial Public Class Form_REGISTRO
 
             Button4.Enabled = False
 
-            TextBox4.Text = "R12"
+            TextBox4.Text = "R" & roundactual
             TextBox4.Refresh()
 
             activado1 = False
