@@ -63,7 +63,7 @@ Partial Public Class Form_REGISTRO
     ''' </summary>
     Private Declare Function sndplaysound Lib "winmm.dll" Alias "sndPlaySoundA" _
                     (ByVal lpszSoundName _
-                    As String, ByVal uFlags As Long) As Long
+                    As String, ByVal uFlags As Integer) As Integer
 
     ''' <summary>
     ''' Only sonido values 1 to 4 play a file. Any other value, or a missing file, plays nothing.

@@ -17,7 +17,7 @@ long AddFontResourceA(const char *file)
 }
 
 /* No sound card here: a readable sound file counts as played. */
-long sndPlaySoundA(const char *sound, long flags)
+int sndPlaySoundA(const char *sound, unsigned flags)
 {
     return sound && access(sound, R_OK) == 0;
 }
