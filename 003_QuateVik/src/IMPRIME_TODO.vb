@@ -223,9 +223,9 @@ Public Class IMPRIME_TODO
 
         Dim contar_renglones_papel As Integer = 0
 
-        ' Assigning to an Integer rounds to nearest, not down. HASTA_OK 70 gives 0.44, so 0; 80
-        ' gives 0.503, so 1; 400 gives 2.52, so 3. At 0 or 1 the document ends at the first sheet.
-        Dim total_de_hojas As Integer = HASTA_OK / 53 / 3
+        ' Rounded up, so a partly filled sheet counts as a whole one. HASTA_OK 70 gives 0.44, so 1;
+        ' 80 gives 0.503, so 1; 400 gives 2.52, so 3. At 1 the document ends at the first sheet.
+        Dim total_de_hojas As Integer = CInt(Math.Ceiling(HASTA_OK / 53 / 3))
 
 
         For renglon = 0 To HASTA_OK
@@ -275,6 +275,8 @@ Public Class IMPRIME_TODO
         Next
 
         RENGLON_DESDE = RENGLON_DEL_DATO
+
+        fuente.Dispose()
 
     End Sub
 
@@ -471,6 +473,9 @@ Public Class IMPRIME_TODO
         CType(PrintPreviewDialog1.Controls.Item(0), ToolBar).Buttons.Item(0).Visible = False
         PrintPreviewDialog1.ShowDialog()
 
+        ListBox1.Items.RemoveAt(ListBox1.Items.Count - 1)
+        ListBox1.Items.RemoveAt(ListBox1.Items.Count - 1)
+
         ' The preview leaves RENGLON_DEL_DATO at the end of the list. Resetting it after the
         ' dialog closes lets the next print or preview start at the first item.
         RENGLON_DEL_DATO = 0
@@ -498,6 +503,8 @@ Public Class IMPRIME_TODO
         ' Mono's preview leaves its own controller on the document; a print needs the standard one.
         PrintDocument1.PrintController = New StandardPrintController()
         PrintDocument1.Print()
+        ListBox1.Items.RemoveAt(ListBox1.Items.Count - 1)
+        ListBox1.Items.RemoveAt(ListBox1.Items.Count - 1)
 
         RENGLON_DEL_DATO = 0
         HASTA_OK = 0
@@ -693,6 +700,9 @@ Public Class IMPRIME_TODO
 
         PrintPreviewDialog1.ShowDialog()
 
+        ListBox1.Items.RemoveAt(ListBox1.Items.Count - 1)
+        ListBox1.Items.RemoveAt(ListBox1.Items.Count - 1)
+
         RENGLON_DEL_DATO = 0
         HASTA_OK = 0
         ' Same reset as the letter preview; the ticket preview leaves RENGLON_DEL_DATO at the end
@@ -724,7 +734,7 @@ Public Class IMPRIME_TODO
 
         Dim total_de_hojas As Integer = HASTA_OK / 53 / 3
 
-        ' HasMorePages is never set here, so the ticket is always a single page.
+        ' HasMorePages is set only when a page fills before the list ends.
         For renglon = 0 To ListBox1.Items.Count
 
             Pos_Y += AltoLetra
@@ -752,11 +762,19 @@ Public Class IMPRIME_TODO
                 contar_renglones_papel = 0
                 Pos_Y = fuente.GetHeight(e.Graphics)
 
+                If RENGLON_DEL_DATO < ListBox1.Items.Count - 1 Then
+                    e.HasMorePages = True
+                    Exit For
+                End If
+
             End If
 
         Next
 
         RENGLON_DESDE = RENGLON_DEL_DATO
+
+        fuente.Dispose()
+        fuente2.Dispose()
 
     End Sub
 
@@ -777,6 +795,8 @@ Public Class IMPRIME_TODO
         ' Mono's preview leaves its own controller on the document; a print needs the standard one.
         PrintDocumentTICKET.PrintController = New StandardPrintController()
         PrintDocumentTICKET.Print()
+        ListBox1.Items.RemoveAt(ListBox1.Items.Count - 1)
+        ListBox1.Items.RemoveAt(ListBox1.Items.Count - 1)
         RENGLON_DEL_DATO = 0
         HASTA_OK = 0
         RENGLON_DESDE = 0
