@@ -240,6 +240,8 @@ Public Class SaleTests
         Assert.Equal(New String(" "c, 19) & "Ticket:  7 ", cadena_final)
         centrar("----------------------------------------------", "C", 30)
         Assert.Equal(New String("-"c, 30), cadena_final)
+        centrar(New String("x"c, 28), "C", 30)
+        Assert.Equal(" " & New String("x"c, 28), cadena_final)
     End Sub
 
     ' Q13 printing: with "original and copy" the client ticket, then after the hand-over message the gym's,

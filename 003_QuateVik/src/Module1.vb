@@ -8,6 +8,8 @@ Module Module1
 
     'definir grosor de ticket auxiliar en linea, ancho, etc.-----------------------------------
     Private streamToPrint As StreamReader
+    ' Set by the first line that ends in "$"; kept across the pages of one ticket.
+    Private FIRMA_DIGITALx As Boolean
 
     Private Sub pd_PrintPage(ByVal sender As Object, _
            ByVal ev As PrintPageEventArgs)
@@ -17,7 +19,6 @@ Module Module1
         Dim leftMargin As Single = ev.MarginBounds.Left
         Dim topMargin As Single = ev.MarginBounds.Top
         Dim line As String = Nothing
-        Dim FIRMA_DIGITALx As Boolean = False
         Dim ceme_num As Integer
 
         ev.Graphics.DrawImage(Form_PRINCIPAL.PictureBox4.Image, 0, 10, 190, 50)
@@ -65,11 +66,13 @@ Module Module1
                 yPos += 14 'GRUESO DE 14 / 7 DELGADO
             End If
 
+            If printFont IsNot Nothing Then printFont.Dispose()
             printFont = New Font("consolas", 8, FontStyle.Regular)
             ev.Graphics.DrawString(line, printFont, Brushes.Black, _
                0, yPos, New StringFormat())
             count += 1
         End While
+        ev.HasMorePages = Not streamToPrint.EndOfStream
     End Sub
 
     Public nuevo_num_ticket1 As Object
@@ -77,6 +80,7 @@ Module Module1
 
     Public Sub imprimir_TICKET_VENTA(ByVal ticket1 As String, ByVal solo_num_ticket As String)
         nuevo_num_ticket1 = solo_num_ticket
+        FIRMA_DIGITALx = False
         Try
             Try
                 streamToPrint = New StreamReader("C:\VELNOTOR\GYM\TIC\" & ticket1 & ".tic")
@@ -197,7 +201,7 @@ Module Module1
         long_toda = Len(cadena_original)
         cantidad_llena = cantidadX - long_toda
         'centrar
-        If tipo_formato = "C" AndAlso cantidad_llena > 2 Then
+        If tipo_formato = "C" AndAlso cantidad_llena > 0 Then
             cantidad_llena = cantidad_llena / 2
             For i = 1 To cantidad_llena
                 cadena_final = cadena_final & " "
@@ -205,7 +209,7 @@ Module Module1
             cadena_final = cadena_final & cadena_original
         End If
         'derecha
-        If tipo_formato = "D" AndAlso cantidad_llena > 2 Then
+        If tipo_formato = "D" AndAlso cantidad_llena > 0 Then
             cantidad_llena = cantidad_llena
             For i = 1 To cantidad_llena
                 cadena_final = cadena_final & " "
