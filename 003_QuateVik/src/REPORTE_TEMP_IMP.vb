@@ -19,15 +19,15 @@ Public Class REPORTE_TEMP_IMP
             MsgBox("Error.", MsgBoxStyle.Critical, "VELNOTOR // ERROR CRITICO")
         End Try
 
-        conexionCONSULTA.Open()
-
         Dim DESDE As Date
         Dim HASTA As Date
 
-        ' These texts are converted with the current culture, so TextBox2's dd/MM/yyyy text must
-        ' match the system date order.
+        ' These texts are converted with the current culture, the same culture both were written
+        ' in.
         DESDE = TextBox1.Text
         HASTA = TextBox2.Text
+
+        conexionCONSULTA.Open()
 
         'consultar desde a hasta en fecha
         Dim datsetc As DataTable
@@ -150,9 +150,9 @@ Public Class REPORTE_TEMP_IMP
         Dim firstDayOfMonth As DateTime = oneAug2010.AddDays(-(oneAug2010.Day - 1))
         Dim lastDayOfMonth As DateTime = firstDayOfMonth
 
-        lastDayOfMonth = lastDayOfMonth.AddMonths(1).ToString("dd/MM/yyyy")
-        lastDayOfMonth = lastDayOfMonth.AddDays(-1).ToString("dd/MM/yyyy")
-        TextBox2.Text = lastDayOfMonth.ToString("dd/MM/yyyy")
+        lastDayOfMonth = lastDayOfMonth.AddMonths(1)
+        lastDayOfMonth = lastDayOfMonth.AddDays(-1)
+        TextBox2.Text = lastDayOfMonth
         TextBox1.Text = firstDayOfMonth
 
 
@@ -256,9 +256,9 @@ Public Class REPORTE_TEMP_IMP
 
         Dim lastDayOfMonth As DateTime = firstDayOfMonth
 
-        lastDayOfMonth = lastDayOfMonth.AddMonths(1).ToString("dd/MM/yyyy")
-        lastDayOfMonth = lastDayOfMonth.AddDays(-1).ToString("dd/MM/yyyy")
-        TextBox2.Text = lastDayOfMonth.ToString("dd/MM/yyyy")
+        lastDayOfMonth = lastDayOfMonth.AddMonths(1)
+        lastDayOfMonth = lastDayOfMonth.AddDays(-1)
+        TextBox2.Text = lastDayOfMonth
         TextBox1.Text = firstDayOfMonth
 
         abrir()
