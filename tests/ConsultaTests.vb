@@ -257,11 +257,12 @@ Public Class ConsultaTests
     End Sub
 
     ' Q9 rules: a cancelled sale and any but the member's last ticket stay; a week sale goes back 7 days per
-    ' week; an expired member cancels nothing.
+    ' week; an expired member cancels nothing; once the last sale is cancelled, the one before it may be.
     <Fact>
     Public Sub OnlyTheLastUncancelledSaleOfACurrentMemberCanBeCancelled()
         NewWorkFolder()
         Query("DATA1", "insert into CLIENTES (id, nom_cliente, vig_cliente) values ('5','ANA LOPEZ','" & D(20) & "'), ('9','LUIS PAZ','" & D(0) & "')")
+        Sale("5", D(-50), "Mes", 1, 300, 5)
         Sale("5", D(-40), "Mes", 1, 300, 6)
         Sale("5", D(-30), "Mes Cancelado", 1, -300, 6)
         Sale("5", D(-3), "Semana", 2, 160, 7)
@@ -279,10 +280,19 @@ Public Class ConsultaTests
                                           p.Button5.PerformClick()
                                       End Sub),
              Shown(Of VENTAS_x_SOCIO)(Sub(v)
+                                          Assert.False(Pick(v, 5, "Mes"))
                                           Assert.False(Pick(v, 6, "Mes"))
                                           Assert.False(Pick(v, 6, "Mes Cancelado"))
                                           Assert.True(Pick(v, 7, "Semana"))
                                           v.ButtonELIMINAR.PerformClick()
+                                      End Sub),
+             Shown(Of Form_PRINCIPAL)(Sub(p)
+                                          p.TextBox4.Text = "5"
+                                          p.Button5.PerformClick()
+                                      End Sub),
+             Shown(Of VENTAS_x_SOCIO)(Sub(v)
+                                          Assert.True(Pick(v, 5, "Mes"))
+                                          v.Close()
                                       End Sub),
              Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))
         Assert.Equal(Now.Date.AddDays(6), CDate(Vence("5")))

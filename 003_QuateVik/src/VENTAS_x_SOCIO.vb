@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 
 ''' <summary>
-''' Lists the member's week and month pass sales and cancels only the latest one. Cancelling moves
-''' the expiry back in data1.mdb and adds a negative sale to DBVE.mdb.
+''' Lists the member's week and month pass sales and cancels only the latest one not yet
+''' cancelled. Cancelling moves the expiry back in data1.mdb and adds a negative sale to DBVE.mdb.
 ''' </summary>
 Public Class VENTAS_x_SOCIO
     Dim conexionCONSULTA As New OleDb.OleDbConnection
@@ -155,10 +155,10 @@ Public Class VENTAS_x_SOCIO
             ' se comprueba, de que el ticket seleccionado sea el ultimo.
             'busca el ultimo TICKET del socio
             Dim ultimo_ticket As Integer = 0
-            ' Only the highest TICKET among the loaded rows can be cancelled. With tickets 120, 95
+            ' Only the highest TICKET among the loaded sales not yet cancelled can be cancelled. With tickets 120, 95
             ' and 80, only 120 enables the button.
             For contador_i As Integer = 0 To (DataGridViewVENTAS.Rows.Count - 1)
-                If Val(DataGridViewVENTAS.Item("TICKET", contador_i).Value) > ultimo_ticket Then
+                If Len(DataGridViewVENTAS.Item("ARTICULO", contador_i).Value) < 10 AndAlso Not ticket_cancelado(Val(DataGridViewVENTAS.Item("TICKET", contador_i).Value)) AndAlso Val(DataGridViewVENTAS.Item("TICKET", contador_i).Value) > ultimo_ticket Then
                     ultimo_ticket = CInt(Val(DataGridViewVENTAS.Item("TICKET", contador_i).Value))
                 End If
             Next
@@ -179,6 +179,13 @@ Public Class VENTAS_x_SOCIO
         ButtonELIMINAR.Refresh()
 
     End Sub
+
+    Private Function ticket_cancelado(ByVal ticket As Double) As Boolean
+        For j As Integer = 0 To (DataGridViewVENTAS.Rows.Count - 1)
+            If Val(DataGridViewVENTAS.Item("TICKET", j).Value) = ticket AndAlso Len(DataGridViewVENTAS.Item("ARTICULO", j).Value) >= 10 Then Return True
+        Next
+        Return False
+    End Function
 
     Private Sub ButtonELIMINAR_Click(sender As System.Object, e As System.EventArgs) Handles ButtonELIMINAR.Click
 
@@ -311,7 +318,24 @@ Public Class VENTAS_x_SOCIO
 
             conexion.Close()
         Catch ex As Exception
-            MsgBox("Error.", vbCritical, "ERROR EN CONEXION")
+            conexion.Close()
+            MsgBox("Error: " & ex.Message.ToString & " NO SE REGISTRÓ LA CANCELACIÓN", MsgBoxStyle.Critical, "VELNOTOR // ERROR GRAVE")
+            ' Se devuelve la fecha de vencimiento anterior para que ambas bases coincidan.
+            Try
+                conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;" & _
+       "Data Source=" & "C:\VELNOTOR\GYM\DATA\DATA1.mdb" & ";" & _
+       "Jet OLEDB:Database " & "Password='" & "<DATA1_PASSWORD>" & "'"
+                conexion.Open()
+                Dim cmdR As New OleDbCommand("update CLIENTES set vig_cliente = ? where id = ?", conexion)
+                cmdR.Parameters.AddWithValue("@vig_cliente", FECHAVENCIMIENTO.ToString("dd/MM/yyyy"))
+                cmdR.Parameters.AddWithValue("@id", CStr(Num_cliente))
+                cmdR.ExecuteNonQuery()
+                Form_PRINCIPAL.TextBox4.Text = ""
+            Catch ex2 As Exception
+                MsgBox("Error: " & ex2.Message.ToString & "NO SE ALMACENÓ LA FECHA DE VENCIMIENTO", MsgBoxStyle.Critical, "VELNOTOR // ERROR GRAVE")
+            End Try
+            conexion.Close()
+            Exit Sub
         End Try
 
         MsgBox("Venta Cancelada", MsgBoxStyle.Information, "SST")
