@@ -109,10 +109,16 @@ Public Class vencidos_foto
             Dim ss As String
             ' The photo file is named after the ID, so ID 42 maps to 42.bmp in the IMG folder.
             ss = "c:\velnotor\gym\IMG\" & Label4.Text & ".bmp"
+            Dim oldImage As System.Drawing.Image = PictureBox2.Image
+            PictureBox2.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             If File.Exists(ss) Then
                 Dim Fs As System.IO.FileStream = New System.IO.FileStream("c:\velnotor\gym\IMG\" & Label4.Text & ".bmp", IO.FileMode.Open, System.IO.FileAccess.Read)
-                PictureBox2.Image = System.Drawing.Bitmap.FromStream(Fs)
-                Fs.Close()
+                Try
+                    PictureBox2.Image = System.Drawing.Bitmap.FromStream(Fs)
+                Finally
+                    Fs.Close()
+                End Try
 
             Else
                 PictureBox2.Image = Nothing
