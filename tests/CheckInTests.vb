@@ -35,7 +35,7 @@ Public Class CheckInTests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r.TextBox1, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
-    ' Q4: a number shows the member (name, status in its colour, membership, photo, the Enter prompt); the
+    ' A number shows the member (name, status in its colour, membership, photo, the Enter prompt); the
     ' walk-in 1000 the visitor text; an unknown number nothing.
     <Fact>
     Public Sub LookUpShowsMemberAndStatus()
@@ -74,7 +74,7 @@ Public Class CheckInTests
              End Sub)
     End Sub
 
-    ' Q4: Enter stores the current member's visit once (pressed again, nothing), with the temperature asked
+    ' Enter stores the current member's visit once (pressed again, nothing), with the temperature asked
     ' for when TEMPX is on.
     <Fact>
     Public Sub EnterStoresVisit()
@@ -119,7 +119,7 @@ Public Class CheckInTests
         Assert.Equal(1, Query("DBVI", "select * from VISITAS").Rows.Count)
     End Sub
 
-    ' Q4: an expired member's entry goes to VENCIDOS_VISITA and, when enabled, the overdue e-mail is sent.
+    ' An expired member's entry goes to VENCIDOS_VISITA and, when enabled, the overdue e-mail is sent.
     <Fact>
     Public Sub ExpiredMemberStoredApartAndMailed()
         NewWorkFolder()
@@ -144,7 +144,7 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
-    ' Q4: the walk-in 1000 is stored as a visit and gets its receipt, printed when the visit ticket mode asks.
+    ' The walk-in 1000 is stored as a visit and gets its receipt, printed when the visit ticket mode asks.
     <Fact>
     Public Sub WalkInGetsReceipt()
         NewWorkFolder()
@@ -162,7 +162,7 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
-    ' Q5: a member without photo (DATOS 14 = SI) is photographed through FOTO01: the mirrored frame is saved
+    ' A member without photo (DATOS 14 = SI) is photographed through FOTO01: the mirrored frame is saved
     ' as IMG\<n>.bmp and shown at the next look-up.
     <Fact>
     Public Sub PhotoTakenThroughFoto01()
@@ -195,7 +195,7 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
-    ' Q4: the boxing round timer counts down, boxes, pauses, resumes and resets (sounds through the stand-in).
+    ' The boxing round timer counts down, boxes, pauses, resumes and resets (sounds through the stand-in).
     <Fact>
     Public Sub BoxingRoundTimer()
         NewWorkFolder()
@@ -226,7 +226,7 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
-    ' Q4: with the Num Lock setting on, the entry box turns the keyboard's Num Lock on (sent once, nothing typed
+    ' With the Num Lock setting on, the entry box turns the keyboard's Num Lock on (sent once, nothing typed
     ' into the box) and a number typed then stores the visit; with it off nothing is sent.
     <Fact>
     Public Sub NumLockOnFocus()
@@ -249,7 +249,7 @@ Public Class CheckInTests
         Assert.Empty(Boxes)
     End Sub
 
-    ' Q4: 15 s after an entry the member leaves the screen (Timer1): name, status, photo, number, welcome and
+    ' 15 s after an entry the member leaves the screen (Timer1): name, status, photo, number, welcome and
     ' membership, and the box is empty for the next member.
     <Fact>
     Public Sub ScreenClearsAfterTimer1()

@@ -57,7 +57,7 @@ Public Class ConsultaTests
         Return String.Join(";", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value & " " & r.Cells(5).Value))
     End Function
 
-    ' Q8: the day's lists; the expired member's status and photo; other days only after an ADMINISTRADOR login,
+    ' The day's lists; the expired member's status and photo; other days only after an ADMINISTRADOR login,
     ' each day holding only its own visits; closing ends the login, and opened again it lists the day again.
     <Fact>
     Public Sub ConsultaListsTheDayAndBackDatesAfterAdminLogin()
@@ -107,7 +107,7 @@ Public Class ConsultaTests
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New MouseEventArgs(b, 1, x, y, 0)})
     End Sub
 
-    ' Q8: the preview shows the day's sheet without its own print button; printed after it, the sheet goes to
+    ' The preview shows the day's sheet without its own print button; printed after it, the sheet goes to
     ' the (PDF) printer.
     <Fact>
     Public Sub ConsultaPreviewsAndPrintsTheDay()
@@ -130,7 +130,7 @@ Public Class ConsultaTests
         Assert.Contains("6|09:00:00|BETO RUIZ .x" & vbLf & "*VENCIDOS que se registraron: 1", sheet)
     End Sub
 
-    ' Q8 and issue 4: a right-click on a member's visit (not the walk-in's) opens the calendar with the member's
+    ' A right-click on a member's visit (not the walk-in's) opens the calendar with the member's
     ' visits, last payment and expiry marked; its arrow shows the month before.
     <Fact>
     Public Sub ConsultaCalendarMarksVisitsAndChangesMonth()
@@ -157,7 +157,7 @@ Public Class ConsultaTests
              Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))
     End Sub
 
-    ' Q8: the still-expired member's personalised notice goes out through the mail server.
+    ' The still-expired member's personalised notice goes out through the mail server.
     <Fact>
     Public Sub ConsultaMailsTheExpiredMember()
         Visits()
@@ -174,7 +174,7 @@ Public Class ConsultaTests
         Assert.Contains("To: beto@example.com" & vbCrLf & "Subject: Pago VENCIDO: 6", NewFiles(folder, before, "Pago VENCIDO: 6"))
     End Sub
 
-    ' Q8 and issue 4: the month's visits with temperature (the month before with the arrow) exported to a PDF in
+    ' The month's visits with temperature (the month before with the arrow) exported to a PDF in
     ' Documents\MILETOR GYM PRO.
     <Fact>
     Public Sub TemperatureReportExportsTheMonthToPdf()
@@ -225,7 +225,7 @@ Public Class ConsultaTests
         Return Query("DATA1", "select vig_cliente from CLIENTES where id='" & id & "'").Rows(0)(0).ToString()
     End Function
 
-    ' Q9: the member typed on the main form: the membership sales (not products, not other members'); the last
+    ' The member typed on the main form: the membership sales (not products, not other members'); the last
     ' one is cancelled by a negated "… Cancelado" row and the expiry goes back by its months.
     <Fact>
     Public Sub MemberSalesCancelTheLastOne()
@@ -256,7 +256,7 @@ Public Class ConsultaTests
         Assert.Equal({"5", Now.ToString("yyyy-MM-dd"), "1", "-300", "-300", "3"}, c.Cast(Of DataRow).Single().ItemArray.Select(Function(x) x.ToString()))
     End Sub
 
-    ' Q9 rules: a cancelled sale and any but the member's last ticket stay; a week sale goes back 7 days per
+    ' A cancelled sale and any but the member's last ticket stay; a week sale goes back 7 days per
     ' week; an expired member cancels nothing; once the last sale is cancelled, the one before it may be.
     <Fact>
     Public Sub OnlyTheLastUncancelledSaleOfACurrentMemberCanBeCancelled()
@@ -299,7 +299,7 @@ Public Class ConsultaTests
         Assert.Equal(Now.Date, CDate(Vence("9")))
     End Sub
 
-    ' Q10: the members whose pass ends today, the first one's photo shown; one without photo shows none. Opened
+    ' The members whose pass ends today, the first one's photo shown; one without photo shows none. Opened
     ' again, it lists them again.
     <Fact>
     Public Sub ExpiringTodayWithPhoto()
@@ -327,7 +327,7 @@ Public Class ConsultaTests
              Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))
     End Sub
 
-    ' Q11: the activation code as msg writes SGP.cod (in a label high enough for Mono to draw it), the licensee
+    ' The activation code as msg writes SGP.cod (in a label high enough for Mono to draw it), the licensee
     ' (the main form's centre) and the links.
     <Fact>
     Public Sub AboutShowsActivationCodeLicenseeAndLinks()
@@ -354,7 +354,7 @@ Public Class ConsultaTests
         Next
     End Sub
 
-    ' Q11: the hidden entry (double-click on the version) shows the six instalments, all VENCIDO on this data
+    ' The hidden entry (double-click on the version) shows the six instalments, all VENCIDO on this data
     ' (a wrong code changes nothing), with their states and Cerrar inside the dialog, and closing ends the
     ' program. Closing calls Application.Exit inside FormClosing, which Mono 6.8 re-enters without end (the process dies of a stack overflow); disposing
     ' the dialog raises FormClosing once, so the same exit shows here: every form of the program is closed.
@@ -388,7 +388,7 @@ Public Class ConsultaTests
         Next
     End Sub
 
-    ' Q12: the main form's code is shown and counted down; digits only; the right code is stored, and the window
+    ' The main form's code is shown and counted down; digits only; the right code is stored, and the window
     ' closes on a right or wrong code and at the end of the count.
     <Fact>
     Public Sub UpdateCodeStoresTheRightCode()

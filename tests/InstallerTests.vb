@@ -2,7 +2,7 @@ Imports System.IO
 Imports Xunit
 
 Public Class InstallerTests
-    ' U1: Aceptar enables the driver step and the installer stays; Cancelar closes it 1.5 s later.
+    ' Aceptar enables the driver step and the installer stays; Cancelar closes it 1.5 s later.
     <Fact>
     Public Sub LicenceAcceptedEnablesDriverStepDeclinedCloses()
         NewWorkFolder()
@@ -40,7 +40,7 @@ Public Class InstallerTests
         b?.PerformClick()
     End Sub
 
-    ' U2: the driver step downloads the zip from the stand-in server, unpacks it, runs both setups, enables Install.
+    ' The driver step downloads the zip from the stand-in server, unpacks it, runs both setups, enables Install.
     <Fact>
     Public Sub DriverStepDownloadsUnpacksRunsSetupsAndEnablesInstall()
         NewWorkFolder()
@@ -56,7 +56,7 @@ Public Class InstallerTests
              End Sub)
     End Sub
 
-    ' U2: a failed download (the server unreachable through a proxy on a closed port) shows the error and
+    ' A failed download (the server unreachable through a proxy on a closed port) shows the error and
     ' lets the user download again; a later run of the installer unpacks over the first.
     <Fact>
     Public Sub FailedDownloadShowsErrorAndRetryWorks()
@@ -85,7 +85,7 @@ Public Class InstallerTests
         Net.WebRequest.DefaultWebProxy = proxy
     End Sub
 
-    ' U3: Install where nothing was installed writes the folders, payloads, databases (real SQLite files),
+    ' Install where nothing was installed writes the folders, payloads, databases (real SQLite files),
     ' logos, 1000.bmp and the shortcut, starts the installers, refuses to close meanwhile, ends with Cerrar.
     <Fact>
     Public Sub InstallWritesEveryPayloadAndFinishes()
@@ -119,7 +119,7 @@ Public Class InstallerTests
              End Sub)
     End Sub
 
-    ' U4 and the reinstall rules: with databases and logos there, both boxes show and Reinstalar shows its
+    ' Reinstall: with databases and logos there, both boxes show and Reinstalar shows its
     ' hint on hover; unticked, an install keeps the user's databases and logos; ticked, it overwrites them.
     <Fact>
     Public Sub ReinstallKeepsDataUnlessTickedLogosReplacedWhenTicked()
@@ -156,7 +156,7 @@ Public Class InstallerTests
 End Class
 
 Public Class ActivationHelperTests
-    ' M1: "msg 1346" rewrites VERSION.cod with its two lines and exits without a window.
+    ' "msg 1346" rewrites VERSION.cod with its two lines and exits without a window.
     <Fact>
     Public Sub VersionArgumentRewritesVersionFile()
         NewWorkFolder()
@@ -167,7 +167,7 @@ Public Class ActivationHelperTests
         Assert.Equal({"Versión: 2.9.9", "Versión Completa"}, File.ReadAllLines("C:\VELNOTOR\GYM\VERSION.cod"))
     End Sub
 
-    ' M5: any other argument, or none, exits without a window.
+    ' Any other argument, or none, exits without a window.
     <Fact>
     Public Sub OtherArgumentExits()
         NewWorkFolder()
@@ -187,7 +187,7 @@ Public Class ActivationHelperTests
         Return f
     End Function
 
-    ' M2, M3: the request code and attempts left; copy, paste and register write SGP.cod, delete CSA.cod,
+    ' The request code and attempts left; copy, paste and register write SGP.cod, delete CSA.cod,
     ' count the attempt and close.
     <Fact>
     Public Sub RegisterPastedCodeWritesSgpCountsAttemptAndCloses()
@@ -212,7 +212,7 @@ Public Class ActivationHelperTests
         Assert.False(File.Exists("C:\VELNOTOR\GYM\CSA.cod"))
     End Sub
 
-    ' M3 rules: a pasted code of 80 or 100 characters or equal to the request code, and a typed code of
+    ' A pasted code of 80 or 100 characters or equal to the request code, and a typed code of
     ' 50 characters, are refused; nothing is written or counted.
     <Fact>
     Public Sub CodeLengthChecks()
@@ -235,7 +235,7 @@ Public Class ActivationHelperTests
         Assert.False(File.Exists("C:\VELNOTOR\GYM\SGP.cod"))
     End Sub
 
-    ' M2, M3 attempt cap: one attempt left keeps the controls; at 6235 they are blocked. Without CSA.cod
+    ' Attempt cap: one attempt left keeps the controls; at 6235 they are blocked. Without CSA.cod
     ' the not-found text is set.
     <Fact>
     Public Sub AttemptCapBlocksCodeControls()
@@ -252,7 +252,7 @@ Public Class ActivationHelperTests
              End Sub)
     End Sub
 
-    ' M2: closing saves the settings, as the program does on exit; the next start still has 10 attempts left.
+    ' Closing saves the settings, as the program does on exit; the next start still has 10 attempts left.
     <Fact>
     Public Sub AttemptsLeftHoldAcrossStarts()
         NewWorkFolder()
@@ -269,7 +269,7 @@ Public Class ActivationHelperTests
              End Sub)
     End Sub
 
-    ' M4: every link hands its address to the browser (the stand-in records it in browser.log).
+    ' Every link hands its address to the browser (the stand-in records it in browser.log).
     <Fact>
     Public Sub LinksOpenInBrowser()
         NewWorkFolder()
@@ -289,7 +289,7 @@ Public Class ActivationHelperTests
                       "mailto:contacto@renvovel.example"}, File.ReadAllLines("browser.log").OrderBy(Function(l) l, StringComparer.Ordinal))
     End Sub
 
-    ' M4: the form starts minimized and Load shows it. Each contact icon and its name stay in front of the
+    ' The form starts minimized and Load shows it. Each contact icon and its name stay in front of the
     ' highlight box that the mouse over the icon shows, so a click reaches the icon; the code boxes stay in
     ' front of their bars. Asks the X server which window is on top at each control's centre.
     <Fact>
@@ -327,7 +327,7 @@ Public Class ActivationHelperTests
         Return Control.FromHandle(window)?.Name
     End Function
 
-    ' M6: the 51st click on Label11 opens desbloqueo.
+    ' The 51st click on Label11 opens desbloqueo.
     <Fact>
     Public Sub Label11FiftyOneClicksOpensDesbloqueo()
         NewWorkFolder()

@@ -9,7 +9,7 @@ Public Class MainTests
         End Get
     End Property
 
-    ' Q1: the main form loads DATOS and USUARIOS for every screen, in ID order.
+    ' The main form loads DATOS and USUARIOS for every screen, in ID order.
     <Fact>
     Public Sub StartLoadsDatosAndUsuarios()
         NewWorkFolder()
@@ -39,7 +39,7 @@ Public Class MainTests
         Assert.False(File.Exists("C:\VELNOTOR\GYM\DATA\DBA.mdb"))
     End Sub
 
-    ' Q3: a member number shows that member; expiry today or earlier is VENCIDO; an unknown number clears.
+    ' A member number shows that member; expiry today or earlier is VENCIDO; an unknown number clears.
     <Fact>
     Public Sub MemberLookUp()
         NewWorkFolder()
@@ -59,7 +59,7 @@ Public Class MainTests
              End Sub)
     End Sub
 
-    ' Q2: a wrong password is refused and fills nothing; the right one fills the session labels.
+    ' A wrong password is refused and fills nothing; the right one fills the session labels.
     <Fact>
     Public Sub LoginChecksPassword()
         NewWorkFolder()

@@ -71,7 +71,7 @@ Public Class SaleTests
         Return Query("DBA", "select EXISTENCIA from DATOS where ID=" & id).Rows(0)(0)
     End Function
 
-    ' Q6 opening: a button per priced product named by NOM_CORTO; Cobrar waits for a user and a total.
+    ' Opening: a button per priced product named by NOM_CORTO; Cobrar waits for a user and a total.
     <Fact>
     Public Sub OpensWithPricedProductButtonsAndCobrarNeedsUserAndTotal()
         Shop()
@@ -85,7 +85,7 @@ Public Class SaleTests
         Assert.Equal({True, "AGUA", True, False, False, False, False, True, "ADMIN"}, seen.ToArray())
     End Sub
 
-    ' Q6 left click adds a piece, right click removes one; the ticket preview (next ticket 1 on an empty
+    ' Left click adds a piece, right click removes one; the ticket preview (next ticket 1 on an empty
     ' VENTAS) and the total follow.
     <Fact>
     Public Sub LeftClickAddsRightClickRemovesAndPreviewFollows()
@@ -124,7 +124,7 @@ Public Class SaleTests
         Assert.Equal(2, Boxes.Where(Function(b) b = "No hay existencia suficiente del Artículo Seleccionado.").Count())
     End Sub
 
-    ' Q6 search by code, name, description or barcode shows the matches; a double-click adds the product.
+    ' Search by code, name, description or barcode shows the matches; a double-click adds the product.
     <Fact>
     Public Sub SearchShowsMatchesDoubleClickAdds()
         Shop()
@@ -143,7 +143,7 @@ Public Class SaleTests
         Assert.Equal({"40True", "2True", "5True", "1True", "True", "1", "80", "", "False"}, found.Select(Function(x) CStr(x)))
     End Sub
 
-    ' Q6 Cobrar: one VENTAS row per product under the next ticket (1 on an empty table), the client and gym
+    ' Cobrar: one VENTAS row per product under the next ticket (1 on an empty table), the client and gym
     ' ticket files (the same lines but the copy line), stock lowered, the form closed and the user logged out.
     <Fact>
     Public Sub CobrarStoresSaleTicketFilesAndStock()
@@ -169,7 +169,7 @@ Public Class SaleTests
         Assert.Equal("2", Query("DBVE", "select Max(TICKET) from VENTAS").Rows(0)(0).ToString)
     End Sub
 
-    ' Q6 discount: offered for one piece from 50 up, taken off the total and stored on the row; paid amount
+    ' Discount: offered for one piece from 50 up, taken off the total and stored on the row; paid amount
     ' and change; the ticket follows the highest stored one.
     <Fact>
     Public Sub DiscountForOnePieceFromFiftyPaidAndChange()
@@ -224,7 +224,7 @@ Public Class SaleTests
         Assert.Empty(Sold())
     End Sub
 
-    ' Q13 ticket lines: quantity, description cut to 12, unit and subtotal right-aligned in 4; the total
+    ' Ticket lines: quantity, description cut to 12, unit and subtotal right-aligned in 4; the total
     ' line; centred, right-aligned and cut headings.
     <Fact>
     Public Sub TicketLineLayout()
@@ -244,7 +244,7 @@ Public Class SaleTests
         Assert.Equal(" " & New String("x"c, 28), cadena_final)
     End Sub
 
-    ' Q13 printing: with "original and copy" the client ticket, then after the hand-over message the gym's,
+    ' Printing: with "original and copy" the client ticket, then after the hand-over message the gym's,
     ' reach the printer (CUPS PDF stand-in) decoded by Module1, with the ticket logo.
     <Fact>
     Public Sub CobrarPrintsOriginalAndCopy()
