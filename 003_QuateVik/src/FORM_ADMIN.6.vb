@@ -11,10 +11,10 @@ Partial Public Class Form_ADMIN
     Inherits Form
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
-        boooooton5()
+        buscar_ventas()
     End Sub
 
-    Private Sub boooooton5()
+    Private Sub buscar_ventas()
         Me.Cursor = Cursors.WaitCursor
 
         Dim tabla As DataTable

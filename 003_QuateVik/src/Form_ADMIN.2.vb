@@ -39,7 +39,7 @@ Partial Public Class Form_ADMIN
         ' The date and month setup runs only while act01 is True and then clears it. The steps
         ' after End If run on every activation.
         If act01 = True Then
-            actualiza77()
+            actualiza_campos()
             act01 = False
 
             Dim mes_ac As Integer
@@ -100,7 +100,7 @@ Partial Public Class Form_ADMIN
         Label106.Text = "0"
         ' PerformClick raises the Click event only when Button10 is enabled and visible.
         Button10.PerformClick()
-        boooooton5()
+        buscar_ventas()
     End Sub
 
     Private Sub Form_ADMIN_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -189,7 +189,7 @@ Partial Public Class Form_ADMIN
 
     End Sub
     Private Sub Form_ADMIN_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' actualiza77 makes the articles grid's handle while its tab is hidden; the grid paints and turns its scroll
+        ' actualiza_campos makes the articles grid's handle while its tab is hidden; the grid paints and turns its scroll
         ' bars on, but Mono places only scroll bars that show, so the grid places them once its tab shows.
         AddHandler DataGridView_PZ.VisibleChanged, Sub() DataGridView_PZ.PerformLayout()
         Dim mes_ac As Integer
@@ -382,12 +382,12 @@ Partial Public Class Form_ADMIN
         Label68.Text = ""
         PictureBox1.Image = Form_PRINCIPAL.PictureBox5.Image
         ' If this assignment throws, only a message is shown, and loading still goes on to
-        ' actualiza77.
+        ' actualiza_campos.
         Try
             conexion.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=C:\VELNOTOR\GYM\DATA\DBA.mdb;Jet OLEDB:Database Password='YOUR_DB_PASSWORD'"
         Catch ex As Exception
             MsgBox("Error LOAD.", MsgBoxStyle.Critical)
         End Try
-        actualiza77()
+        actualiza_campos()
     End Sub
 End Class

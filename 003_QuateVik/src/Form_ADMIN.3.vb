@@ -349,7 +349,7 @@ Partial Public Class Form_ADMIN
 
 
         ' Called after the connection is closed, including after a failed save.
-        actualiza77()
+        actualiza_campos()
 
         Me.Cursor = Cursors.Default
 
@@ -434,7 +434,7 @@ Partial Public Class Form_ADMIN
 
 
         ' Runs after the connection is closed, whether or not the updates succeeded.
-        actualiza77()
+        actualiza_campos()
 
         Me.Cursor = Cursors.Default
 
@@ -686,7 +686,7 @@ Partial Public Class Form_ADMIN
         conexion.Close()
 
 
-        actualiza77()
+        actualiza_campos()
 
 
     End Sub

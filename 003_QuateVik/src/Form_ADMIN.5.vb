@@ -415,7 +415,7 @@ Partial Public Class Form_ADMIN
 
     ''' <summary>
     ''' Maps the Spanish month name to its number. Text matching no month leaves Label95 unchanged,
-    ''' and boooooton5 still runs.
+    ''' and buscar_ventas still runs.
     ''' </summary>
     Private Sub ComboBox12_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox12.SelectedIndexChanged
 
@@ -456,7 +456,7 @@ Partial Public Class Form_ADMIN
             Label95.Text = "12"
         End If
 
-        boooooton5()
+        buscar_ventas()
 
     End Sub
 
@@ -464,7 +464,7 @@ Partial Public Class Form_ADMIN
         ' NumericUpDown5 is a day offset from today (negative values give past dates). The result
         ' is shown day-first, unlike the month-first SQL strings.
         TextBox3.Text = Now.Date.AddDays(NumericUpDown5.Value).ToString("dd/MM/yyyy")
-        boooooton5()
+        buscar_ventas()
     End Sub
 
 

@@ -14,9 +14,9 @@ Partial Public Class Form_ADMIN
 
 
     Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
-        ' Label81 is updated before boooooton5 runs.
+        ' Label81 is updated before buscar_ventas runs.
         Label81.Text = ComboBox2.Text
-        boooooton5()
+        buscar_ventas()
     End Sub
     ''' <summary>
     ''' Shows the filter controls for the selected report mode. Index 0 shows the numeric and text
@@ -118,8 +118,8 @@ Partial Public Class Form_ADMIN
             MonthCalendar1.SelectionEnd = enddate
             MonthCalendar1.Visible = True
         End If
-        ' boooooton5 runs for every selection, after the controls have been shown or hidden.
-        boooooton5()
+        ' buscar_ventas runs for every selection, after the controls have been shown or hidden.
+        buscar_ventas()
     End Sub
     ''' <summary>
     ''' Saves the four settings combos into DATOS rows 11 to 14 as separate statements with no
@@ -169,8 +169,8 @@ Partial Public Class Form_ADMIN
             MsgBox("Error: " & ex.Message.ToString(), MsgBoxStyle.Critical, "VELNOTOR // ERROR CRITICO")
         End Try
         conexion.Close()
-        ' actualiza77 runs after the connection is closed, whether or not the updates succeeded.
-        actualiza77()
+        ' actualiza_campos runs after the connection is closed, whether or not the updates succeeded.
+        actualiza_campos()
         Me.Cursor = Cursors.Default
     End Sub
     ''' <summary>
@@ -267,7 +267,7 @@ Partial Public Class Form_ADMIN
 
     ''' <summary>
     ''' Fills the edit boxes from the current row; with no current cell (Mono raises this while
-    ''' actualiza77 rebinds the grid) there is nothing to show. DBNull cells become "" through ToString.
+    ''' actualiza_campos rebinds the grid) there is nothing to show. DBNull cells become "" through ToString.
     ''' </summary>
     Private Sub DataGridView_PZ_SelectionChanged(sender As Object, e As EventArgs) Handles DataGridView_PZ.SelectionChanged
         Dim fila As Integer

@@ -144,7 +144,7 @@ Partial Public Class Form_ADMIN
         ' Runs after success and after a caught error, so the connection is closed and the screen
         ' reloaded either way.
         conexion.Close()
-        actualiza77()
+        actualiza_campos()
         Me.Cursor = Cursors.Default
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public Class Form_ADMIN
     ''' least 38 rows and USUARIOS at least 7, or the grid indexers throw and the rest of the form
     ''' stays unfilled.
     ''' </summary>
-    Private Sub actualiza77()
+    Private Sub actualiza_campos()
 
         Dim ds As DataTable
 

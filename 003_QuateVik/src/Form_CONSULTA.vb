@@ -898,7 +898,7 @@ Partial Public Class Form_CONSULTA
         conexion.Close()
 
 
-        Dim ULTIMA_VISITA As Date = New Date(2016, 1, 28, 0, 0, 0)
+        Dim VENCIMIENTO As Date = New Date(2016, 1, 28, 0, 0, 0)
         Dim ULTIMO_PAGO As Date = New Date(2016, 1, 28, 0, 0, 0)
 
         Try   'METER A VARIABLE LA DIRECCION DE LA BASE DE DATOS VISITAS RAPIDAS   CONEXION A DBVI.mdb
@@ -943,8 +943,8 @@ Partial Public Class Form_CONSULTA
             Dim comandoVencimiento As New OleDbCommand(sqlFechamaximo, conexionCONSULTA2R)
             comandoVencimiento.Parameters.AddWithValue("?", ID_RECIBIDO)
             Dim LAST_DATE_venc As String = comandoVencimiento.ExecuteScalar()
-            ' ULTIMA_VISITA receives the vig_cliente date, which is drawn in red below.
-            ULTIMA_VISITA = Convert.ToDateTime(LAST_DATE_venc)
+            ' VENCIMIENTO receives the vig_cliente date, which is drawn in red below.
+            VENCIMIENTO = Convert.ToDateTime(LAST_DATE_venc)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "VELNOTOR // 1")
         End Try
@@ -955,8 +955,7 @@ Partial Public Class Form_CONSULTA
         ' At least 366 slots, enough for the visits plus the payment and vig_cliente marks.
         ReDim sva2(Math.Max(365, DataGridViewVISITAS.Rows.Count + 1))
         sva2.Initialize()
-        Dim FECHA_FIN As Date = CDate((DateAndTime.Now.Date).ToShortDateString)
-        Dim getUpper_french_date1 As DateTime = FECHA_FIN
+        Dim fecha_visita As DateTime
 
         ' Removes the previous member's marks before the new ones are added.
         MonthCalendarNEW.Dates.Clear()
@@ -964,9 +963,9 @@ Partial Public Class Form_CONSULTA
         Dim numcito As Integer = 0
         For i = 0 To DataGridViewVISITAS.Rows.Count - 1
             sva2(i) = New Pabo.Calendar.DateItem
-            getUpper_french_date1 = Convert.ToDateTime(DataGridViewVISITAS.Item("FECHA", i).Value) 'FECHA DE VISITA
+            fecha_visita = Convert.ToDateTime(DataGridViewVISITAS.Item("FECHA", i).Value) 'FECHA DE VISITA
             ' Drops the time of day so the item matches the calendar's day cell.
-            sva2(i).Date = New Date(getUpper_french_date1.Year, getUpper_french_date1.Month, getUpper_french_date1.Day)
+            sva2(i).Date = New Date(fecha_visita.Year, fecha_visita.Month, fecha_visita.Day)
             sva2(i).BackColor1 = Color.DarkGreen
             sva2(i).BackColor2 = Color.Green
             sva2(i).BoldedDate = True
@@ -976,10 +975,9 @@ Partial Public Class Form_CONSULTA
         Next
 
         'ULTIMO PAGO
-        Dim getUpper_french_date9 As DateTime = Convert.ToDateTime(LAST_DATE)
         numcito = numcito + 1
         sva2(numcito) = New Pabo.Calendar.DateItem
-        sva2(numcito).Date = New Date(getUpper_french_date9.Year, getUpper_french_date9.Month, getUpper_french_date9.Day)
+        sva2(numcito).Date = New Date(ULTIMO_PAGO.Year, ULTIMO_PAGO.Month, ULTIMO_PAGO.Day)
         sva2(numcito).BackColor1 = Color.Gold
         sva2(numcito).BackColor2 = Color.Gold
         sva2(numcito).BoldedDate = True
@@ -988,10 +986,9 @@ Partial Public Class Form_CONSULTA
         sva2(numcito).TextColor = Color.Black
 
         'ULTIMA VISITA VENCIMIENTO
-        Dim getUpper_french_date8 As DateTime = CDate(ULTIMA_VISITA)
         numcito = numcito + 1
         sva2(numcito) = New Pabo.Calendar.DateItem
-        sva2(numcito).Date = New Date(getUpper_french_date8.Year, getUpper_french_date8.Month, getUpper_french_date8.Day)
+        sva2(numcito).Date = New Date(VENCIMIENTO.Year, VENCIMIENTO.Month, VENCIMIENTO.Day)
         sva2(numcito).BackColor1 = Color.Red
         sva2(numcito).BackColor2 = Color.Red
         sva2(numcito).BoldedDate = True

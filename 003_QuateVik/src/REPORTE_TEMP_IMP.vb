@@ -146,8 +146,8 @@ Public Class REPORTE_TEMP_IMP
         PictureBox1.Visible = False
         Button2.Enabled = True
 
-        Dim oneAug2010 As DateTime = Now.ToShortDateString()
-        Dim firstDayOfMonth As DateTime = oneAug2010.AddDays(-(oneAug2010.Day - 1))
+        Dim hoy As DateTime = Now.Date
+        Dim firstDayOfMonth As DateTime = hoy.AddDays(-(hoy.Day - 1))
         Dim lastDayOfMonth As DateTime = firstDayOfMonth
 
         lastDayOfMonth = lastDayOfMonth.AddMonths(1)
@@ -244,9 +244,8 @@ Public Class REPORTE_TEMP_IMP
 
         ListBox1.Items.Clear()
 
-        ' Round-tripping through the short date string drops the time of day.
-        Dim oneAug2010 As DateTime = Now.ToShortDateString()
-        Dim firstDayOfMonth As DateTime = oneAug2010
+        Dim hoy As DateTime = Now.Date
+        Dim firstDayOfMonth As DateTime = hoy
         ' The spinner runs from -100 to 0, counting months back from today. On the 15th of May
         ' with -2, this gives 15 March, day 1 then gives 1 March, and the end is 1 April minus one
         ' day, 31 March.
