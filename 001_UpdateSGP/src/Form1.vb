@@ -126,213 +126,223 @@ Public Class Form1
         ' because the form cannot repaint itself until this handler returns.
         se_puede_cerrar = False
         Try
-        CheckBoxACCESO.Enabled = False
-        CheckBoxLOGOS.Enabled = False
-        CheckBoxREINSTALAR.Enabled = False
-        CheckBoxACCESO.Enabled = False
-        Button1.Enabled = False
-        Button1.Refresh()
-        Crear_carpeta("C:\VELNOTOR")
+            CheckBoxACCESO.Enabled = False
+            CheckBoxLOGOS.Enabled = False
+            CheckBoxREINSTALAR.Enabled = False
+            CheckBoxACCESO.Enabled = False
+            Button1.Enabled = False
+            Button1.Refresh()
+            Crear_carpeta("C:\VELNOTOR")
 
-        ' The progress values are fixed milestones between 1 and 100. They are not measured from
-        ' the work done.
-        ProgressBar1.Value = 1
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ' The progress values are fixed milestones between 1 and 100. They are not measured from
+            ' the work done.
+            ProgressBar1.Value = 1
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Crear_carpeta("C:\VELNOTOR\GYM")
-        Crear_carpeta("C:\VELNOTOR\GYM\DATA")
-        Crear_carpeta("C:\VELNOTOR\GYM\TIC")
-        Crear_carpeta("C:\VELNOTOR\GYM\IMG")
-        Crear_carpeta("C:\VELNOTOR\GYM\BAK")
+            Crear_carpeta("C:\VELNOTOR\GYM")
+            Crear_carpeta("C:\VELNOTOR\GYM\DATA")
+            Crear_carpeta("C:\VELNOTOR\GYM\TIC")
+            Crear_carpeta("C:\VELNOTOR\GYM\IMG")
+            Crear_carpeta("C:\VELNOTOR\GYM\BAK")
 
-        ProgressBar1.Value = 8
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ProgressBar1.Value = 8
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Dim file() As Byte = My.Resources.fileDS
-        Dim DS_DIGIT() As Byte = My.Resources.DS_DIGIT
-        Dim DS_DIGII22() As Byte = My.Resources.DS_DIGII22
-        Dim DSDIGIB22() As Byte = My.Resources.DSDIGIB22
+            Dim file() As Byte = My.Resources.fileDS
+            Dim DS_DIGIT() As Byte = My.Resources.DS_DIGIT
+            Dim DS_DIGII22() As Byte = My.Resources.DS_DIGII22
+            Dim DSDIGIB22() As Byte = My.Resources.DSDIGIB22
 
-        ProgressBar1.Value = 15
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ProgressBar1.Value = 15
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Dim Aforge_Video_DirectShow() As Byte = My.Resources.Aforge_Video_DirectShow
-        Dim Aforge_Video() As Byte = My.Resources.Aforge_Video
-        Dim BouncyCastle_Crypto() As Byte = My.Resources.BouncyCastle_Crypto
-        Dim itextsharp() As Byte = My.Resources.itextsharp
-        Dim itextsharp_pdfa() As Byte = My.Resources.itextsharp_pdfa
-        Dim itextsharp_xtra() As Byte = My.Resources.itextsharp_xtra
-        Dim MonthCalendar() As Byte = My.Resources.MonthCalendar
-        Dim DATA1() As Byte = My.Resources.DATA1
-        Dim DBA() As Byte = My.Resources.DBA
-        Dim DBVE() As Byte = My.Resources.DBVE
-        Dim DBVI() As Byte = My.Resources.DBVI
+            Dim Aforge_Video_DirectShow() As Byte = My.Resources.Aforge_Video_DirectShow
+            Dim Aforge_Video() As Byte = My.Resources.Aforge_Video
+            Dim BouncyCastle_Crypto() As Byte = My.Resources.BouncyCastle_Crypto
+            Dim itextsharp() As Byte = My.Resources.itextsharp
+            Dim itextsharp_pdfa() As Byte = My.Resources.itextsharp_pdfa
+            Dim itextsharp_xtra() As Byte = My.Resources.itextsharp_xtra
+            Dim MonthCalendar() As Byte = My.Resources.MonthCalendar
+            Dim DATA1() As Byte = My.Resources.DATA1
+            Dim DBA() As Byte = My.Resources.DBA
+            Dim DBVE() As Byte = My.Resources.DBVE
+            Dim DBVI() As Byte = My.Resources.DBVI
 
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "Aforge.Video.DirectShow.dll", Aforge_Video_DirectShow)
-        ' Clearing each buffer after writing drops this method's reference to the large array.
-        Aforge_Video_DirectShow = Nothing
-        ProgressBar1.Value = 20
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "Aforge.Video.DirectShow.dll", Aforge_Video_DirectShow)
+            ' Clearing each buffer after writing drops this method's reference to the large array.
+            Aforge_Video_DirectShow = Nothing
+            ProgressBar1.Value = 20
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "Aforge.Video.dll", Aforge_Video)
-        Aforge_Video = Nothing
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "Aforge.Video.dll", Aforge_Video)
+            Aforge_Video = Nothing
 
-        ProgressBar1.Value = 25
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "BouncyCastle.Crypto.dll", BouncyCastle_Crypto)
-        BouncyCastle_Crypto = Nothing
-        ProgressBar1.Value = 30
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "itextsharp.dll", itextsharp)
-        itextsharp = Nothing
-        ProgressBar1.Value = 35
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "itextsharp.pdfa.dll", itextsharp_pdfa)
-        itextsharp_pdfa = Nothing
-        ProgressBar1.Value = 40
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "itextsharp.xtra.dll", itextsharp_xtra)
-        itextsharp_xtra = Nothing
-        ProgressBar1.Value = 45
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ProgressBar1.Value = 25
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "BouncyCastle.Crypto.dll", BouncyCastle_Crypto)
+            BouncyCastle_Crypto = Nothing
+            ProgressBar1.Value = 30
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "itextsharp.dll", itextsharp)
+            itextsharp = Nothing
+            ProgressBar1.Value = 35
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "itextsharp.pdfa.dll", itextsharp_pdfa)
+            itextsharp_pdfa = Nothing
+            ProgressBar1.Value = 40
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "itextsharp.xtra.dll", itextsharp_xtra)
+            itextsharp_xtra = Nothing
+            ProgressBar1.Value = 45
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "MonthCalendar.dll", MonthCalendar)
-        MonthCalendar = Nothing
-        ProgressBar1.Value = 50
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "MonthCalendar.dll", MonthCalendar)
+            MonthCalendar = Nothing
+            ProgressBar1.Value = 50
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
 
-        Dim Examinar1() As Byte = My.Resources.B1
-        Dim Examinar2() As Byte = My.Resources.e1
-        Dim Examinar3() As Byte = My.Resources.F1
-        Dim Examinar4() As Byte = My.Resources.S1
+            Dim Examinar1() As Byte = My.Resources.B1
+            Dim Examinar2() As Byte = My.Resources.e1
+            Dim Examinar3() As Byte = My.Resources.F1
+            Dim Examinar4() As Byte = My.Resources.S1
 
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "b1.dll", Examinar1)
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "e1.dll", Examinar2)
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "f1.dll", Examinar3)
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "s1.dll", Examinar4)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "b1.dll", Examinar1)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "e1.dll", Examinar2)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "f1.dll", Examinar3)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "s1.dll", Examinar4)
 
-        ProgressBar1.Value = 55
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ProgressBar1.Value = 55
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Examinar1 = Nothing
-        Examinar2 = Nothing
-        Examinar3 = Nothing
-        Examinar4 = Nothing
+            Examinar1 = Nothing
+            Examinar2 = Nothing
+            Examinar3 = Nothing
+            Examinar4 = Nothing
 
-        Dim Version299() As Byte = My.Resources.version299
-        Dim SELDARA_Profesional299() As Byte = My.Resources.QuateVik299
+            Dim Version299() As Byte = My.Resources.version299
+            Dim SELDARA_Profesional299() As Byte = My.Resources.QuateVik299
 
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "version299.exe", Version299)
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "SELDARA Profesional 299.exe", SELDARA_Profesional299)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "version299.exe", Version299)
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\" & "SELDARA Profesional 299.exe", SELDARA_Profesional299)
 
-        ProgressBar1.Value = 60
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ProgressBar1.Value = 60
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Version299 = Nothing
-        SELDARA_Profesional299 = Nothing
+            Version299 = Nothing
+            SELDARA_Profesional299 = Nothing
 
-        ' Version299 is reused here to hold the ADB13 installer bytes, and SELDARA_Profesional299
-        ' is reused below for VCRx86.
-        Version299 = My.Resources.ADB13
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\ADB13.exe", Version299)
-        Version299 = Nothing
-        ProgressBar1.Value = 65
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ' Version299 is reused here to hold the ADB13 installer bytes, and SELDARA_Profesional299
+            ' is reused below for VCRx86.
+            Version299 = My.Resources.ADB13
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\ADB13.exe", Version299)
+            Version299 = Nothing
+            ProgressBar1.Value = 65
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        SELDARA_Profesional299 = My.Resources.VCRx86
-        System.IO.File.WriteAllBytes("C:\VELNOTOR\VCRx86.exe", SELDARA_Profesional299)
-        SELDARA_Profesional299 = Nothing
+            SELDARA_Profesional299 = My.Resources.VCRx86
+            System.IO.File.WriteAllBytes("C:\VELNOTOR\VCRx86.exe", SELDARA_Profesional299)
+            SELDARA_Profesional299 = Nothing
 
-        ProgressBar1.Value = 70
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ProgressBar1.Value = 70
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Label4.Text = "Instalando ADB13..."
-        Label4.Visible = True
-        Label4.Refresh()
+            Label4.Text = "Instalando ADB13..."
+            Label4.Visible = True
+            Label4.Refresh()
 
-        ' Shell starts the installer and returns without waiting, so ADB13 and later VCRx86 keep
-        ' running in the background while the remaining files are written. Reaching 100% does not
-        ' mean either installer has finished.
-        If Dir("C:\VELNOTOR\ADB13.exe") <> "" Then
-            Shell("C:\VELNOTOR\ADB13.exe /quiet /norestart", AppWinStyle.Hide)
-        Else
-            MsgBox("Archivo no existe: ADB13.exe", , "Error")
-        End If
-        ProgressBar1.Value = 80
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ' Shell starts the installer and returns without waiting, so ADB13 and later VCRx86 keep
+            ' running in the background while the remaining files are written. Reaching 100% does not
+            ' mean either installer has finished.
+            If Dir("C:\VELNOTOR\ADB13.exe") <> "" Then
+                Shell("C:\VELNOTOR\ADB13.exe /quiet /norestart", AppWinStyle.Hide)
+            Else
+                MsgBox("Archivo no existe: ADB13.exe", , "Error")
+            End If
+            ProgressBar1.Value = 80
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Label4.Text = "Instalando VCRx86..."
-        Label4.Refresh()
+            Label4.Text = "Instalando VCRx86..."
+            Label4.Refresh()
 
-        Dim directorio1 As String
-        directorio1 = "C:\VELNOTOR\GYM\"
-        ' The font file is written only when missing, so an existing DS-DIGIT.TTF is kept as it is
-        ' and loaded below.
-        If Dir(directorio1 & "DS-DIGIT.TTF") = "" Then
+            Dim directorio1 As String
+            directorio1 = "C:\VELNOTOR\GYM\"
+            ' The font file is written only when missing, so an existing DS-DIGIT.TTF is kept as it is
+            ' and loaded below.
+            If Dir(directorio1 & "DS-DIGIT.TTF") = "" Then
 
-            System.IO.File.WriteAllBytes(directorio1 & "DS-DIGIT.TTF", DS_DIGIT)
-            DS_DIGIT = Nothing
-        End If
+                System.IO.File.WriteAllBytes(directorio1 & "DS-DIGIT.TTF", DS_DIGIT)
+                DS_DIGIT = Nothing
+            End If
 
-        ProgressBar1.Value = 90
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ProgressBar1.Value = 90
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Label4.Text = ""
-        Label4.Refresh()
+            Label4.Text = ""
+            Label4.Refresh()
 
-        If Dir("C:\VELNOTOR\VCRx86.exe") <> "" Then
-            Shell("C:\VELNOTOR\VCRx86.exe /install /quiet /norestart", AppWinStyle.Hide)
-        Else
-            MsgBox("Archivo no existe: VCRx86.exe", , "Error")
-        End If
+            If Dir("C:\VELNOTOR\VCRx86.exe") <> "" Then
+                Shell("C:\VELNOTOR\VCRx86.exe /install /quiet /norestart", AppWinStyle.Hide)
+            Else
+                MsgBox("Archivo no existe: VCRx86.exe", , "Error")
+            End If
 
-        Instalar_fuente("C:\VELNOTOR\GYM\DS-DIGIT.TTF")
-        ProgressBar1.Value = 92
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            Instalar_fuente("C:\VELNOTOR\GYM\DS-DIGIT.TTF")
+            ProgressBar1.Value = 92
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        Dim FSSAP() As Byte = My.Resources.bb1000
-        System.IO.File.WriteAllBytes("c:\velnotor\gym\" & "IMG\1000.bmp", FSSAP)
+            Dim FSSAP() As Byte = My.Resources.bb1000
+            System.IO.File.WriteAllBytes("c:\velnotor\gym\" & "IMG\1000.bmp", FSSAP)
 
-        ' existe_DB was set once in Form1_Load and is not checked again here. If no database
-        ' existed then, all four are written. If any one existed, all four are overwritten only
-        ' when the user ticked CheckBoxREINSTALAR.
-        If existe_DB Then
-            If CheckBoxREINSTALAR.Checked Then
+            ' existe_DB was set once in Form1_Load and is not checked again here. If no database
+            ' existed then, all four are written. If any one existed, all four are overwritten only
+            ' when the user ticked CheckBoxREINSTALAR.
+            If existe_DB Then
+                If CheckBoxREINSTALAR.Checked Then
+                    System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DATA1.mdb", DATA1)
+                    DATA1 = Nothing
+                    System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DBA.mdb", DBA)
+                    DBA = Nothing
+                    System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DBVE.mdb", DBVE)
+                    DBVE = Nothing
+                    System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DBVI.mdb", DBVI)
+                    DBVI = Nothing
+                End If
+            Else
                 System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DATA1.mdb", DATA1)
                 DATA1 = Nothing
                 System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DBA.mdb", DBA)
@@ -342,78 +352,68 @@ Public Class Form1
                 System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DBVI.mdb", DBVI)
                 DBVI = Nothing
             End If
-        Else
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DATA1.mdb", DATA1)
-            DATA1 = Nothing
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DBA.mdb", DBA)
-            DBA = Nothing
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DBVE.mdb", DBVE)
-            DBVE = Nothing
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\DBVI.mdb", DBVI)
-            DBVI = Nothing
-        End If
 
-        ProgressBar1.Value = 95
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
-        Dim cx99() As Byte = My.Resources.logoSAYprueba22
-        Dim cx98() As Byte = My.Resources.miletorGYMPRObw22
-        ' cx98 and cx90 are filled from the same resource, so both files start with identical
-        ' bytes.
-        Dim cx90() As Byte = My.Resources.miletorGYMPRObw22
+            ProgressBar1.Value = 95
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
+            Dim cx99() As Byte = My.Resources.logoSAYprueba22
+            Dim cx98() As Byte = My.Resources.miletorGYMPRObw22
+            ' cx98 and cx90 are filled from the same resource, so both files start with identical
+            ' bytes.
+            Dim cx90() As Byte = My.Resources.miletorGYMPRObw22
 
-        'Si no existen los archivos, los crea
-        If Existe_archivo("C:\VELNOTOR\GYM\DATA\cx99.mdb") = False Then
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb", cx99)
-            cx99 = Nothing
-        End If
-        If Existe_archivo("C:\VELNOTOR\GYM\DATA\cx98.mdb") = False Then
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx98.mdb", cx98)
-            cx98 = Nothing
-        End If
-        If Existe_archivo("C:\VELNOTOR\GYM\DATA\cx90.mdb") = False Then
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx90.mdb", cx90)
-            cx90 = Nothing
-        End If
+            'Si no existen los archivos, los crea
+            If Existe_archivo("C:\VELNOTOR\GYM\DATA\cx99.mdb") = False Then
+                System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb", cx99)
+                cx99 = Nothing
+            End If
+            If Existe_archivo("C:\VELNOTOR\GYM\DATA\cx98.mdb") = False Then
+                System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx98.mdb", cx98)
+                cx98 = Nothing
+            End If
+            If Existe_archivo("C:\VELNOTOR\GYM\DATA\cx90.mdb") = False Then
+                System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx90.mdb", cx90)
+                cx90 = Nothing
+            End If
 
-        'Solo si está activo, los reemplaza
-        If CheckBoxLOGOS.Checked Then
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb", If(cx99, My.Resources.logoSAYprueba22))
-            cx99 = Nothing
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx98.mdb", If(cx98, My.Resources.miletorGYMPRObw22))
-            cx98 = Nothing
-            System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx90.mdb", If(cx90, My.Resources.miletorGYMPRObw22))
-            cx90 = Nothing
-        End If
+            'Solo si está activo, los reemplaza
+            If CheckBoxLOGOS.Checked Then
+                System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb", If(cx99, My.Resources.logoSAYprueba22))
+                cx99 = Nothing
+                System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx98.mdb", If(cx98, My.Resources.miletorGYMPRObw22))
+                cx98 = Nothing
+                System.IO.File.WriteAllBytes("C:\VELNOTOR\GYM\DATA\cx90.mdb", If(cx90, My.Resources.miletorGYMPRObw22))
+                cx90 = Nothing
+            End If
 
-        ProgressBar1.Value = 100
-        ProgressBar1.Refresh()
-        LabelPOR.Text = ProgressBar1.Value.ToString & "%"
-        LabelPOR.Refresh()
+            ProgressBar1.Value = 100
+            ProgressBar1.Refresh()
+            LabelPOR.Text = ProgressBar1.Value.ToString & "%"
+            LabelPOR.Refresh()
 
-        ' The shortcut is created last, after the program it points to has been written.
-        If CheckBoxACCESO.Checked Then
-            Instalar_acceso_directo()
-        End If
-        Label4.Text = ""
-        Label4.Refresh()
+            ' The shortcut is created last, after the program it points to has been written.
+            If CheckBoxACCESO.Checked Then
+                Instalar_acceso_directo()
+            End If
+            Label4.Text = ""
+            Label4.Refresh()
 
-        Button1.Enabled = False
-        Button1.Refresh()
-        CheckBoxACCESO.Enabled = False
-        CheckBoxLOGOS.Enabled = False
-        CheckBoxREINSTALAR.Enabled = False
-        CheckBoxACCESO.Enabled = False
-        Button1.Text = "La instalación ha finalizado"
-        Button1.Refresh()
-        PictureBox2.Visible = True
-        PictureBox2.Refresh()
-        ButtonCERRAR.Visible = True
-        ButtonCERRAR.Refresh()
+            Button1.Enabled = False
+            Button1.Refresh()
+            CheckBoxACCESO.Enabled = False
+            CheckBoxLOGOS.Enabled = False
+            CheckBoxREINSTALAR.Enabled = False
+            CheckBoxACCESO.Enabled = False
+            Button1.Text = "La instalación ha finalizado"
+            Button1.Refresh()
+            PictureBox2.Visible = True
+            PictureBox2.Refresh()
+            ButtonCERRAR.Visible = True
+            ButtonCERRAR.Refresh()
 
-        Button2.Visible = True
-        Button2.Refresh()
+            Button2.Visible = True
+            Button2.Refresh()
 
         Finally
             ' The install has ended, so closing is allowed again.

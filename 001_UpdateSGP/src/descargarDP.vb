@@ -132,23 +132,23 @@ Public Class descargarDP
         MsgBox("En caso de que pida reiniciar (restart) la computadora ponga NO.")
         Try
             Using process As New Process()
-            process.StartInfo.FileName = "C:\ZENTRIX\DRIVERDP\DRIVER DP\01.SDK\setup.exe"
-            process.StartInfo.UseShellExecute = False
-            process.StartInfo.CreateNoWindow = True
-            process.Start()
-            process.WaitForExit()
+                process.StartInfo.FileName = "C:\ZENTRIX\DRIVERDP\DRIVER DP\01.SDK\setup.exe"
+                process.StartInfo.UseShellExecute = False
+                process.StartInfo.CreateNoWindow = True
+                process.Start()
+                process.WaitForExit()
 
-            If process.ExitCode = 0 Then
-                LabelDRIVER1.Visible = True
-                LabelDRIVER1.Refresh()
-                PictureBoxDRIVER1.Visible = True
-                PictureBoxDRIVER1.Refresh()
-                Button2.Enabled = True
-                Button2.Refresh()
-            Else
-                Button1.Enabled = True
-                MsgBox("La instalación falló Error: " & CStr(process.ExitCode))
-            End If
+                If process.ExitCode = 0 Then
+                    LabelDRIVER1.Visible = True
+                    LabelDRIVER1.Refresh()
+                    PictureBoxDRIVER1.Visible = True
+                    PictureBoxDRIVER1.Refresh()
+                    Button2.Enabled = True
+                    Button2.Refresh()
+                Else
+                    Button1.Enabled = True
+                    MsgBox("La instalación falló Error: " & CStr(process.ExitCode))
+                End If
             End Using
         Catch ex As Exception
             Button1.Enabled = True
@@ -174,23 +174,23 @@ Public Class descargarDP
         MsgBox("En caso de que pida reiniciar (restart) la computadora ponga NO.")
         Try
             Using process As New Process()
-            process.StartInfo.FileName = "C:\ZENTRIX\DRIVERDP\DRIVER DP\02.RTE\setup.exe"
-            process.StartInfo.UseShellExecute = False
-            process.StartInfo.CreateNoWindow = True
-            process.Start()
-            process.WaitForExit()
+                process.StartInfo.FileName = "C:\ZENTRIX\DRIVERDP\DRIVER DP\02.RTE\setup.exe"
+                process.StartInfo.UseShellExecute = False
+                process.StartInfo.CreateNoWindow = True
+                process.Start()
+                process.WaitForExit()
 
-            If process.ExitCode = 0 Then
-                LabelDRIVER2.Visible = True
-                LabelDRIVER2.Refresh()
-                PictureBoxDRIVER2.Visible = True
-                PictureBoxDRIVER2.Refresh()
-                Form1.Button1.Enabled = True
-                Close()
-            Else
-                Button2.Enabled = True
-                MsgBox("La instalación falló Error: " & CStr(process.ExitCode))
-            End If
+                If process.ExitCode = 0 Then
+                    LabelDRIVER2.Visible = True
+                    LabelDRIVER2.Refresh()
+                    PictureBoxDRIVER2.Visible = True
+                    PictureBoxDRIVER2.Refresh()
+                    Form1.Button1.Enabled = True
+                    Close()
+                Else
+                    Button2.Enabled = True
+                    MsgBox("La instalación falló Error: " & CStr(process.ExitCode))
+                End If
             End Using
         Catch ex As Exception
             Button2.Enabled = True
