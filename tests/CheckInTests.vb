@@ -117,6 +117,7 @@ Public Class CheckInTests
              End Sub)
         Assert.True(shown)
         Assert.Equal(1, Query("DBVI", "select * from VISITAS").Rows.Count)
+        Assert.Empty(Boxes)
     End Sub
 
     ' An expired member's entry goes to VENCIDOS_VISITA and, when enabled, the overdue e-mail is sent.

@@ -891,7 +891,7 @@ Partial Public Class Form_CONSULTA
             Dim sqlFechamaximo As String = "SELECT Max(FECHA) As ValorMaximo FROM VENTAS where NUM_CLIENTE = ?"  'tomamos el ultimo pago del cliente.
             Dim comandoFechamaximo As New OleDbCommand(sqlFechamaximo, conexion)
             comandoFechamaximo.Parameters.AddWithValue("?", ID_RECIBIDO)
-            LAST_DATE = comandoFechamaximo.ExecuteScalar()
+            LAST_DATE = comandoFechamaximo.ExecuteScalar().ToString()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "VELNOTOR // 1")
         End Try

@@ -58,7 +58,7 @@ Partial Public Class Form_REGISTRO
                 Dim sql As String = "SELECT Max(FECHA) As ValorMaximo FROM VENTAS where NUM_CLIENTE = ?"
                 COMANDO_SELECT2 = New OleDb.OleDbCommand(sql, Xconexion)
                 COMANDO_SELECT2.Parameters.AddWithValue("?", num_socio)
-                ultima_vigencia = COMANDO_SELECT2.ExecuteScalar()
+                ultima_vigencia = COMANDO_SELECT2.ExecuteScalar().ToString()
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "VELNOTOR // 1")
