@@ -800,10 +800,11 @@ Partial Public Class Form_REGISTRO
             Try
                 'COMANDO QUE ENVIA EL EMAIL
                 Smtp_Server.Send(Message)
-                att.Dispose()
             Catch ex As SmtpException
                 Message.Dispose()
                 recurso.Dispose()
+            Finally
+                att.Dispose()
             End Try
             Message.Dispose()
             recurso.Dispose()
