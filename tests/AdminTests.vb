@@ -9,9 +9,6 @@ Public Class AdminTests
         End Get
     End Property
 
-    ' Answers message boxes by their text while set (Gym.Answer answers one way only).
-    Private Shared rule As Func(Of String, DialogResult)
-
     ' A new program's Admin, opened from the main form's button: one step per tick, the next one also while
     ' a step waits in a dialog it opened (steps act on the topmost form); login as ADMIN first (Button8).
     Private Shared Sub Admin(ParamArray steps As Action())
@@ -34,18 +31,11 @@ Public Class AdminTests
                              running.Pop()
                          End Try
                      End Sub
-        Dim t As New Timer With {.Interval = 30, .Enabled = rule IsNot Nothing}
-        AddHandler t.Tick, Sub()
-                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.DialogResult = DialogResult.None).ToList()
-                                   Dim text = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
-                                   Boxes.Add(text) : f.DialogResult = rule(text)
-                               Next
-                           End Sub
         QuateVik.My.MyProject.Forms.Form_ADMIN = Nothing
         Dim p = QuateVik.My.MyProject.Forms.Form_PRINCIPAL
         p.Show()
         p.Button4.PerformClick()
-        Gym.OnTick = Nothing : rule = Nothing : t.Dispose()
+        Gym.OnTick = Nothing
         p.Close()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
@@ -198,7 +188,7 @@ Public Class AdminTests
         Assert.Equal("3", listed)
         Assert.Equal({"P3"}, Col(Query("DATA1", "select id from CLIENTES")))
         Member("P4", D(-95)) : Member("P5", D(-120))
-        rule = Function(text) If(text.StartsWith("Desea eliminar") OrElse text.EndsWith("P5"), DialogResult.No, DialogResult.Yes)
+        Gym.Rule = Function(text) If(text.StartsWith("Desea eliminar") OrElse text.EndsWith("P5"), DialogResult.No, DialogResult.Yes)
         Boxes.Clear()
         OnUi(Sub() Admin(Tab(6), Sub() A.Button6.PerformClick(), Sub() A.Button7.PerformClick()))
         Assert.Equal({"DESEA INICIAR LA ELIMINACIÓN?", "Desea eliminar 2 elementos en un solo movimento?" & vbCr & "Al responder NO, se preguntará uno por uno.",
@@ -407,13 +397,14 @@ Public Class AdminTests
     <Fact>
     Public Sub ChosenImageBecomesMainLogo()
         Dim dir = NewWorkFolder()
-        Dim png = Path.Combine(dir, "logo.png")
+        Dim png = Path.Combine(Directory.CreateDirectory(Path.Combine(dir, "logos")).FullName, "logo.png")
         Using b As New Bitmap(40, 30)
             b.Save(png, Imaging.ImageFormat.Png)
         End Using
         Dim l As Form_LOGO = Nothing, shown As Size
-        ' Types into the file dialog and presses Open: first the work folder, as a user enters it whatever folder
-        ' the dialog remembers, then the image's name, a step later so the dialog ends the listing it started.
+        ' Types the image's full path into the file dialog and presses Open. The image lies in a folder of its own:
+        ' Mono's dialog makes thumbnails of a listed folder's images on a thread that waits for the UI thread while
+        ' holding a lock that a folder change or close also takes, which can hang both.
         Dim typeAndOpen = Function(typed As String) CType(Sub()
                                                               Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(l.OpenFileDialog1)
                                                               CType(field("fileNameComboBox"), ComboBox).Text = typed
@@ -422,7 +413,7 @@ Public Class AdminTests
         OnUi(Sub() Admin(Tab(5), Sub()
                                      l = QuateVik.My.MyProject.Forms.Form_LOGO
                                      A.Button22.PerformClick()
-                                 End Sub, Sub() l.Button1.PerformClick(), typeAndOpen(dir), typeAndOpen(Path.GetFileName(png)), Sub() shown = QuateVik.My.MyProject.Forms.Form_PRINCIPAL.PictureBox5.Image.Size, Sub() l.Close()))
+                                 End Sub, Sub() l.Button1.PerformClick(), typeAndOpen(png), Sub() shown = QuateVik.My.MyProject.Forms.Form_PRINCIPAL.PictureBox5.Image.Size, Sub() l.Close()))
         Assert.Equal(File.ReadAllBytes(png), File.ReadAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb"))
         Assert.Equal(New Size(40, 30), shown)
         Assert.Contains("Logo guardado.", Boxes)

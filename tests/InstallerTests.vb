@@ -10,6 +10,7 @@ Public Class InstallerTests
                  Gym.OnTick = Sub() Open(Of UpdateSGP.Form2)()?.Button1.PerformClick()
                  Dim f1 = UpdateSGP.My.MyProject.Forms.Form1
                  f1.Show()
+                 Gym.OnTick = Nothing ' else a click posted meanwhile may accept the second dialog
                  Wait(2500)
                  Assert.True(f1.acepto)
                  Assert.True(f1.ButtonDESCARGAR.Enabled)

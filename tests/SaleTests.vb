@@ -26,11 +26,13 @@ Public Class SaleTests
     Private Shared keepMain As Boolean
 
     Private Shared Sub Sale(ParamArray steps As Action())
-        Dim n = 0, busy = False
+        Dim n = 0, busy = False, waits = 0
         Gym.OnTick = Sub()
                          Dim l = Open(Of Form_LOGIN)()
                          If l IsNot Nothing AndAlso l.Visible Then l.TextBox1.Text = "1120" : l.Button1.PerformClick() : Return
                          If busy Then Return
+                         ' The first activation, which titles the form, loads the prices: the steps wait for it (5 s at most).
+                         If n = 0 AndAlso F.Text = "Venta Directa" AndAlso waits < 50 Then waits += 1 : Return
                          busy = True : n += 1
                          Try
                              If n <= steps.Length Then steps(n - 1)() Else Gym.Answer = DialogResult.Yes : Open(Of Form_DIRECTA)()?.Close()

@@ -10,9 +10,12 @@ Public Module Gym
     Public ReadOnly Root As String = FindRoot()
     Private ReadOnly queue As New BlockingCollection(Of Action)
     Private ui As Thread
+    Private stuck As Boolean
     ''' <summary>Texts of the message boxes shown, in order; each was answered with Answer.</summary>
     Public ReadOnly Boxes As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
+    ''' <summary>While set, answers each message box by its text instead of Answer.</summary>
+    Public Rule As Func(Of String, DialogResult)
     ''' <summary>Run on the UI thread every 100 ms, also inside modal dialogs: a test's stand-in user.</summary>
     Public OnTick As Action
 
@@ -57,6 +60,7 @@ Public Module Gym
         msg.My.MySettings.Default.Reset()
         Boxes.Clear()
         Answer = DialogResult.OK
+        Rule = Nothing
         OnTick = Nothing
         Return dir
     End Function
@@ -72,6 +76,8 @@ Public Module Gym
 
     ''' <summary>Runs the action on the one UI thread, answering any message box it shows.</summary>
     Public Sub OnUi(action As Action)
+        ' Once an action has hung the UI thread, the later ones fail at once instead of waiting in turn.
+        If stuck Then Throw New TimeoutException("UI thread hung by an earlier action")
         If ui Is Nothing Then
             ui = New Thread(AddressOf Pump) With {.IsBackground = True}
             ui.SetApartmentState(ApartmentState.STA)
@@ -89,7 +95,7 @@ Public Module Gym
                           done.Set()
                       End Try
                   End Sub)
-        If Not done.Wait(120000) Then Throw New TimeoutException("UI action did not end")
+        If Not done.Wait(120000) Then stuck = True : Throw New TimeoutException("UI action did not end")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -123,8 +129,9 @@ Public Module Gym
             shown = True
             If f.DialogResult = DialogResult.None Then
                 Dim msg = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Boxes.Add(If(msg Is Nothing, f.Text, CStr(msg.GetValue(f))))
-                f.DialogResult = Answer
+                Dim text = If(msg Is Nothing, f.Text, CStr(msg.GetValue(f)))
+                Boxes.Add(text)
+                f.DialogResult = If(Rule Is Nothing, Answer, Rule(text))
             End If
         Next
         Dim act = OnTick
