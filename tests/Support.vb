@@ -11,7 +11,7 @@ Public Module Gym
     Private ReadOnly queue As New BlockingCollection(Of Action)
     Private ui As Thread
     Private stuck As Boolean
-    ''' <summary>Texts of the message boxes shown, in order; each was answered with Answer.</summary>
+    ''' <summary>Texts of the message boxes shown, in order; each was answered with Rule, or else Answer.</summary>
     Public ReadOnly Boxes As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
     ''' <summary>While set, answers each message box by its text instead of Answer.</summary>
