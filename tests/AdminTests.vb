@@ -405,15 +405,15 @@ Public Class AdminTests
         ' Types the image's full path into the file dialog and presses Open. The image lies in a folder of its own:
         ' Mono's dialog makes thumbnails of a listed folder's images on a thread that waits for the UI thread while
         ' holding a lock that a folder change or close also takes, which can hang both.
-        Dim typeAndOpen = Function(typed As String) CType(Sub()
-                                                              Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(l.OpenFileDialog1)
-                                                              CType(field("fileNameComboBox"), ComboBox).Text = typed
-                                                              CType(field("openSaveButton"), Button).PerformClick()
-                                                          End Sub, Action)
+        Dim typeAndOpen As Action = Sub()
+                                        Dim field = Function(n As String) GetType(FileDialog).GetField(n, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(l.OpenFileDialog1)
+                                        CType(field("fileNameComboBox"), ComboBox).Text = png
+                                        CType(field("openSaveButton"), Button).PerformClick()
+                                    End Sub
         OnUi(Sub() Admin(Tab(5), Sub()
                                      l = QuateVik.My.MyProject.Forms.Form_LOGO
                                      A.Button22.PerformClick()
-                                 End Sub, Sub() l.Button1.PerformClick(), typeAndOpen(png), Sub() shown = QuateVik.My.MyProject.Forms.Form_PRINCIPAL.PictureBox5.Image.Size, Sub() l.Close()))
+                                 End Sub, Sub() l.Button1.PerformClick(), typeAndOpen, Sub() shown = QuateVik.My.MyProject.Forms.Form_PRINCIPAL.PictureBox5.Image.Size, Sub() l.Close()))
         Assert.Equal(File.ReadAllBytes(png), File.ReadAllBytes("C:\VELNOTOR\GYM\DATA\cx99.mdb"))
         Assert.Equal(New Size(40, 30), shown)
         Assert.Contains("Logo guardado.", Boxes)
