@@ -30,7 +30,7 @@ Public Class descargarDP
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Button3.Enabled = False
         Button3.Refresh()
-        Dim url As String = "http://www.zentrix.example/download/DRIVERDP4500.zip"
+        Dim url As String = "https://www.zentrix.example/download/DRIVERDP4500.zip"
         Dim filePath As String = "C:\ZENTRIX\DRIVERDP\DRIVERDP4500.zip"
         If IO.File.Exists(filePath) Then
             Kill(filePath)

@@ -66,8 +66,11 @@ start() {  # start PORT NAME COMMAND...: runs COMMAND in the background unless P
   for _ in $(seq 50); do listening "$port" && return; sleep 0.1; done
   echo "setup.sh: $name did not start, see $state/log/$name.log" >&2; exit 1
 }
-start 80 http /usr/bin/python3 -m http.server 80 --directory "$state/www"
-start 443 https openssl s_server -accept 443 -www -quiet -cert "$state/ca/server.crt" -key "$state/ca/server.key"
+# One HTTPS server answers both names on 443: the driver download and the internet check.
+start 443 https /usr/bin/python3 -c 'import sys, ssl, functools, http.server as h
+s = h.ThreadingHTTPServer(("", 443), functools.partial(h.SimpleHTTPRequestHandler, directory=sys.argv[1]))
+c = ssl.SSLContext(ssl.PROTOCOL_TLS_SERVER); c.load_cert_chain(sys.argv[2], sys.argv[3])
+s.socket = c.wrap_socket(s.socket, server_side=True); s.serve_forever()' "$state/www" "$state/ca/server.crt" "$state/ca/server.key"
 start 3535 smtp /usr/bin/python3 "$stubs/hosts/smtp.py" "$state/mail" "$state/ca/server.crt" "$state/ca/server.key"
 
 # Printer: CUPS with the cups-pdf queue "PDF" as the default; printed jobs land in $state/pdf.
