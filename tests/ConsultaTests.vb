@@ -128,6 +128,22 @@ Public Class ConsultaTests
         Assert.Contains("VIGENTES-Fecha:" & Now.ToString("dd/MM/yyyy"), sheet)
         Assert.Contains("5|08:00:00|ANA LOPEZ" & vbLf & "*VIGENTES: 1", sheet)
         Assert.Contains("6|09:00:00|BETO RUIZ .x" & vbLf & "*VENCIDOS que se registraron: 1", sheet)
+
+        ' A day past one page (four columns of about 50 lines) ends after its second page, previewed and printed.
+        Query("DBVI", "with recursive n(i) as (select 1 union all select i + 1 from n where i < 250) insert into VISITAS (CLAVE,NOMBRE,FECHA,VIGENCIA,HORA,TEMPERATURA) " &
+              "select '5','ANA LOPEZ','" & D(0) & "','VIGENTE','08:30:00','36.5' from n")
+        before = Directory.GetFiles(folder)
+        Play(Shown(Of Form_PRINCIPAL)(Sub(p) p.Button3.PerformClick()),
+             Shown(Of Form_CONSULTA)(Sub(f) f.Button3.PerformClick()),
+             Shown(Of PrintPreviewDialog)(Sub(v) v.Close()),
+             Shown(Of Form_CONSULTA)(Sub(f)
+                                         f.ButtonIMP.PerformClick()
+                                         f.Close()
+                                     End Sub),
+             Shown(Of Form_PRINCIPAL)(Sub(p) p.Close()))
+        sheet = NewFiles(folder, before, "*VENCIDOS que se registraron: 1")
+        Assert.Contains("*VIGENTES: 251", sheet)
+        Assert.Equal(2, sheet.Count(Function(c) c = vbFormFeed))
     End Sub
 
     ' A right-click on a member's visit (not the walk-in's) opens the calendar with the member's

@@ -735,14 +735,14 @@ Partial Public Class Form_CONSULTA
                 RENGLON_DEL_DATO += 1
             Else
                 ' A full column uses up one loop pass without drawing a line. After the fourth
-                ' column the page ends, and another page is requested only while lines below
-                ' HASTA_OK remain.
+                ' column the page ends, and another page is requested only while lines before
+                ' the last one, which is never drawn, remain.
                 REG_19 = 0
                 vuelta = vuelta + 1
                 AltoTextoTitulo = Fuente.GetHeight(e.Graphics)
                 X_CORR = X_CORR + 262
                 If vuelta = 4 Then
-                    If RENGLON_DEL_DATO < HASTA_OK Then
+                    If RENGLON_DEL_DATO < HASTA_OK - 1 Then
                         e.HasMorePages = True
                         Exit For
                     Else
