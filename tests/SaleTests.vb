@@ -73,18 +73,20 @@ Public Class SaleTests
         Return Query("DBA", "select EXISTENCIA from DATOS where ID=" & id).Rows(0)(0)
     End Function
 
-    ' Opening: a button per priced product named by NOM_CORTO; Cobrar waits for a user and a total.
+    ' Opening: a button per priced product named by NOM_CORTO; Cobrar waits for a user and a total. A
+    ' one-letter user name is printed whole on the ticket.
     <Fact>
     Public Sub OpensWithPricedProductButtonsAndCobrarNeedsUserAndTotal()
         Shop()
+        Query("DBA", "update USUARIOS set USUARIO_DB='A' where ID=1")
         Dim seen As New List(Of Object)
         OnUi(Sub() Sale(AddressOf Pause,
                         Sub() seen.AddRange({F.Button1.Visible, F.Button1.Text, F.Button2.Visible, F.Button3.Visible, F.Button4.Visible, F.Button31.Enabled}),
                         AddressOf Login, AddressOf Pause,
                         Sub() seen.Add(F.Button31.Enabled),
                         Sub() Press(F.Button1),
-                        Sub() seen.AddRange({F.Button31.Enabled, F.TextBox8.Text})))
-        Assert.Equal({True, "AGUA", True, False, False, False, False, True, "ADMIN"}, seen.ToArray())
+                        Sub() seen.AddRange({F.Button31.Enabled, F.TextBox8.Text, Preview().Contains("A")})))
+        Assert.Equal({True, "AGUA", True, False, False, False, False, True, "A", True}, seen.ToArray())
     End Sub
 
     ' Left click adds a piece, right click removes one; the ticket preview (next ticket 1 on an empty

@@ -297,9 +297,8 @@ Partial Public Class Form_DIRECTA
         listado1 = listado1 + 1
         Dim RFC As String
         If TextBox8.Text <> "" Then
-            ' GetChar is 1-based and only the first two characters are printed, so this entry
-            ' needs at least two characters.
-            RFC = GetChar(TextBox8.Text, 1) & GetChar(TextBox8.Text, 2)
+            ' Only the first two characters are printed; a one-character name prints whole.
+            RFC = Mid(TextBox8.Text, 1, 2)
         Else
             RFC = ""
         End If
