@@ -341,17 +341,20 @@ Public Class AdminTests
         Assert.Contains("Total: $150", pdf)
     End Sub
 
-    ' USB backup onto a stick folder plugged in through GYM_USB: listed with its free space; the copy writes the
-    ' four databases and SGP.cod under the dated backup name on the stick and records the date.
+    ' USB backup onto the second of two stick folders plugged in through GYM_USB, chosen in the list: listed with
+    ' its free space; the copy writes the four databases and SGP.cod under the dated backup name on that stick
+    ' and records the date.
     <Fact>
     Public Sub UsbBackupCopiesToStick()
-        Dim stick = Path.Combine(NewWorkFolder(), "stick")
+        Dim dir = NewWorkFolder(), stick = Path.Combine(dir, "stick"), first = Path.Combine(dir, "first")
         Directory.CreateDirectory(stick)
+        Directory.CreateDirectory(first)
         File.WriteAllText("C:\VELNOTOR\GYM\SGP.cod", "Código de Activación:" & vbCrLf & "1234")
         Dim seen As String = Nothing
-        Environment.SetEnvironmentVariable("GYM_USB", stick)
+        Environment.SetEnvironmentVariable("GYM_USB", first & ":" & stick)
         Try
             OnUi(Sub() Admin(Tab(7), Sub()
+                                         A.ComboBoxUNIDADES.SelectedIndex = 1
                                          seen = A.ComboBoxUNIDADES.Text & "|" & A.LabelST.Text & "|" & A.LabelESPACIO.Text
                                          A.ButtonRaUSB.PerformClick()
                                      End Sub))
@@ -359,6 +362,7 @@ Public Class AdminTests
             Environment.SetEnvironmentVariable("GYM_USB", Nothing)
         End Try
         Assert.Matches("^" & stick & "/\|Unidad USB disponible\.\|[\d.]+ GB\(s\) libres$", seen)
+        Assert.Empty(Directory.GetFileSystemEntries(first))
         Dim backup = Directory.GetDirectories(stick).Single()
         Assert.StartsWith(Now.ToString("yyyy_MM_dd") & " Respaldo SGP ", Path.GetFileName(backup))
         For Each f In {"DATA\DBA.mdb", "DATA\DBVI.mdb", "DATA\DBVE.mdb", "DATA\DATA1.mdb", "SGP.cod"}

@@ -616,6 +616,7 @@ Partial Public Class Form_ADMIN
         Static cargando As Boolean
         If cargando Then Return True
         cargando = True
+        Dim elegida As String = ComboBoxUNIDADES.Text
         'creamos la tabla
         Dim dt As DataTable = New DataTable()
         'creamos las columas
@@ -650,6 +651,8 @@ Partial Public Class Form_ADMIN
         'establece el valor a devolver
         ComboBoxUNIDADES.ValueMember = "Unidad"
         ComboBoxUNIDADES.DataSource = dt
+        ' Binding selects the first drive; the drive chosen before stays chosen while it is listed.
+        If ComboBoxUNIDADES.FindStringExact(elegida) >= 0 Then ComboBoxUNIDADES.SelectedIndex = ComboBoxUNIDADES.FindStringExact(elegida)
         cargando = False
         Return True
     End Function
