@@ -780,7 +780,8 @@ Partial Public Class Form_CONSULTA
 
 
     ''' <summary>
-    ''' Returns False when the dialog is cancelled and True otherwise.
+    ''' Returns False when the dialog is cancelled and True otherwise. The printer chosen is the one
+    ''' PrintDocument1 prints on.
     ''' </summary>
     Private Function seleccionarImpresora() As Boolean
         Dim pn As New PrintDialog()
@@ -800,6 +801,7 @@ Partial Public Class Form_CONSULTA
             .PrinterSettings = pgSets
             If .ShowDialog = DialogResult.OK Then
                 pgSets = .PrinterSettings
+                PrintDocument1.PrinterSettings = pgSets
             Else
                 Return False
             End If
